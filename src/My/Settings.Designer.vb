@@ -73,6 +73,15 @@ Namespace My
                 Return CType(Me("WindowsApplication1_com_vatansms_panel_OztekSmsWebService"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8085/lisans")>  _
+        Public ReadOnly Property LisansSayfasi() As String
+            Get
+                Return CType(Me("LisansSayfasi"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

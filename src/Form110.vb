@@ -1,0 +1,3 @@
+Public Class Form110
+
+End Class
