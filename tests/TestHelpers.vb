@@ -126,27 +126,21 @@ Public Module Ortam
 
     ' Closes a modal window: a message box through its Yes (else OK, else first) button.
     Public Sub Kapat(ByVal f As Form)
-        Dim Dugmeler = f.Controls.OfType(Of Button)().ToList()
-        If Dugmeler.Count = 0 Then
+        Dim Alan = f.GetType().GetField("buttons", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If Alan Is Nothing Then
             f.Close()
             Exit Sub
         End If
+        Dim Dugmeler = CType(Alan.GetValue(f), Button()).Where(Function(b) b IsNot Nothing).ToList()
         Dim Secilen = If(Dugmeler.FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes),
                          If(Dugmeler.FirstOrDefault(Function(b) b.DialogResult = DialogResult.OK), Dugmeler(0)))
-        If f.GetType().FullName.Contains("MessageBox") Then
-            Secilen.PerformClick()
-        Else
-            f.Close()
-        End If
+        Secilen.PerformClick()
     End Sub
 
     ' The text of a message box (Mono keeps it in a private field), else "".
     Private Function MesajMetni(ByVal f As Form) As String
-        For Each Alan In f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            If Alan.FieldType Is GetType(String) AndAlso Alan.Name.ToLower().Contains("text") Then
-                Return CStr(Alan.GetValue(f))
-            End If
-        Next
-        Return ""
+        Dim Alan = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If Alan Is Nothing Then Return ""
+        Return CStr(Alan.GetValue(f))
     End Function
 End Module
