@@ -18,7 +18,25 @@ Partial Class Form27
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
 
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(30, 30)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(300, 40)
+        Me.Button1.TabIndex = 0
+        Me.Button1.Text = "Buluta Yedekleme"
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(30, 85)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(300, 40)
+        Me.Button2.TabIndex = 1
+        Me.Button2.Text = "Buluttan Geri Yukleme"
 
         '
         'Form27
@@ -27,6 +45,8 @@ Partial Class Form27
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(360, 160)
 
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Button2)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -37,5 +57,6 @@ Partial Class Form27
         Me.PerformLayout()
 
     End Sub
-
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
 End Class
