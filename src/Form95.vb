@@ -197,6 +197,7 @@ Public Class Form95
 
         DateTimePicker1.Text = Today.Date
         RadioButton4.Checked = True
+        ComboBox3.SelectedIndex = 0
 
         ' Copies the due date, amount and note of each row in Form93's plan grid into the local
         ' grid that the payment is spread over, in the same order.
