@@ -1,0 +1,294 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Form17
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.OgrtBransi = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.OgrtAdi = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.OgrtSoyadi = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.OgrtKodu = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DersTarihi = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DersSaati = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Ogrenci = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DersinAdi = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Konu = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Derslik = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Basligimiz = New System.Windows.Forms.Label()
+        Me.Kapat = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Orta = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Sag = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Sol = New System.Windows.Forms.PictureBox()
+        Me.Zaman = New System.Windows.Forms.Label()
+        Me.Alt_Sol = New System.Windows.Forms.PictureBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView2 = New System.Windows.Forms.DataGridView()
+        CType(Me.Kapat, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Alt_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'OgrtBransi
+        '
+        Me.OgrtBransi.HeaderText = "Bransi"
+        Me.OgrtBransi.Name = "OgrtBransi"
+        Me.OgrtBransi.Width = 80
+        Me.OgrtBransi.ReadOnly = True
+        '
+        'OgrtAdi
+        '
+        Me.OgrtAdi.HeaderText = "Adi"
+        Me.OgrtAdi.Name = "OgrtAdi"
+        Me.OgrtAdi.Width = 90
+        Me.OgrtAdi.ReadOnly = True
+        '
+        'OgrtSoyadi
+        '
+        Me.OgrtSoyadi.HeaderText = "Soyadi"
+        Me.OgrtSoyadi.Name = "OgrtSoyadi"
+        Me.OgrtSoyadi.Width = 90
+        Me.OgrtSoyadi.ReadOnly = True
+        '
+        'OgrtKodu
+        '
+        Me.OgrtKodu.HeaderText = "Kodu"
+        Me.OgrtKodu.Name = "OgrtKodu"
+        Me.OgrtKodu.Width = 60
+        Me.OgrtKodu.ReadOnly = True
+        '
+        'DersTarihi
+        '
+        Me.DersTarihi.HeaderText = "Ders Tarihi"
+        Me.DersTarihi.Name = "DersTarihi"
+        Me.DersTarihi.Width = 75
+        Me.DersTarihi.ReadOnly = True
+        '
+        'DersSaati
+        '
+        Me.DersSaati.HeaderText = "Ders Saati"
+        Me.DersSaati.Name = "DersSaati"
+        Me.DersSaati.Width = 90
+        Me.DersSaati.ReadOnly = True
+        '
+        'Ogrenci
+        '
+        Me.Ogrenci.HeaderText = "Ogrenci / Grup"
+        Me.Ogrenci.Name = "Ogrenci"
+        Me.Ogrenci.Width = 120
+        Me.Ogrenci.ReadOnly = True
+        '
+        'DersinAdi
+        '
+        Me.DersinAdi.HeaderText = "Dersin Adi"
+        Me.DersinAdi.Name = "DersinAdi"
+        Me.DersinAdi.Width = 100
+        Me.DersinAdi.ReadOnly = True
+        '
+        'Konu
+        '
+        Me.Konu.HeaderText = "Konu"
+        Me.Konu.Name = "Konu"
+        Me.Konu.Width = 110
+        Me.Konu.ReadOnly = True
+        '
+        'Derslik
+        '
+        Me.Derslik.HeaderText = "Derslik"
+        Me.Derslik.Name = "Derslik"
+        Me.Derslik.Width = 70
+        Me.Derslik.ReadOnly = True
+        '
+        'Basligimiz
+        '
+        Me.Basligimiz.AutoSize = True
+        Me.Basligimiz.BackColor = System.Drawing.Color.Transparent
+        Me.Basligimiz.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Basligimiz.ForeColor = System.Drawing.Color.White
+        Me.Basligimiz.Location = New System.Drawing.Point(46, 8)
+        Me.Basligimiz.Text = "Ogretmen El Listesi"
+        Me.Basligimiz.Name = "Basligimiz"
+        '
+        'Kapat
+        '
+        Me.Kapat.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Kapat.Image = My.Resources.Resources.PencereButonKapatPasif
+        Me.Kapat.Location = New System.Drawing.Point(186, 3)
+        Me.Kapat.Size = New System.Drawing.Size(14, 14)
+        Me.Kapat.Name = "Kapat"
+        '
+        'Baslik_Orta
+        '
+        Me.Baslik_Orta.Image = My.Resources.Resources.PencereUstOrta
+        Me.Baslik_Orta.Location = New System.Drawing.Point(43, 4)
+        Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
+        Me.Baslik_Orta.Name = "Baslik_Orta"
+        '
+        'Baslik_Sag
+        '
+        Me.Baslik_Sag.Image = My.Resources.Resources.PencereUstSag
+        Me.Baslik_Sag.Location = New System.Drawing.Point(132, 4)
+        Me.Baslik_Sag.Size = New System.Drawing.Size(101, 31)
+        Me.Baslik_Sag.Name = "Baslik_Sag"
+        '
+        'Baslik_Sol
+        '
+        Me.Baslik_Sol.Image = My.Resources.Resources.PencereUstSolmsvr
+        Me.Baslik_Sol.Location = New System.Drawing.Point(3, 4)
+        Me.Baslik_Sol.Size = New System.Drawing.Size(40, 44)
+        Me.Baslik_Sol.Name = "Baslik_Sol"
+        '
+        'Zaman
+        '
+        Me.Zaman.BackColor = System.Drawing.Color.Transparent
+        Me.Zaman.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Zaman.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Zaman.Size = New System.Drawing.Size(198, 19)
+        Me.Zaman.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Zaman.Name = "Zaman"
+        '
+        'Alt_Sol
+        '
+        Me.Alt_Sol.Image = My.Resources.Resources.PencereAltSol
+        Me.Alt_Sol.Location = New System.Drawing.Point(5, 536)
+        Me.Alt_Sol.Size = New System.Drawing.Size(223, 23)
+        Me.Alt_Sol.Name = "Alt_Sol"
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(390, 63)
+        Me.Label1.Size = New System.Drawing.Size(95, 15)
+        Me.Label1.Text = "Baslangic Tarihi :"
+        Me.Label1.Name = "Label1"
+        '
+        'DateTimePicker1
+        '
+        Me.DateTimePicker1.Location = New System.Drawing.Point(490, 60)
+        Me.DateTimePicker1.Size = New System.Drawing.Size(200, 20)
+        Me.DateTimePicker1.Name = "DateTimePicker1"
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(710, 63)
+        Me.Label2.Size = New System.Drawing.Size(70, 15)
+        Me.Label2.Text = "Bitis Tarihi :"
+        Me.Label2.Name = "Label2"
+        '
+        'DateTimePicker2
+        '
+        Me.DateTimePicker2.Location = New System.Drawing.Point(785, 60)
+        Me.DateTimePicker2.Size = New System.Drawing.Size(200, 20)
+        Me.DateTimePicker2.Name = "DateTimePicker2"
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.AllowUserToDeleteRows = False
+        Me.DataGridView1.AllowUserToResizeRows = False
+        Me.DataGridView1.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(201, Byte), Integer), CType(CType(213, Byte), Integer), CType(CType(218, Byte), Integer))
+        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.OgrtBransi, Me.OgrtAdi, Me.OgrtSoyadi, Me.OgrtKodu})
+        Me.DataGridView1.Location = New System.Drawing.Point(40, 95)
+        Me.DataGridView1.MultiSelect = False
+        Me.DataGridView1.RowHeadersVisible = False
+        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView1.Size = New System.Drawing.Size(330, 420)
+        Me.DataGridView1.Name = "DataGridView1"
+        '
+        'DataGridView2
+        '
+        Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.AllowUserToDeleteRows = False
+        Me.DataGridView2.AllowUserToResizeRows = False
+        Me.DataGridView2.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(201, Byte), Integer), CType(CType(213, Byte), Integer), CType(CType(218, Byte), Integer))
+        Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DersTarihi, Me.DersSaati, Me.Ogrenci, Me.DersinAdi, Me.Konu, Me.Derslik})
+        Me.DataGridView2.Location = New System.Drawing.Point(390, 95)
+        Me.DataGridView2.MultiSelect = False
+        Me.DataGridView2.RowHeadersVisible = False
+        Me.DataGridView2.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView2.Size = New System.Drawing.Size(570, 420)
+        Me.DataGridView2.Name = "DataGridView2"
+        '
+        'Form17
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(1000, 560)
+        Me.Controls.Add(Me.Zaman)
+        Me.Controls.Add(Me.Basligimiz)
+        Me.Controls.Add(Me.Kapat)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.DateTimePicker1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.DateTimePicker2)
+        Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.DataGridView2)
+        Me.Controls.Add(Me.Baslik_Orta)
+        Me.Controls.Add(Me.Baslik_Sag)
+        Me.Controls.Add(Me.Baslik_Sol)
+        Me.Controls.Add(Me.Alt_Sol)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "Form17"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Ogretmen El Listesi"
+        CType(Me.Kapat, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Alt_Sol, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents OgrtBransi As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OgrtAdi As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OgrtSoyadi As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OgrtKodu As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DersTarihi As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DersSaati As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Ogrenci As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DersinAdi As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Konu As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Derslik As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Basligimiz As System.Windows.Forms.Label
+    Friend WithEvents Kapat As System.Windows.Forms.PictureBox
+    Friend WithEvents Baslik_Orta As System.Windows.Forms.PictureBox
+    Friend WithEvents Baslik_Sag As System.Windows.Forms.PictureBox
+    Friend WithEvents Baslik_Sol As System.Windows.Forms.PictureBox
+    Friend WithEvents Zaman As System.Windows.Forms.Label
+    Friend WithEvents Alt_Sol As System.Windows.Forms.PictureBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+End Class

@@ -1,0 +1,260 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Form64
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.OgrenciNo = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Adi = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Soyadi = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Sinifi = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.KayitTarihi = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Basligimiz = New System.Windows.Forms.Label()
+        Me.Kapat = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Orta = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Sag = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Sol = New System.Windows.Forms.PictureBox()
+        Me.Zaman = New System.Windows.Forms.Label()
+        Me.Alt_Sol = New System.Windows.Forms.PictureBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.Label4 = New System.Windows.Forms.Label()
+        CType(Me.Kapat, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Alt_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'OgrenciNo
+        '
+        Me.OgrenciNo.HeaderText = "Numarasi"
+        Me.OgrenciNo.Name = "OgrenciNo"
+        Me.OgrenciNo.Width = 90
+        Me.OgrenciNo.ReadOnly = True
+        '
+        'Adi
+        '
+        Me.Adi.HeaderText = "Adi"
+        Me.Adi.Name = "Adi"
+        Me.Adi.Width = 150
+        Me.Adi.ReadOnly = True
+        '
+        'Soyadi
+        '
+        Me.Soyadi.HeaderText = "Soyadi"
+        Me.Soyadi.Name = "Soyadi"
+        Me.Soyadi.Width = 150
+        Me.Soyadi.ReadOnly = True
+        '
+        'Sinifi
+        '
+        Me.Sinifi.HeaderText = "Sinifi"
+        Me.Sinifi.Name = "Sinifi"
+        Me.Sinifi.Width = 120
+        Me.Sinifi.ReadOnly = True
+        '
+        'KayitTarihi
+        '
+        Me.KayitTarihi.HeaderText = "Kayit Tarihi"
+        Me.KayitTarihi.Name = "KayitTarihi"
+        Me.KayitTarihi.Width = 120
+        Me.KayitTarihi.ReadOnly = True
+        '
+        'Basligimiz
+        '
+        Me.Basligimiz.AutoSize = True
+        Me.Basligimiz.BackColor = System.Drawing.Color.Transparent
+        Me.Basligimiz.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Basligimiz.ForeColor = System.Drawing.Color.White
+        Me.Basligimiz.Location = New System.Drawing.Point(46, 8)
+        Me.Basligimiz.Text = "Kayit Durumu ve Sinif Mevcudu Inceleme"
+        Me.Basligimiz.Name = "Basligimiz"
+        '
+        'Kapat
+        '
+        Me.Kapat.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Kapat.Image = My.Resources.Resources.PencereButonKapatPasif
+        Me.Kapat.Location = New System.Drawing.Point(186, 3)
+        Me.Kapat.Size = New System.Drawing.Size(14, 14)
+        Me.Kapat.Name = "Kapat"
+        '
+        'Baslik_Orta
+        '
+        Me.Baslik_Orta.Image = My.Resources.Resources.PencereUstOrta
+        Me.Baslik_Orta.Location = New System.Drawing.Point(43, 4)
+        Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
+        Me.Baslik_Orta.Name = "Baslik_Orta"
+        '
+        'Baslik_Sag
+        '
+        Me.Baslik_Sag.Image = My.Resources.Resources.PencereUstSag
+        Me.Baslik_Sag.Location = New System.Drawing.Point(132, 4)
+        Me.Baslik_Sag.Size = New System.Drawing.Size(101, 31)
+        Me.Baslik_Sag.Name = "Baslik_Sag"
+        '
+        'Baslik_Sol
+        '
+        Me.Baslik_Sol.Image = My.Resources.Resources.PencereUstSolmsvr
+        Me.Baslik_Sol.Location = New System.Drawing.Point(3, 4)
+        Me.Baslik_Sol.Size = New System.Drawing.Size(40, 44)
+        Me.Baslik_Sol.Name = "Baslik_Sol"
+        '
+        'Zaman
+        '
+        Me.Zaman.BackColor = System.Drawing.Color.Transparent
+        Me.Zaman.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Zaman.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Zaman.Size = New System.Drawing.Size(198, 19)
+        Me.Zaman.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Zaman.Name = "Zaman"
+        '
+        'Alt_Sol
+        '
+        Me.Alt_Sol.Image = My.Resources.Resources.PencereAltSol
+        Me.Alt_Sol.Location = New System.Drawing.Point(5, 536)
+        Me.Alt_Sol.Size = New System.Drawing.Size(223, 23)
+        Me.Alt_Sol.Name = "Alt_Sol"
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(40, 63)
+        Me.Label1.Size = New System.Drawing.Size(95, 15)
+        Me.Label1.Text = "Baslangic Tarihi :"
+        Me.Label1.Name = "Label1"
+        '
+        'DateTimePicker1
+        '
+        Me.DateTimePicker1.Location = New System.Drawing.Point(140, 60)
+        Me.DateTimePicker1.Size = New System.Drawing.Size(200, 20)
+        Me.DateTimePicker1.Name = "DateTimePicker1"
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(360, 63)
+        Me.Label2.Size = New System.Drawing.Size(70, 15)
+        Me.Label2.Text = "Bitis Tarihi :"
+        Me.Label2.Name = "Label2"
+        '
+        'DateTimePicker2
+        '
+        Me.DateTimePicker2.Location = New System.Drawing.Point(435, 60)
+        Me.DateTimePicker2.Size = New System.Drawing.Size(200, 20)
+        Me.DateTimePicker2.Name = "DateTimePicker2"
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(40, 98)
+        Me.Label3.Size = New System.Drawing.Size(50, 15)
+        Me.Label3.Text = "Sinifi :"
+        Me.Label3.Name = "Label3"
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.Location = New System.Drawing.Point(140, 95)
+        Me.ComboBox1.Size = New System.Drawing.Size(200, 21)
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox1.Name = "ComboBox1"
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.AllowUserToDeleteRows = False
+        Me.DataGridView1.AllowUserToResizeRows = False
+        Me.DataGridView1.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(201, Byte), Integer), CType(CType(213, Byte), Integer), CType(CType(218, Byte), Integer))
+        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.OgrenciNo, Me.Adi, Me.Soyadi, Me.Sinifi, Me.KayitTarihi})
+        Me.DataGridView1.Location = New System.Drawing.Point(40, 125)
+        Me.DataGridView1.MultiSelect = False
+        Me.DataGridView1.RowHeadersVisible = False
+        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView1.Size = New System.Drawing.Size(680, 340)
+        Me.DataGridView1.Name = "DataGridView1"
+        '
+        'Label4
+        '
+        Me.Label4.Location = New System.Drawing.Point(40, 480)
+        Me.Label4.Size = New System.Drawing.Size(300, 20)
+        Me.Label4.Text = ""
+        Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label4.Name = "Label4"
+        '
+        'Form64
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(760, 560)
+        Me.Controls.Add(Me.Zaman)
+        Me.Controls.Add(Me.Basligimiz)
+        Me.Controls.Add(Me.Kapat)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.DateTimePicker1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.DateTimePicker2)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Baslik_Orta)
+        Me.Controls.Add(Me.Baslik_Sag)
+        Me.Controls.Add(Me.Baslik_Sol)
+        Me.Controls.Add(Me.Alt_Sol)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "Form64"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Kayit Durumu ve Sinif Mevcudu Inceleme"
+        CType(Me.Kapat, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Alt_Sol, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents OgrenciNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Adi As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Soyadi As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Sinifi As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KayitTarihi As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Basligimiz As System.Windows.Forms.Label
+    Friend WithEvents Kapat As System.Windows.Forms.PictureBox
+    Friend WithEvents Baslik_Orta As System.Windows.Forms.PictureBox
+    Friend WithEvents Baslik_Sag As System.Windows.Forms.PictureBox
+    Friend WithEvents Baslik_Sol As System.Windows.Forms.PictureBox
+    Friend WithEvents Zaman As System.Windows.Forms.Label
+    Friend WithEvents Alt_Sol As System.Windows.Forms.PictureBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,95 @@
+Public Class Form71
+
+    '#### FORM HAREKET ETTIRMEK ICIN GEREKLI OLAN KOD BLOKU ####
+    Dim NewPoint As New Point
+    Dim X As Integer
+    Dim Y As Integer
+    '### HAREKETLI FORM SONA ERDI ####
+
+#Region "Temel Componentler"
+
+    '#### FORMUN GIYDIRILMESI KODU ####
+    Function Giydir()
+        Baslik_Sol.Left = 2 : Baslik_Sol.Top = 2
+        Baslik_Orta.Left = 42 : Baslik_Orta.Top = 2 : Baslik_Orta.Width = Me.Width - 145
+        Baslik_Sag.Left = Baslik_Orta.Width + 42 : Baslik_Sag.Top = 2
+        Kapat.Top = 6 : Kapat.Left = Me.Width - 40
+        Zaman.Parent = Alt_Sol : Zaman.Top = 4 : Zaman.Left = 1 : Zaman.Text = Today.Date.ToLongDateString
+        Basligimiz.Parent = Baslik_Orta : Basligimiz.Left = 3 : Basligimiz.Top = 3 : Alt_Sol.Top = Me.Height - 25 : Alt_Sol.Left = 2
+        Return 1
+    End Function
+
+    '#### KAPATMA BUTONUNUN GIYDIRILMESI ####
+    Private Sub Kapat_MouseEnter(sender As Object, e As EventArgs) Handles Kapat.MouseEnter
+        Kapat.Image = My.Resources.PencereButonKapatAktif2
+    End Sub
+
+    Private Sub Kapat_MouseLeave(sender As Object, e As EventArgs) Handles Kapat.MouseLeave
+        Kapat.Image = My.Resources.PencereButonKapatPasif
+    End Sub
+
+    '### FORMU KAPATMA KODU ####
+    Private Sub Kapat_Click(sender As Object, e As EventArgs) Handles Kapat.Click
+        Me.Dispose()
+    End Sub
+
+    '### FORM HAREKET ETTIRME KOD BLOGU ####
+    Private Sub Baslik_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown, Baslik_Orta.MouseDown, Baslik_Sag.MouseDown
+        X = System.Windows.Forms.Control.MousePosition.X - Me.Location.X
+        Y = System.Windows.Forms.Control.MousePosition.Y - Me.Location.Y
+    End Sub
+
+    Private Sub Baslik_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseMove, Baslik_Orta.MouseMove, Baslik_Sag.MouseMove
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            Me.NewPoint = System.Windows.Forms.Control.MousePosition
+            Me.NewPoint.X -= Me.X : Me.NewPoint.Y -= Me.Y
+            Me.Location = Me.NewPoint
+        End If
+    End Sub
+
+    '#### FORMUN CIZILMESI ####
+    Private Sub Form71_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
+        e.Graphics.DrawRectangle(Pens.Gray, 0, 0, Me.Width - 1, Me.Height - 1)
+        e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
+    End Sub
+
+#End Region
+
+    Dim IslemGecmisiOgrenciYeniTableAdapter As New Database1DataSetTableAdapters.IslemGecmisiOgrenciYeniTableAdapter
+
+    '#### FORM YUKLENIRKEN YAPILACAKLAR ####
+    Private Sub Form71_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim Islemler As New Database1DataSet.IslemGecmisiOgrenciYeniDataTable
+        Giydir()
+        IslemGecmisiOgrenciYeniTableAdapter.Fill(Islemler)
+        ComboBox1.Items.Clear()
+        ComboBox1.Items.Add("Tum Islemler")
+        For Each Islem As DataRow In Islemler.Select("", "IslemTuru")
+            If Not ComboBox1.Items.Contains(Trim(Islem("IslemTuru") & "")) Then ComboBox1.Items.Add(Trim(Islem("IslemTuru") & ""))
+        Next
+        ComboBox1.SelectedIndex = 0
+        Listele()
+    End Sub
+
+    ''' <summary>
+    ''' Lists the student history, narrowed to the student number typed (if any) and to the kind
+    ''' of operation chosen (unless "Tum Islemler").
+    ''' </summary>
+    Function Listele()
+        Dim Islemler As New Database1DataSet.IslemGecmisiOgrenciYeniDataTable
+        Dim OgrNo As String = Trim(TextBox1.Text)
+        If OgrNo = "" And ComboBox1.SelectedIndex <= 0 Then IslemGecmisiOgrenciYeniTableAdapter.Fill(Islemler)
+        If OgrNo <> "" And ComboBox1.SelectedIndex <= 0 Then IslemGecmisiOgrenciYeniTableAdapter.OgrenciyeGoreFiltre(Islemler, OgrNo)
+        If OgrNo = "" And ComboBox1.SelectedIndex > 0 Then IslemGecmisiOgrenciYeniTableAdapter.TureGoreFiltre(Islemler, ComboBox1.Text)
+        If OgrNo <> "" And ComboBox1.SelectedIndex > 0 Then IslemGecmisiOgrenciYeniTableAdapter.OgrenciveTureGoreFiltre(Islemler, OgrNo, ComboBox1.Text)
+        DataGridView1.Rows.Clear()
+        For Each Islem As DataRow In Islemler.Rows
+            DataGridView1.Rows.Add(Trim(Islem("OgrenciNo") & ""), Trim(Islem("Adi") & ""), Trim(Islem("Soyadi") & ""), Trim(Islem("IslemTuru") & ""), Microsoft.VisualBasic.Left(Islem("IslemTarihi") & "", 10), Trim(Islem("IslemSaati") & ""), Trim(Islem("Aciklama") & ""), Trim(Islem("Kullanici") & ""))
+        Next
+        Return 1
+    End Function
+
+    Private Sub Secim_Changed(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged, TextBox1.TextChanged
+        Listele()
+    End Sub
+End Class
