@@ -320,7 +320,7 @@ Partial Public Class Form25
         With HttpReq
             ' The third argument False makes the request synchronous, so send blocks the calling
             ' thread until the reply arrives.
-            .Open("POST", "https://api2.ekomesaj.com/json/syncreply/SendInstantSms", False)
+            .Open("POST", My.Settings.SmsApiAdresi & "SendInstantSms", False)
             .setRequestHeader("Content-Type", "application/json")
             .send(Giris & Gidecek_Liste & Cikis)
         End With

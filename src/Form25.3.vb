@@ -145,7 +145,8 @@ Partial Public Class Form25
     ''' </summary>
     Function TRKarakterTemizle(ByVal GelenStr As String) As String
         Dim DonecekDize = Replace(GelenStr, "İ", "I")
-        DonecekDize = Replace(DonecekDize, "İ", "I")
+        DonecekDize = Replace(DonecekDize, "Ö", "O")
+        DonecekDize = Replace(DonecekDize, "ö", "o")
         DonecekDize = Replace(DonecekDize, "ı", "i")
         DonecekDize = Replace(DonecekDize, "Ğ", "G")
         DonecekDize = Replace(DonecekDize, "ğ", "g")

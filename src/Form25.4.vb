@@ -44,7 +44,7 @@ Partial Public Class Form25
         Dim Bosluk As String
         Dim Degisken As Object
         Degisken = CreateObject("MSXML2.ServerXMLHTTP")
-        Degisken.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+        Degisken.Open("POST", My.Settings.SmsApiAdresi & "GetCredit", False)
         Degisken.setRequestHeader("Content-Type", "application/json")
         Degisken.send("{""Credential"":{""Username"":""" + Kullanici_Adi + """,""Password"":""" + Sifresi + """,""ResellerID"":2}}")
         Donus_2 = Kod_Bul(Degisken.ResponseText)

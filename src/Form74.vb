@@ -339,7 +339,7 @@ Public Class Form74
         ' reply arrives.
         xHttp = CreateObject("MSXML2.ServerXMLHTTP")
 
-        xHttp.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetSenders", False)
+        xHttp.Open("POST", My.Settings.SmsApiAdresi & "GetSenders", False)
         xHttp.setRequestHeader("Content-Type", "application/json")
         ' The JSON is built by hand. Backslashes are escaped before quotes, because the reverse
         ' order would double the backslash added for each quote. For example, a"b\ becomes a\"b\\.

@@ -304,7 +304,7 @@ Partial Public Class Form75
         veri = CreateObject("MSXML2.ServerXMLHTTP")
         ' The last argument, False, makes the request synchronous, so the call blocks the UI
         ' thread until the reply arrives.
-        veri.Open("POST", "https://api2.ekomesaj.com/json/syncreply/SendInstantSms", False)
+        veri.Open("POST", My.Settings.SmsApiAdresi & "SendInstantSms", False)
         veri.setRequestHeader("Content-Type", "application/json")
         veri.send(Baslik & Bi_Kismi & Son_Kismi)
         sonuc = veri.ResponseText
@@ -339,7 +339,8 @@ Partial Public Class Form75
     Public Function TRKarakterTemizle(ByVal GelenStr As String) As String
         Dim duzelmis As String
         duzelmis = Replace(GelenStr, "İ", "I")
-        duzelmis = Replace(duzelmis, "İ", "I")
+        duzelmis = Replace(duzelmis, "Ö", "O")
+        duzelmis = Replace(duzelmis, "ö", "o")
         duzelmis = Replace(duzelmis, "ı", "i")
         duzelmis = Replace(duzelmis, "Ğ", "G")
         duzelmis = Replace(duzelmis, "ğ", "g")

@@ -98,7 +98,7 @@ Partial Public Class Form75
 
         Dim CSScalistir_Baglanti As Object = CreateObject("MSXML2.ServerXMLHTTP") ' Kredi Sorgulama fonksiyonu baslatiliyor
         With CSScalistir_Baglanti
-            .Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False) ' baglaniyoruz
+            .Open("POST", My.Settings.SmsApiAdresi & "GetCredit", False) ' baglaniyoruz
             .setRequestHeader("Content-Type", "application/json; charset=UTF-8") ' kodlama ayari atiyoruz (Tüm Dillere Göre Uyumlu)
             .send("{" & """Credential""" & ":" & "{" & """Username" & """" & ":" & """" & Kullanici_Adi & """" & "," & """Password" & """" & ":" & """" & Sifresi & """" & "," & """ResellerID" & """" & ":2}}") ' kod gonderiyoruz
             Kod = Kod_Bul(.ResponseText) ' Cevap Paketini Aliyoruz

@@ -78,7 +78,7 @@ Partial Public Class Form76
         ' Late-bound COM object. Open is called with False, so send blocks until the reply arrives
         ' and ResponseText can be read directly afterwards.
         Istek = CreateObject("MSXML2.ServerXMLHTTP")
-        Istek.Open("POST", "https://api2.ekomesaj.com/json/syncreply/SendInstantSms", False)
+        Istek.Open("POST", My.Settings.SmsApiAdresi & "SendInstantSms", False)
         Istek.setRequestHeader("Content-Type", "application/json")
         Istek.send(Kimlik & Numara_Listesi & Sms_Ek)
         Cevap = Istek.ResponseText
@@ -127,7 +127,8 @@ Partial Public Class Form76
     ''' </summary>
     Function TRKarakterTemizle(ByVal GelenStr As String) As String
         Dim Yeni As String = Replace(GelenStr, "İ", "I")
-        Yeni = Replace(Yeni, "İ", "I")
+        Yeni = Replace(Yeni, "Ö", "O")
+        Yeni = Replace(Yeni, "ö", "o")
         Yeni = Replace(Yeni, "ı", "i")
         Yeni = Replace(Yeni, "Ğ", "G")
         Yeni = Replace(Yeni, "ğ", "g")
@@ -224,7 +225,7 @@ Partial Public Class Form76
 
     ''' <summary>
     ''' Takes the teacher in DataGridView2's current row out of the selected list. It removes the
-    ''' first DataGridView1 row whose cell 0 equals that name. The Silindi flag with AndAlso stops
+    ''' first DataGridView1 row whose cell 2 equals that teacher's code. The Silindi flag with AndAlso stops
     ''' any further cell reads once a row is gone, so the loop never touches an index beyond the
     ''' smaller row count.
     ''' </summary>
@@ -232,10 +233,10 @@ Partial Public Class Form76
         Dim I As Integer
         Dim Adet As Integer = DataGridView1.Rows.Count
         Dim Silindi As Boolean
-        Dim Ad As String = Trim(DataGridView2.CurrentRow.Cells(1).Value)
+        Dim Ad As String = Trim(DataGridView2.CurrentRow.Cells(3).Value)
         Silindi = False
         For I = 0 To Adet - 1
-            If Not Silindi AndAlso Trim(DataGridView1.Rows(I).Cells(0).Value) = Ad Then
+            If Not Silindi AndAlso Trim(DataGridView1.Rows(I).Cells(2).Value) = Ad Then
                 DataGridView1.Rows.RemoveAt(I)
                 Silindi = True
             End If

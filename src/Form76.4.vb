@@ -63,7 +63,7 @@ Partial Public Class Form76
 
         ' The third argument False makes send block until the reply arrives, so ResponseText can
         ' be read right after it.
-        myhttp.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+        myhttp.Open("POST", My.Settings.SmsApiAdresi & "GetCredit", False)
         myhttp.setRequestHeader("Content-Type", "application/json")
         myhttp.send("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}")
 

@@ -132,7 +132,7 @@ Public Class Form79
 
         Dim XML = CreateObject("MSXML2.ServerXMLHTTP")
         With XML
-            .Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetSmsHistoryDetails", False)
+            .Open("POST", My.Settings.SmsApiAdresi & "GetSmsHistoryDetails", False)
             .setRequestHeader("Content-Type", "application/json")
             .send(PostText)
         End With
@@ -168,7 +168,7 @@ Public Class Form79
 
         Dim XML = CreateObject("MSXML2.ServerXMLHTTP")
         With XML
-            .Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            .Open("POST", My.Settings.SmsApiAdresi & "GetCredit", False)
             .setRequestHeader("Content-Type", "application/json")
             .send(PostText)
         End With

@@ -23,8 +23,8 @@ Partial Public Class Form88
     ''' <summary>
     ''' Back colour for column 0 of a ticked row; SecAltRenk colours the row's remaining columns.
     ''' </summary>
-    Dim SecAnaRenk As Color
-    Dim SecAltRenk As Color
+    Dim SecAnaRenk As Color = Color.FromArgb(28, 113, 170)
+    Dim SecAltRenk As Color = Color.FromArgb(140, 198, 236)
 
     Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
     Friend WithEvents Label13 As System.Windows.Forms.Label

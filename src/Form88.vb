@@ -283,7 +283,7 @@ Partial Public Class Form88
                         MsgBox("          Gonderen Adi Bilginizi Programa Tanitmamissiniz. Lutfen Sms Servis Saglayici Ayarlari Bolumunden Bu Bilgileri Programa Kaydettikten Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Gonderen Adi Bilgisi Girilmemis")
                         Panel5.Visible = False
                     Else
-                        URL = "https://api2.ekomesaj.com/json/syncreply/GetCredit"
+                        URL = My.Settings.SmsApiAdresi & "GetCredit"
                         wReq = CreateObject("MSXML2.ServerXMLHTTP")
                         ' The third argument False makes Open synchronous, so send returns only
                         ' after the whole reply has arrived and ResponseText can be read on the

@@ -36,6 +36,15 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://api2.ekomesaj.com/json/syncreply/")>  _
+        Public ReadOnly Property SmsApiAdresi() As String
+            Get
+                Return CType(Me("SmsApiAdresi"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|\VeriTabanlari\Database2.sdf")>  _
         Public ReadOnly Property Database2ConnectionString1() As String
