@@ -154,10 +154,11 @@ Public Class Form20
             ' date format; then 30 units are left below it.
             e.Graphics.DrawString(CDate(Form19.DateTimePicker1.Text) & " - " & CDate(Form19.DateTimePicker2.Text) & " TARIHLERI ARASI GENEL DERS LISTESI (OGRETMEN BAZLI)", fntSayi, BrushSiyah, leftMargin, topMargin)
             topMargin = topMargin + 30
-            ' The first row's date usually differs from EskiTarih, so the loop flips this to
+            ' EskiTarih is cleared, so the first row's date differs from it, so the loop flips this to
             ' White. The first date group is therefore white and the next one silver.
             FonRenk = Brushes.Silver
             FonRenkSirasi = 1
+            EskiTarih = Nothing
         End If
         ' Page number is drawn at a fixed y of 10, above the top margin, on every page.
         e.Graphics.DrawString("Sayfa : " & CStr(SayfaNo), fntTamAliniyor, BrushSiyah, e.MarginBounds.Left, 10)

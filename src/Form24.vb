@@ -162,6 +162,7 @@ Public Class Form24
             ' White.
             FonRenk = Brushes.Silver
             FonRenkSirasi = 1
+            EskiTarih = Nothing
         End If
 
         ' This is a later page that begins a new student: the same heading as page 1, moved up 22
@@ -291,10 +292,10 @@ Public Class Form24
                         Exit Sub
                     Else
                         ' Tests whether the next student's whole block fits below this row: 22
-                        ' units per row in Cells(9), plus 83 for the cut line and heading. For
-                        ' example, at TopMargin 800 with the bottom at 1000, 5 rows need 110+83,
-                        ' giving 993 and fitting, while 6 rows give 1015 and force a new page.
-                        If Form23.DataGridView2.Rows(SiraTut + 1).Cells(9).Value * 22 + 83 + TopMargin >= BottomMargin Then
+                        ' units per row in Cells(9), plus 88 for the cut line and heading. For
+                        ' example, at TopMargin 800 with the bottom at 1000, 5 rows need 110+88,
+                        ' giving 998 and fitting, while 6 rows give 1020 and force a new page.
+                        If Form23.DataGridView2.Rows(SiraTut + 1).Cells(9).Value * 22 + 88 + TopMargin >= BottomMargin Then
                             e.HasMorePages = True
                             SayfaNo = SayfaNo + 1
                             SiraTut = SiraTut + 1
@@ -304,7 +305,7 @@ Public Class Form24
                         ' This is the complement of the test above, so it holds whenever execution
                         ' reaches it. The cut line and the next heading are drawn in the space
                         ' left on the page.
-                        If Form23.DataGridView2.Rows(SiraTut + 1).Cells(9).Value * 22 + 83 + TopMargin < BottomMargin Then
+                        If Form23.DataGridView2.Rows(SiraTut + 1).Cells(9).Value * 22 + 88 + TopMargin < BottomMargin Then
                             ' Drawn 21 units below the current row, in the gap before the next
                             ' heading.
                             e.Graphics.DrawString("✂-------------------------------------------------------------------------------------------------------------------------------------------", MyFont9, myBrush, LeftMargin, TopMargin + 21)
