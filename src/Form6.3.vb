@@ -489,7 +489,7 @@ Partial Public Class Form6
     ''' Like Label1_Click, but removes TabPage1, 3, 4, 5 and 6, leaving TabPage2, and writes
     ''' "Ogretmen Kayit" into NerdenGeldin.
     ''' </summary>
-    Private Sub Label6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label6_Click(sender As System.Object, e As System.EventArgs) Handles Label6.Click
         Form7.TabControl1.Controls.Remove(Form7.TabPage1)
         Form7.TabControl1.Controls.Remove(Form7.TabPage3)
         Form7.TabControl1.Controls.Remove(Form7.TabPage4)

@@ -8,7 +8,7 @@ Partial Public Class Form7
     ''' (100,50) grabbed at screen (130,60) gives X=30, Y=10; when the cursor reaches (200,90) the
     ''' form moves to (170,80), so the grabbed point stays under the cursor.
     ''' </summary>
-    Private Sub Baslik_Orta_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Baslik_Orta_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Orta.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             NewPoint = MousePosition
             NewPoint.X -= X
@@ -21,7 +21,7 @@ Partial Public Class Form7
     ''' Records how far the cursor is from the form's top-left corner, in screen coordinates. Both
     ''' MouseMove handlers subtract this offset, so this must run on the press before any drag.
     ''' </summary>
-    Private Sub Baslik_Sag_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Baslik_Sag_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sag.MouseDown
         X = MousePosition.X - Me.Location.X
         Y = MousePosition.Y - Me.Location.Y
     End Sub
@@ -29,7 +29,7 @@ Partial Public Class Form7
     ''' Same drag step as Baslik_Orta_MouseMove. Without the Left-button test, merely hovering would
     ''' keep moving the form by whatever offset was last stored.
     ''' </summary>
-    Private Sub Baslik_Sag_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Baslik_Sag_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sag.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             NewPoint = MousePosition
             NewPoint.X -= X
@@ -429,7 +429,7 @@ Partial Public Class Form7
     ''' hold at load, applies the row colours, and wires the time boxes. The per-tab data is loaded
     ''' later, in the HandleCreated handlers.
     ''' </summary>
-    Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Giydir()
 
         ' Must come before the handler loop below; that loop dereferences HaftaIciSaatler and
@@ -471,7 +471,7 @@ Partial Public Class Form7
     ''' so Width-1 ends on the last pixel column and the inner one is inset by one pixel on each
     ''' side.
     ''' </summary>
-    Private Sub Form7_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub Form7_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         e.Graphics.DrawRectangle(Pens.Gray, 0, 0, Me.Width - 1, Me.Height - 1)
         e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
     End Sub
@@ -689,7 +689,7 @@ Partial Public Class Form7
     ''' DigerGelirGiderBoyutlandir reads the row counts of both grids. It then tints the two panels
     ''' and places the two labels inside their picture boxes.
     ''' </summary>
-    Private Sub TabPage6_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabPage6_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage6.HandleCreated
         Me.DigerGiderTurleriTableAdapter.Fill(Me.Database2DataSet.DigerGiderTurleri)
         Me.DigerGelirTurleriTableAdapter.Fill(Me.Database2DataSet.DigerGelirTurleri)
         DigerGelirGiderBoyutlandir()
@@ -787,13 +787,13 @@ Partial Public Class Form7
     ''' <summary>
     ''' Same highlight pattern for TextBox5, using Label64 and Label156 as its marker pair.
     ''' </summary>
-    Private Sub TextBox5_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox5_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox5.GotFocus
         TextBox5.BackColor = Color.PaleGoldenrod
         Label64.Visible = True
         Label156.Visible = True
     End Sub
 
-    Private Sub TextBox5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox5.LostFocus
         TextBox5.BackColor = Color.White
         Label64.Visible = False
         Label156.Visible = False
@@ -802,13 +802,13 @@ Partial Public Class Form7
     ''' <summary>
     ''' Same highlight pattern for TextBox6, using Label158 and Label159.
     ''' </summary>
-    Private Sub TextBox6_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox6_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox6.GotFocus
         TextBox6.BackColor = Color.PaleGoldenrod
         Label158.Visible = True
         Label159.Visible = True
     End Sub
 
-    Private Sub TextBox6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox6.LostFocus
         TextBox6.BackColor = Color.White
         Label158.Visible = False
         Label159.Visible = False

@@ -5,12 +5,12 @@ Partial Public Class Form7
     ''' Weekday lesson-time boxes. The handlers below always walk indices 0 to 19, so this array
     ''' must hold at least twenty boxes before any of them runs. Index 0 is the first lesson.
     ''' </summary>
-    Dim HaftaIciSaatler() As MaskedTextBox
+    Dim HaftaIciSaatler(19) As MaskedTextBox
     ''' <summary>
     ''' Weekend counterpart of HaftaIciSaatler. It is filled, cleared and saved by the same index
     ''' range, 0 to 19.
     ''' </summary>
-    Dim HaftaSonuSaatler() As MaskedTextBox
+    Dim HaftaSonuSaatler(19) As MaskedTextBox
 
     ''' <summary>
     ''' Used only by Label171_Click, which calls SaatGuncelle once for the weekday row and once for

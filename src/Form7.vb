@@ -81,11 +81,11 @@ Partial Public Class Form7
     ''' Shows the active close image while the pointer is over Kapat. The Leave handler below puts
     ''' the passive image back.
     ''' </summary>
-    Private Sub Kapat_MouseEnter(ByVal sender As System.Object, e As System.EventArgs)
+    Private Sub Kapat_MouseEnter(ByVal sender As System.Object, e As System.EventArgs) Handles Kapat.MouseEnter
         Kapat.Image = My.Resources.PencereButonKapatAktif2
     End Sub
 
-    Private Sub Kapat_MouseLeave(ByVal sender As System.Object, e As System.EventArgs)
+    Private Sub Kapat_MouseLeave(ByVal sender As System.Object, e As System.EventArgs) Handles Kapat.MouseLeave
         Kapat.Image = My.Resources.PencereButonKapatPasif
     End Sub
 
@@ -94,7 +94,7 @@ Partial Public Class Form7
     ''' text matches no branch, so the dialog stays open. Every branch except "Ana Sayfa" first
     ''' refills a list on another form, then adds five tab pages, then disposes this form.
     ''' </summary>
-    Private Sub Kapat_Click(ByVal sender As System.Object, e As System.EventArgs)
+    Private Sub Kapat_Click(ByVal sender As System.Object, e As System.EventArgs) Handles Kapat.Click
         If NerdenGeldin.Text = "Ana Sayfa" Then Me.Dispose()
         If NerdenGeldin.Text = "Ders Yazma" Then
             ' The list is refilled before disposal, so a value just added here appears at once in
@@ -181,7 +181,7 @@ Partial Public Class Form7
     ''' Saves the cursor's offset from the form's top-left corner when a drag starts. MousePosition
     ''' and Location are both screen coordinates here.
     ''' </summary>
-    Private Sub Baslik_Sol_MouseDown(ByVal sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Baslik_Sol_MouseDown(ByVal sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown
         X = MousePosition.X - Location.X
         Y = MousePosition.Y - Location.Y
     End Sub
@@ -191,7 +191,7 @@ Partial Public Class Form7
     ''' grabbed point stays under the cursor. For example, a form at (100,50) grabbed at (130,60)
     ''' stores X=30 and Y=10. With the cursor at (200,120), the form moves to (170,110).
     ''' </summary>
-    Private Sub Baslik_Sol_MouseMove(ByVal sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Baslik_Sol_MouseMove(ByVal sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseMove
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             NewPoint = MousePosition
             NewPoint.X -= X
@@ -204,7 +204,7 @@ Partial Public Class Form7
     ''' Stores the same shared X and Y offset as the left piece. This means the middle of the title
     ''' bar starts a drag in exactly the same way.
     ''' </summary>
-    Private Sub Baslik_Orta_MouseDown(ByVal sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Baslik_Orta_MouseDown(ByVal sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Orta.MouseDown
         X = MousePosition.X - Location.X
         Y = MousePosition.Y - Location.Y
     End Sub
