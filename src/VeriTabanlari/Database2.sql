@@ -87,7 +87,7 @@ INSERT INTO Bilgiler (BilgiKodu, Bilgi) VALUES (11, 'gadiilkgrs');
 INSERT INTO Bilgiler (BilgiKodu, Bilgi) VALUES (12, '0');
 
 -- The administrator skips every permission check.
-INSERT INTO Kullanicilar (KullaniciAdi, Sifresi) VALUES ('Yonetici', '1234');
+INSERT INTO Kullanicilar (KullaniciAdi, Sifresi) VALUES ('Yonetici', 'PAROLA');
 
 -- The lists a screen refuses to work without (the last item of each can't be deleted).
 INSERT INTO Branslar (Brans) VALUES ('Matematik');
