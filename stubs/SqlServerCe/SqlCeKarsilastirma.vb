@@ -1,6 +1,7 @@
 ' Stands in for SQL Server Compact's case-insensitive comparison: SQLite's own NOCASE and LIKE fold ASCII
-' letters only, SQL CE folds every letter (Ç/ç, Ş/ş, Ü/ü ...). Registered with Mono.Data.Sqlite for the
-' connections SqlCeConnection opens; the text columns are declared COLLATE NOCASE.
+' letters only, SQL CE folds every letter (Ç/ç, Ş/ş, Ü/ü ...) and, in '=', ignores trailing blanks.
+' Registered with Mono.Data.Sqlite for the connections SqlCeConnection opens; the text columns are
+' declared COLLATE NOCASE.
 Imports System.Globalization
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
@@ -10,7 +11,7 @@ Friend Class HarfDuyarsizSiralama
     Inherits SqliteFunction
 
     Public Overrides Function Compare(param1 As String, param2 As String) As Integer
-        Return String.Compare(param1, param2, CultureInfo.InvariantCulture, CompareOptions.IgnoreCase)
+        Return String.Compare(param1.TrimEnd(" "c), param2.TrimEnd(" "c), CultureInfo.InvariantCulture, CompareOptions.IgnoreCase)
     End Function
 End Class
 
