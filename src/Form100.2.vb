@@ -144,9 +144,9 @@ Partial Public Class Form100
         If Kelimeler.Length = 0 Then UzunlukSabiti = 30 Else UzunlukSabiti = Int(30 / Kelimeler.Length)
 
 
-        ' A per-word limit of 1 to 3 is raised to 4, so a cut word keeps at least three letters
-        ' and a period.
-        If UzunlukSabiti > 0 And UzunlukSabiti < 4 Then UzunlukSabiti = 4
+        ' A per-word limit below 4 (0 with 31 or more words) is raised to 4, so a cut word keeps
+        ' at least three letters and a period.
+        If UzunlukSabiti < 4 Then UzunlukSabiti = 4
 
         Kisaltmaca = ""
         For j = 0 To Kelimeler.Length - 1
@@ -226,7 +226,7 @@ Partial Public Class Form100
         Return 1
     End Function
 
-    Private Sub Form100_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form100_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Giydir()
 
         ' Every stored topic in column 0 becomes an autocomplete choice for TextBox25.
@@ -303,7 +303,7 @@ Partial Public Class Form100
         Label21.Top = 0
     End Sub
 
-    Private Sub Form100_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub Form100_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         ' Two nested gray rectangles draw a two-pixel border. The size is reduced by 1 and then by
         ' 3 because DrawRectangle covers one pixel more than the width and height it is given.
         e.Graphics.DrawRectangle(Pens.Gray, 0, 0, Me.Width - 1, Me.Height - 1)

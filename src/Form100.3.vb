@@ -249,7 +249,7 @@ Partial Public Class Form100
 
         ' Refreshes Form1's student table only when this window was opened from Form1 and the
         ' removed student is the one shown there.
-        If Trim(Label20.Text = "Form1") And Trim(DataGridView3.Rows(Deneme).Cells(0).Value = Trim(Form1.OgrNumara.Text)) Then
+        If Trim(Label20.Text) = "Form1" AndAlso Trim(DataGridView3.Rows(Deneme).Cells(0).Value) = Trim(Form1.OgrNumara.Text) Then
             Form1.SecilenOgrenciyiTabloyaDoldur()
         End If
         ' The grid row is removed only after the database and history writes. Until then, the

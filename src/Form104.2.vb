@@ -120,7 +120,7 @@ Partial Public Class Form104
     ''' Hides the helper columns, then classifies each row by the three clash checks, stopping at
     ''' the first one that finds something.
     ''' </summary>
-    Private Sub Form104_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form104_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Giydir()
         DGV1.Columns("Column10").Visible = False
         DGV1.Columns("Column11").Visible = False
@@ -201,7 +201,7 @@ Partial Public Class Form104
         Label7.Top = 0
     End Sub
 
-    Private Sub Form104_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs)
+    Private Sub Form104_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         ' Two nested one-pixel gray rectangles give a two-pixel border; the sizes are reduced by 1
         ' and 3 because DrawRectangle covers width plus one pixels.
         e.Graphics.DrawRectangle(Pens.Gray, 0, 0, Me.Width - 1, Me.Height - 1)
@@ -225,12 +225,12 @@ Partial Public Class Form104
         If DGV1.CurrentRow.Cells(0).Style.BackColor = BireBirVar Then
             ' Each message shows the date one week after cell 2 and the time from cell 3; the
             ' teacher messages also show cells 4 and 5.
-            MsgBox("          " + Trim(DGV1.CurrentRow.Cells(4).Value) + " " + Trim(DGV1.CurrentRow.Cells(5).Value) + " Adli Ogretmenin, Grup Dersini Kopyalamak Istediginiz, " + Format(DateAdd(DateInterval.Day, 7, Trim(DGV1.CurrentRow.Cells(2).Value)), "Short date") + " Gunu Saat " + Trim(DGV1.CurrentRow.Cells(3).Value) + " Icin Olusturulmus Bir 1-1 Dersi Oldugundan, Grubun Bu Dersini Sonraki Haftaya Kopyalayamazsiniz.", MsgBoxStyle.OkOnly, "Ogretmenin 1-1 Dersi Var")
+            MsgBox("          " + Trim(DGV1.CurrentRow.Cells(4).Value) + " " + Trim(DGV1.CurrentRow.Cells(5).Value) + " Adli Ogretmenin, Grup Dersini Kopyalamak Istediginiz, " + Format(DateAdd(DateInterval.Day, 7, CDate(Trim(DGV1.CurrentRow.Cells(2).Value))), "Short date") + " Gunu Saat " + Trim(DGV1.CurrentRow.Cells(3).Value) + " Icin Olusturulmus Bir 1-1 Dersi Oldugundan, Grubun Bu Dersini Sonraki Haftaya Kopyalayamazsiniz.", MsgBoxStyle.OkOnly, "Ogretmenin 1-1 Dersi Var")
         ElseIf DGV1.CurrentRow.Cells(0).Style.BackColor = GrupVar Then
-            MsgBox("          " + Trim(DGV1.CurrentRow.Cells(4).Value) + " " + Trim(DGV1.CurrentRow.Cells(5).Value) + " Adli Ogretmenin, Grup Dersini Kopyalamak Istediginiz, " + Format(DateAdd(DateInterval.Day, 7, Trim(DGV1.CurrentRow.Cells(2).Value)), "Short date") + " Gunu Saat " + Trim(DGV1.CurrentRow.Cells(3).Value) + " Icin Olusturulmus Baska Bir Grup Dersi Oldugundan, Grubun Bu Dersini Sonraki Haftaya Kopyalayamazsiniz.", MsgBoxStyle.OkOnly, "Ogretmenin Baska Grup Dersi Var")
+            MsgBox("          " + Trim(DGV1.CurrentRow.Cells(4).Value) + " " + Trim(DGV1.CurrentRow.Cells(5).Value) + " Adli Ogretmenin, Grup Dersini Kopyalamak Istediginiz, " + Format(DateAdd(DateInterval.Day, 7, CDate(Trim(DGV1.CurrentRow.Cells(2).Value))), "Short date") + " Gunu Saat " + Trim(DGV1.CurrentRow.Cells(3).Value) + " Icin Olusturulmus Baska Bir Grup Dersi Oldugundan, Grubun Bu Dersini Sonraki Haftaya Kopyalayamazsiniz.", MsgBoxStyle.OkOnly, "Ogretmenin Baska Grup Dersi Var")
         ElseIf DGV1.CurrentRow.Cells(0).Style.BackColor = GrupDolu Then
             ' The group clash message names the group from Label1 instead of the teacher cells.
-            MsgBox("          " + Trim(Label1.Text) + " Adli Grubun, " + Format(DateAdd(DateInterval.Day, 7, Trim(DGV1.CurrentRow.Cells(2).Value)), "Short date") + " Gunu Saat " + Trim(DGV1.CurrentRow.Cells(3).Value) + " Icin Olusturulmus Baska Bir Dersi Oldugundan, Grubun Bu Dersini Sonraki Haftaya Kopyalayamazsiniz.", MsgBoxStyle.OkOnly, "Grubun Baska Bir Dersi Var")
+            MsgBox("          " + Trim(Label1.Text) + " Adli Grubun, " + Format(DateAdd(DateInterval.Day, 7, CDate(Trim(DGV1.CurrentRow.Cells(2).Value))), "Short date") + " Gunu Saat " + Trim(DGV1.CurrentRow.Cells(3).Value) + " Icin Olusturulmus Baska Bir Dersi Oldugundan, Grubun Bu Dersini Sonraki Haftaya Kopyalayamazsiniz.", MsgBoxStyle.OkOnly, "Grubun Baska Bir Dersi Var")
         Else
             ' Only an unpainted row reaches here, and each click flips cell 0 between True and
             ' False.

@@ -153,12 +153,12 @@ Partial Public Class Form104
     ''' </summary>
     Dim NewPoint As Point
     ''' <summary>
-    ''' In VB.NET one As clause types every name in the list, so all three fields are Color, and
-    ''' each is Color.Empty until assigned. The = operator on Color also compares the colour's name,
+    ''' The three clash colours are those of the legend next to their texts (Label16, Label132,
+    ''' Label61), so a painted row can be told apart from an unpainted one. The = operator on Color also compares the colour's name,
     ''' so Color.Red and Color.FromArgb(255, 0, 0) are unequal. Comparing ToArgb() values matches
     ''' colours by their channels alone: both of those give the same Integer.
     ''' </summary>
-    Dim BireBirVar, GrupDolu, GrupVar As Color
+    Dim BireBirVar As Color = Color.FromArgb(255, 128, 128), GrupDolu As Color = Color.FromArgb(255, 127, 39), GrupVar As Color = Color.FromArgb(73, 112, 163)
     ''' <summary>
     ''' The single As clause makes both X and Y Integer. Both start at 0, and Dim makes them private
     ''' to this class.

@@ -51,7 +51,7 @@ Partial Public Class Form3
 
     '____İşlemler  ------------------------------------------------------------------------
 
-    Private Sub Label25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label25.Click
 
         ' Only the user "Yonetici" skips the rights lookup; for anyone else YetkiBul(1) must leave
         ' at least one row in the rights grid, or the booking stops here.

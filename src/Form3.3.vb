@@ -4,7 +4,7 @@ Partial Public Class Form3
     '############################################################
     'YENI DERS SILMEYE BASLARKEN
     '############################################################
-    Private Sub Label26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label26.Click
         ' A user whose trimmed name is "Yonetici" skips the check; anyone else is looked up with
         ' YetkiBul(2), and an empty YetkilerDataGridView afterwards stops the removal before
         ' anything is deleted.
@@ -197,7 +197,7 @@ Partial Public Class Form3
     '############################################################
     'UCRET GUNCELLEME OLCAK
     '############################################################
-    Private Sub Label27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label27.Click
         ' This is the same permission rule as the removal, checked with YetkiBul(3).
         If Trim(Form5.Kullanici) <> "Yonetici" Then
             Call Form5.YetkiBul(3)
