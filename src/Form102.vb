@@ -125,7 +125,7 @@ Public Class Form102
             DataGridView1.Columns(d).SortMode = DataGridViewColumnSortMode.NotSortable
             DataGridView1.Columns(d).ReadOnly = True
         Next
-        For h = 1 To Val(Database3DataSet.Saatler.Rows(0)("DersSayisi"))
+        For h As Integer = 1 To CInt(Val(Database3DataSet.Saatler.Rows(0)("DersSayisi")))
             DataGridView1.Rows.Add()
             DataGridView1.Rows(h - 1).HeaderCell.Value = h & ". Ders"
             DataGridView1.Rows(h - 1).Height = 44

@@ -102,7 +102,7 @@ Namespace Database3DataSetTableAdapters
         End Sub
         
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(0) {}
+            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Dim atamalar As String = ""
@@ -115,7 +115,21 @@ Namespace Database3DataSetTableAdapters
                 Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@m" & i & "m", Global.System.Data.SqlDbType.NVarChar, 1, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "m" & i & "m", Global.System.Data.DataRowVersion.Current, Nothing))
             Next
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@OgretmenKodu", Global.System.Data.SqlDbType.NVarChar, 15, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "OgretmenKodu", Global.System.Data.DataRowVersion.Original, Nothing))
+            Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = "SELECT [OgretmenKodu]" & SlotKolonlari() & " FROM [DersKapatma]"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
         End Sub
+
+        'Form1 reads the closed hours of the chosen teacher.
+        Public Overloads Overridable Function Fill(ByVal dataTable As Database3DataSet.DersKapatmaDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
         
         Public Overloads Overridable Function KapatmaGuncelle(ByVal ParamArray g() As String) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(0)
