@@ -5,7 +5,7 @@
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-Public Module Ortam
+Friend Module Ortam
 
     ' Titles and texts ("title|text") of the modal windows seen by the last Calistir, in order.
     Public Gorulen As New List(Of String)
