@@ -82,6 +82,14 @@ Namespace Database3DataSetTableAdapters
         
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.SqlServerCe.SqlCeDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "DersKapatma"
+            tableMapping.ColumnMappings.Add("OgretmenKodu", "OgretmenKodu")
+            For i As Integer = 1 To 140
+                tableMapping.ColumnMappings.Add("m" & i & "m", "m" & i & "m")
+            Next
+            Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Dim degerler As String = "@p1"
