@@ -970,6 +970,9 @@ Partial Class Form25
         Me.BilgilerDataGridView.AutoGenerateColumns = False
         Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BilgilerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13})
+        ' Mono: gorunur sutunu olmayan gizli tabloda yeni satir, doldurmadan once AddNew baslatmaz.
+        Me.DataGridViewTextBoxColumn12.Visible = False
+        Me.DataGridViewTextBoxColumn13.Visible = False
         Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
         Me.BilgilerDataGridView.Location = New System.Drawing.Point(1316, 641)
         Me.BilgilerDataGridView.Name = "BilgilerDataGridView"

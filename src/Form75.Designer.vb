@@ -492,6 +492,21 @@ Partial Class Form75
         Me.DerslerDataGridView.AutoGenerateColumns = False
         Me.DerslerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DerslerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DersTarihiDataGridViewTextBoxColumn, Me.OgrenciNoDataGridViewTextBoxColumn, Me.OgretmenNoDataGridViewTextBoxColumn, Me.OgrenciAdiDataGridViewTextBoxColumn, Me.OgrenciSoyadiDataGridViewTextBoxColumn, Me.OgretmenAdiDataGridViewTextBoxColumn, Me.OgretmenSoyadiDataGridViewTextBoxColumn, Me.KonuDataGridViewTextBoxColumn, Me.DersNoDataGridViewTextBoxColumn, Me.DersSaatiDataGridViewTextBoxColumn, Me.OgrencininSinifiDataGridViewTextBoxColumn, Me.DersinSinifiDataGridViewTextBoxColumn, Me.YoklamaDataGridViewTextBoxColumn, Me.DersinAdiDataGridViewTextBoxColumn})
+        ' Mono: gorunur sutunu olmayan gizli tabloda yeni satir, doldurmadan once AddNew baslatmaz.
+        Me.DersTarihiDataGridViewTextBoxColumn.Visible = False
+        Me.OgrenciNoDataGridViewTextBoxColumn.Visible = False
+        Me.OgretmenNoDataGridViewTextBoxColumn.Visible = False
+        Me.OgrenciAdiDataGridViewTextBoxColumn.Visible = False
+        Me.OgrenciSoyadiDataGridViewTextBoxColumn.Visible = False
+        Me.OgretmenAdiDataGridViewTextBoxColumn.Visible = False
+        Me.OgretmenSoyadiDataGridViewTextBoxColumn.Visible = False
+        Me.KonuDataGridViewTextBoxColumn.Visible = False
+        Me.DersNoDataGridViewTextBoxColumn.Visible = False
+        Me.DersSaatiDataGridViewTextBoxColumn.Visible = False
+        Me.OgrencininSinifiDataGridViewTextBoxColumn.Visible = False
+        Me.DersinSinifiDataGridViewTextBoxColumn.Visible = False
+        Me.YoklamaDataGridViewTextBoxColumn.Visible = False
+        Me.DersinAdiDataGridViewTextBoxColumn.Visible = False
         Me.DerslerDataGridView.DataSource = Me.DerslerBindingSource
         Me.DerslerDataGridView.Location = New System.Drawing.Point(1345, 664)
         Me.DerslerDataGridView.Name = "DerslerDataGridView"
@@ -1053,6 +1068,9 @@ Partial Class Form75
         Me.BilgilerDataGridView.AutoGenerateColumns = False
         Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BilgilerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29})
+        ' Mono: gorunur sutunu olmayan gizli tabloda yeni satir, doldurmadan once AddNew baslatmaz.
+        Me.DataGridViewTextBoxColumn28.Visible = False
+        Me.DataGridViewTextBoxColumn29.Visible = False
         Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
         Me.BilgilerDataGridView.Location = New System.Drawing.Point(1345, 685)
         Me.BilgilerDataGridView.Name = "BilgilerDataGridView"

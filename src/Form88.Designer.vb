@@ -504,7 +504,7 @@ Partial Public Class Form88
         Me.BekleResmi.Size = New System.Drawing.Size(162, 162)
         Me.BekleResmi.TabStop = False
         '
-        'Database2DataSet, Bilgiler
+        'Database2DataSet, Bilgiler (gizli tablolarin sutunlari gorunmez: Mono'da yeni satir AddNew baslatmasin)
         '
         Me.Database2DataSet.DataSetName = "Database2DataSet"
         Me.Database2DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
@@ -520,9 +520,11 @@ Partial Public Class Form88
         Me.DataGridViewTextBoxColumn1.DataPropertyName = "BilgiKodu"
         Me.DataGridViewTextBoxColumn1.HeaderText = "BilgiKodu"
         Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn1.Visible = False
         Me.DataGridViewTextBoxColumn2.DataPropertyName = "Bilgi"
         Me.DataGridViewTextBoxColumn2.HeaderText = "Bilgi"
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.Visible = False
         '
         'Database3DataSet, MuhOgrenciDetay, Ogretmenler, OgretmenTel, Gonderim_Gecmisi
         '
@@ -543,18 +545,23 @@ Partial Public Class Form88
         Me.DataGridViewTextBoxColumn3.DataPropertyName = "OgretmenKodu"
         Me.DataGridViewTextBoxColumn3.HeaderText = "OgretmenKodu"
         Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
+        Me.DataGridViewTextBoxColumn3.Visible = False
         Me.DataGridViewTextBoxColumn4.DataPropertyName = "Adi"
         Me.DataGridViewTextBoxColumn4.HeaderText = "Adi"
         Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.Visible = False
         Me.DataGridViewTextBoxColumn5.DataPropertyName = "Soyadi"
         Me.DataGridViewTextBoxColumn5.HeaderText = "Soyadi"
         Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.Visible = False
         Me.DataGridViewTextBoxColumn6.DataPropertyName = "Bransi"
         Me.DataGridViewTextBoxColumn6.HeaderText = "Bransi"
         Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.Visible = False
         Me.DataGridViewTextBoxColumn7.DataPropertyName = "VerdigiDers"
         Me.DataGridViewTextBoxColumn7.HeaderText = "VerdigiDers"
         Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
+        Me.DataGridViewTextBoxColumn7.Visible = False
         Me.OgretmenTelBindingSource.DataMember = "OgretmenTel"
         Me.OgretmenTelBindingSource.DataSource = Me.Database3DataSet
         Me.OgretmenTelTableAdapter.ClearBeforeFill = True
@@ -567,9 +574,11 @@ Partial Public Class Form88
         Me.DataGridViewTextBoxColumn8.DataPropertyName = "Kod"
         Me.DataGridViewTextBoxColumn8.HeaderText = "Kod"
         Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
+        Me.DataGridViewTextBoxColumn8.Visible = False
         Me.DataGridViewTextBoxColumn9.DataPropertyName = "Telno"
         Me.DataGridViewTextBoxColumn9.HeaderText = "Telno"
         Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
+        Me.DataGridViewTextBoxColumn9.Visible = False
         Me.Gonderim_GecmisiTableAdapter.ClearBeforeFill = True
         '
         'Form88
