@@ -255,8 +255,8 @@ Partial Class Form6
         Me.SilinenOgretmenlerDataGridView = New System.Windows.Forms.DataGridView()
         Me.SilinenOgrencilerDataGridView = New System.Windows.Forms.DataGridView()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
-        Me.TabPage1 = New System.Windows.Forms.TabPage()
-        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.TabPage1 = New Form6Sekme()
+        Me.TabPage2 = New Form6Sekme()
         Me.PictureBox67 = New System.Windows.Forms.PictureBox()
         Me.Label207 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -5171,7 +5171,7 @@ Partial Class Form6
         'Form6
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(1044, 690)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None

@@ -182,3 +182,23 @@ Partial Public Class Form6
     End Sub
 
 End Class
+
+'Mono raises a tab page's Enter on every focus move inside the page; .NET raises it only when the
+'focus comes in from outside. TabPage1_Enter and TabPage2_Enter reset the entry fields, so they
+'must run only on the first Enter until the page is left.
+Friend Class Form6Sekme
+    Inherits TabPage
+
+    Private Icerde As Boolean
+
+    Protected Overrides Sub OnEnter(ByVal e As EventArgs)
+        If Icerde Then Exit Sub
+        Icerde = True
+        MyBase.OnEnter(e)
+    End Sub
+
+    Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        Icerde = False
+        MyBase.OnLeave(e)
+    End Sub
+End Class
