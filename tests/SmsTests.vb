@@ -115,4 +115,150 @@ Public Class SmsTests
         Assert.Contains("{""Msisdn"":05321112233,""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:Yarin ogle dersi yok""}", Log)
         Assert.Contains("{""Msisdn"":05335556677,", Log)
     End Sub
+    ' Today's lessons: 101 with T1 at 10:00 (attended) and 14:00, and a 1-1 lesson of T2 at 11:00,
+    ' all Matematik.
+    Private Sub Dersler()
+        Dim Bugun = Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        For Each d In {"'101', 'T1', 'Ayse', 'Demir', 1, '10:00', 'GELDI'", "'101', 'T1', 'Ayse', 'Demir', 2, '14:00', ''", "'102', 'T2', 'Can', 'Ak', 3, '11:00', ''"}
+            Yaz(3, "INSERT INTO Dersler (DersTarihi, OgrenciNo, OgretmenNo, OgretmenAdi, OgretmenSoyadi, DersNo, DersSaati, Yoklama, OgrenciAdi, OgrenciSoyadi, OgrencininSinifi, DersinAdi, Konu, DersinSinifi) " &
+                   "SELECT '" & Bugun & "', " & d & ", Adi, Soyadi, Sinifi, 'Matematik', '', '' FROM Ogrenciler WHERE OgrenciNo = '" & d.Substring(1, 3) & "'")
+        Next
+    End Sub
+
+    ' Form25, overdue instalments: 101's two are listed once and go to the parent's phone in one
+    ' message; 102 has no phone and is listed in Form78.
+    <Fact>
+    Public Sub Form25GecikenTaksitlerVeliyeHatirlatilir()
+        Hazirla()
+        Kisiler()
+        Dim Gecen = Today.AddDays(-10)
+        For Each t In {"'101', 'Ali', 'Kaya', '9A', '" & Gecen.ToString("yyyy-MM-dd") & " 00:00:00', '" & Format(300D, "#,##0.00") & "'",
+                       "'101', 'Ali', 'Kaya', '9A', '" & Gecen.AddDays(1).ToString("yyyy-MM-dd") & " 00:00:00', '" & Format(1500D, "#,##0.00") & "'",
+                       "'102', 'Veli', 'Can', '9B', '" & Gecen.ToString("yyyy-MM-dd") & " 00:00:00', '" & Format(300D, "#,##0.00") & "'",
+                       "'101', 'Ali', 'Kaya', '9A', '" & Today.AddDays(5).ToString("yyyy-MM-dd") & " 00:00:00', '" & Format(300D, "#,##0.00") & "'"}
+            Yaz(3, "INSERT INTO TaksitPlanlari (OgrenciNo, Adi, Soyadi, Sinifi, VadeTarihi, VadeTutari, ToplamTutar, Aciklama, PlanAdi) VALUES (" & t & ", '2100', '', 'Kurs')")
+        Next
+        Dim f = Ortam.Forms.Form25
+        f.Show()
+        Ortam.Tikla(f.Label11)
+        Assert.Equal(2, f.DataGridView2.Rows.Count)
+        Sec(f.DataGridView2, 0)
+        Sec(f.DataGridView2, 1)
+        Dim Eksik As String = ""
+        Ortam.Calistir(Sub() Ortam.Tikla(f.Label25), Sub(m)
+                                                         Eksik = CStr(CType(m, WindowsApplication1.Form78).DataGridView1.Rows(0).Cells(0).Value)
+                                                         Ortam.Tikla(CType(m, WindowsApplication1.Form78).Kapat)
+                                                     End Sub)
+        Assert.Equal("Veli Can", Eksik)
+        Assert.Equal(1, f.DataGridView3.Rows.Count)
+        Ortam.Calistir(Sub() Ortam.Tikla(f.Label21))
+        Assert.StartsWith("GONDERIM BASARILI|", Ortam.Gorulen.Last())
+        Assert.Equal({"Velinin Cebine", "1"}, Ortam.Satirlar(3, "SELECT gonderim_grubu, kisi_sayisi FROM Gonderim_Gecmisi").Rows(0).ItemArray.Select(Function(o) CStr(o)).ToArray())
+        Assert.Contains("{""Msisdn"":05324445566,""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:Degerli Velimiz; " & Format(Gecen, "Short date") & " tarihli " & Format(300D, "#,##0.00") & " TL, " & Format(Gecen.AddDays(1), "Short date") & " tarihli " & Format(1500D, "#,##0.00") & " TL tutarindaki taksitlerinizin son odeme tarihi gecmistir. Odeme yaptiysaniz bu mesaji dikkate almayiniz.""}", Gelen())
+    End Sub
+
+    ' Form75, attendance to the student: of 101's two lessons today only the attended one is named.
+    <Fact>
+    Public Sub Form75KatilimBilgisiOgrenciyeGider()
+        Hazirla()
+        Kisiler()
+        Dersler()
+        Dim f = Ortam.Forms.Form75
+        f.Show()
+        Assert.Equal(2, f.DataGridView2.Rows.Count)
+        f.RadioButton3.Checked = True
+        Sec(f.DataGridView2, f.DataGridView2.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "101").Index)
+        Ortam.Calistir(Sub() Ortam.Tikla(f.Label25))
+        Assert.Equal(1, f.DataGridView3.Rows.Count)
+        Ortam.Calistir(Sub() Ortam.Tikla(f.Label11))
+        Assert.StartsWith("GONDERIM BASARILI|", Ortam.Gorulen.Last())
+        Assert.Equal("Ogrencinin Cebine", Ortam.Deger(3, "SELECT gonderim_grubu FROM Gonderim_Gecmisi"))
+        Dim Log = Gelen()
+        Dim Metin = Log.Substring(Log.IndexOf("{""Msisdn"":05321112233,"))
+        Metin = Metin.Substring(0, Metin.IndexOf("}"))
+        Assert.Contains("10:00", Metin)
+        Assert.DoesNotContain("14:00", Metin)
+    End Sub
+
+    ' Form76: both Matematik teachers ticked, then T2 unticked again: T1 stays chosen and gets the
+    ' reminder with both of its hours.
+    <Fact>
+    Public Sub Form76OgretmeneDersHatirlatmasiGiderSecimdenCikanDigeriniSilmez()
+        Hazirla()
+        Kisiler()
+        Dersler()
+        Dim f = Ortam.Forms.Form76
+        f.Show()
+        Assert.Equal(2, f.DataGridView2.Rows.Count)
+        Dim T1 = f.DataGridView2.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(3).Value) = "T1").Index
+        Sec(f.DataGridView2, T1)
+        Sec(f.DataGridView2, 1 - T1)
+        Sec(f.DataGridView2, 1 - T1)
+        Assert.Equal("T1", f.DataGridView1.Rows.Cast(Of DataGridViewRow).Single().Cells(2).Value)
+        Ortam.Calistir(Sub() Ortam.Tikla(f.Label25))
+        Ortam.Calistir(Sub() Ortam.Tikla(f.Label11))
+        Assert.StartsWith("GONDERIM BASARILI|", Ortam.Gorulen.Last())
+        Assert.Equal("Ogretmenin Cebine", Ortam.Deger(3, "SELECT gonderim_grubu FROM Gonderim_Gecmisi"))
+        Assert.Matches("\{""Msisdn"":05335556677,[^}]*Ayse Demir[^}]*10:00[^}]*14:00", Gelen())
+    End Sub
+
+    ' A send made through the stand-in and logged as the senders log it: Form79 lists it, shows each
+    ' recipient's delivery, Form59 reads its report by ID, and Form79 deletes it.
+    <Fact>
+    Public Sub Form79GonderimDetayiVeSilmeForm59RaporuIdIle()
+        Hazirla()
+        Dim x = CreateObject("MSXML2.ServerXMLHTTP")
+        x.Open("POST", WindowsApplication1.My.MySettings.Default.SmsApiAdresi & "SendInstantSms", False)
+        x.send("{""Credential"":{""Username"":""kurs"",""Password"":""gizli""},""Sms"":{""ToMsisdns"":[{""Msisdn"":05321112233,""CustomField1"":""[Mesaj1]:a""},{""Msisdn"":123,""CustomField1"":""[Mesaj1]:b""}],""SmsContent"":""[Mesaj1]"",""SenderName"":""ETUT""}}")
+        Dim Id = CStr(x.ResponseText).Substring(13, CStr(x.ResponseText).IndexOf(",") - 13)
+        Yaz(3, "INSERT INTO Gonderim_Gecmisi VALUES ('2030112', '" & Today.ToString("yyyy-MM-dd") & " 00:00:00', '10:00', 'Serbest Sms', '" & Id & "', 2)")
+
+        Dim f = Ortam.Forms.Form79
+        f.Show()
+        Assert.Contains("""Credit"":98,", Gelen())
+        Assert.Equal(Id, f.Gonderim_GecmisiDataGridView.Rows(0).Cells(4).Value)
+        f.Gonderim_GecmisiDataGridView.CurrentCell = f.Gonderim_GecmisiDataGridView.Rows(0).Cells(1)
+        Ortam.Tikla(f.Label24)
+        Assert.Equal({"905321112233", "Iletildi.!"}, {f.DataGridView1.Rows(0).Cells(0).Value, f.DataGridView1.Rows(0).Cells(1).Value})
+        Assert.Equal("Iletilemedi", f.DataGridView1.Rows(1).Cells(1).Value)
+
+        Dim r = Ortam.Forms.Form59
+        r.Label9.Text = Id
+        r.Show()
+        Assert.Contains("Sms ID: " & Id & vbLf.Replace(vbLf, Environment.NewLine), r.TextBox1.Text)
+        Assert.Contains("905321112233 : Iletildi", r.TextBox1.Text)
+
+        Ortam.Calistir(Sub() Ortam.Tikla(f.Label1))
+        Assert.Equal(0L, Ortam.Deger(3, "SELECT COUNT(*) FROM Gonderim_Gecmisi"))
+        Assert.Equal(0, f.Gonderim_GecmisiDataGridView.Rows.Count)
+    End Sub
+
+    ' Form88's refusals, in the order its send checks them: an empty list, too little credit, a wrong
+    ' password, an account never set. Nothing is sent or logged.
+    <Fact>
+    Public Sub Form88BosListeYetersizKrediHataliVeTanimsizHesapReddedilir()
+        Hazirla(Kredi:=1)
+        Kisiler()
+        Dim Dene = Function(Liste As Boolean) As String
+                       Dim f = Ortam.Forms.Form88
+                       f.Show()
+                       If Liste Then
+                           Ortam.Tikla(f.Label33)
+                           Sec(f.DataGridView1, 0)
+                           f.TextBox1.Text = "Deneme"
+                           Ortam.Calistir(Sub() Ortam.Tikla(f.Label35))
+                       End If
+                       Ortam.Calistir(Sub() Ortam.Tikla(f.Label36))
+                       f.Dispose()
+                       Return Ortam.Gorulen.Last().Split("|"c)(0)
+                   End Function
+        Assert.Equal("Sms Listeniz Bos", Dene(False))
+        Assert.Equal("Yetersiz Kredi", Dene(True))
+        Yaz(2, "UPDATE Bilgiler SET Bilgi = 'yanlis' WHERE BilgiKodu = 10")
+        Assert.Equal("Hatali Uyelik Bilgisi", Dene(True))
+        Yaz(2, "UPDATE Bilgiler SET Bilgi = 'kadiilkgiris' WHERE BilgiKodu = 9; UPDATE Bilgiler SET Bilgi = 'sifreilkgiris' WHERE BilgiKodu = 10")
+        Assert.Equal("Kullanici Bilgileri Girilmemis", Dene(True))
+        Assert.Equal(0L, Ortam.Deger(3, "SELECT COUNT(*) FROM Gonderim_Gecmisi"))
+        Assert.DoesNotContain("""Code"":200", Gelen().Substring(Gelen().IndexOf("SendInstantSms")))
+    End Sub
 End Class
