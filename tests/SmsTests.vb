@@ -209,18 +209,21 @@ Public Class SmsTests
         Hazirla()
         Dim x = CreateObject("MSXML2.ServerXMLHTTP")
         x.Open("POST", WindowsApplication1.My.MySettings.Default.SmsApiAdresi & "SendInstantSms", False)
-        x.send("{""Credential"":{""Username"":""kurs"",""Password"":""gizli""},""Sms"":{""ToMsisdns"":[{""Msisdn"":05321112233,""CustomField1"":""[Mesaj1]:a""},{""Msisdn"":123,""CustomField1"":""[Mesaj1]:b""}],""SmsContent"":""[Mesaj1]"",""SenderName"":""ETUT""}}")
+        ' 21 recipients: more than the 20 a page held, so all must still be listed.
+        Dim Alicilar = "{""Msisdn"":05321112233},{""Msisdn"":123}" & String.Concat(Enumerable.Range(10, 19).Select(Function(i) ",{""Msisdn"":053200000" & i & "}"))
+        x.send("{""Credential"":{""Username"":""kurs"",""Password"":""gizli""},""Sms"":{""ToMsisdns"":[" & Alicilar & "],""SmsContent"":""a"",""SenderName"":""ETUT""}}")
         Dim Id = CStr(x.ResponseText).Substring(13, CStr(x.ResponseText).IndexOf(",") - 13)
-        Yaz(3, "INSERT INTO Gonderim_Gecmisi VALUES ('2030112', '" & Today.ToString("yyyy-MM-dd") & " 00:00:00', '10:00', 'Serbest Sms', '" & Id & "', 2)")
+        Yaz(3, "INSERT INTO Gonderim_Gecmisi VALUES ('2030112', '" & Today.ToString("yyyy-MM-dd") & " 00:00:00', '10:00', 'Serbest Sms', '" & Id & "', 21)")
 
         Dim f = Ortam.Forms.Form79
         f.Show()
-        Assert.Contains("""Credit"":98,", Gelen())
+        Assert.Contains("""Credit"":79,", Gelen())
         Assert.Equal(Id, f.Gonderim_GecmisiDataGridView.Rows(0).Cells(4).Value)
         f.Gonderim_GecmisiDataGridView.CurrentCell = f.Gonderim_GecmisiDataGridView.Rows(0).Cells(1)
         Ortam.Tikla(f.Label24)
         Assert.Equal({"905321112233", "Iletildi.!"}, {f.DataGridView1.Rows(0).Cells(0).Value, f.DataGridView1.Rows(0).Cells(1).Value})
         Assert.Equal("Iletilemedi", f.DataGridView1.Rows(1).Cells(1).Value)
+        Assert.Equal({"905320000028", "Iletildi.!"}, {f.DataGridView1.Rows(20).Cells(0).Value, f.DataGridView1.Rows(20).Cells(1).Value})
 
         Dim r = Ortam.Forms.Form59
         r.Label9.Text = Id
