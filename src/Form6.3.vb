@@ -49,10 +49,10 @@ Partial Public Class Form6
         DataGridView3.Rows.Clear()
         DataGridView4.Rows.Clear()
 
-        If BranslarDataGridView.Rows.Count > 1 Then
-            ' Stops at Count - 2, so the source grid's last row is never copied; with 4 rows, i
-            ' runs 0 to 2. Trim strips leading and trailing spaces from each name.
-            For i = 0 To BranslarDataGridView.Rows.Count - 2
+        If BranslarDataGridView.Rows.Count > 0 Then
+            ' Copies every row: the grid adds no empty new row (under Mono a bound grid's last
+            ' row would pass for one). Trim strips leading and trailing spaces from each name.
+            For i = 0 To BranslarDataGridView.Rows.Count - 1
                 DataGridView3.Rows.Add(False, Trim(BranslarDataGridView.Rows(i).Cells(0).Value))
                 DataGridView4.Rows.Add(False, Trim(BranslarDataGridView.Rows(i).Cells(0).Value))
             Next
@@ -201,10 +201,9 @@ Partial Public Class Form6
         Dim toplamiter As Integer = CInt(SaatlerDataGridView.Rows(0).Cells(0).Value)
 
         DataGridView1.Rows.Clear()
-        ' Adds toplamiter - 1 rows, yet the loop writes rows 0 to toplamiter - 1, so it relies on
-        ' the grid already holding one row after Clear. With 8 hours, 7 rows are added and rows 0
-        ' to 7 are written.
-        DataGridView1.Rows.Add(toplamiter - 1)
+        ' Adds one row per hour; the grid keeps no empty new row (Mono drops the values written
+        ' into one). With 8 hours, rows 0 to 7 are added and written.
+        DataGridView1.Rows.Add(toplamiter)
 
         For j = 1 To SaatlerDataGridView.Rows(0).Cells(0).Value
             HficiLabel(j - 1).Text = SaatlerDataGridView.Rows(0).Cells(j).Value
@@ -240,7 +239,7 @@ Partial Public Class Form6
         Dim toplamiter As Integer = CInt(SaatlerDataGridView.Rows(0).Cells(0).Value)
 
         DataGridView2.Rows.Clear()
-        DataGridView2.Rows.Add(toplamiter - 1)
+        DataGridView2.Rows.Add(toplamiter)
 
         For j = 1 To SaatlerDataGridView.Rows(0).Cells(0).Value
             HficiLabelOgr(j - 1).Text = SaatlerDataGridView.Rows(0).Cells(j).Value

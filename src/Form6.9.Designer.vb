@@ -16,8 +16,8 @@ Partial Class Form6
     Friend WithEvents BilgiSonBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents BilgiSonDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents SilinenOgretmenlerDataGridView As System.Windows.Forms.DataGridView
-    Friend WithEvents PictureBox67 As System.Windows.Forms.PictureBox
     Friend WithEvents Label207 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox67 As System.Windows.Forms.PictureBox
     Friend WithEvents Label240 As System.Windows.Forms.Label
     Friend WithEvents TextBox21 As System.Windows.Forms.TextBox
     Friend WithEvents Label144 As System.Windows.Forms.Label
@@ -29,8 +29,8 @@ Partial Class Form6
     Friend WithEvents PictureBox22 As System.Windows.Forms.PictureBox
     Friend WithEvents Label219 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox48 As System.Windows.Forms.PictureBox
     Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox48 As System.Windows.Forms.PictureBox
     Friend WithEvents Label241 As System.Windows.Forms.Label
     Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
     Friend WithEvents Label107 As System.Windows.Forms.Label
@@ -49,8 +49,8 @@ Partial Class Form6
     Friend WithEvents Label246 As System.Windows.Forms.Label
     Friend WithEvents Label122 As System.Windows.Forms.Label
     Friend WithEvents Label116 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox52 As System.Windows.Forms.PictureBox
     Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox52 As System.Windows.Forms.PictureBox
     Friend WithEvents Label247 As System.Windows.Forms.Label
     Friend WithEvents TextBox18 As System.Windows.Forms.TextBox
     Friend WithEvents Label120 As System.Windows.Forms.Label
@@ -80,13 +80,13 @@ Partial Class Form6
     Friend WithEvents TextBox24 As System.Windows.Forms.TextBox
     Friend WithEvents Label152 As System.Windows.Forms.Label
     Friend WithEvents Label153 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox59 As System.Windows.Forms.PictureBox
     Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox59 As System.Windows.Forms.PictureBox
     Friend WithEvents Label215 As System.Windows.Forms.Label
     Friend WithEvents Label216 As System.Windows.Forms.Label
     Friend WithEvents Label239 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox71 As System.Windows.Forms.PictureBox
     Friend WithEvents Label208 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox71 As System.Windows.Forms.PictureBox
     Friend WithEvents DataGridViewImageColumn1 As System.Windows.Forms.DataGridViewImageColumn
     Friend WithEvents DataGridViewImageColumn2 As System.Windows.Forms.DataGridViewImageColumn
     Friend WithEvents DataGridViewImageColumn3 As System.Windows.Forms.DataGridViewImageColumn
@@ -145,17 +145,17 @@ Partial Class Form6
     Friend WithEvents Label221 As System.Windows.Forms.Label
     Friend WithEvents Label217 As System.Windows.Forms.Label
     Friend WithEvents Label218 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox31 As System.Windows.Forms.PictureBox
     Friend WithEvents Label66 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox35 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox31 As System.Windows.Forms.PictureBox
     Friend WithEvents Label91 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox40 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox35 As System.Windows.Forms.PictureBox
     Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox40 As System.Windows.Forms.PictureBox
     Friend WithEvents Label227 As System.Windows.Forms.Label
     Friend WithEvents Label228 As System.Windows.Forms.Label
     Friend WithEvents Label238 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox21 As System.Windows.Forms.PictureBox
     Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox21 As System.Windows.Forms.PictureBox
     Friend WithEvents DataGridView3 As System.Windows.Forms.DataGridView
     Friend WithEvents DataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -257,8 +257,8 @@ Partial Class Form6
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabPage1 = New Form6Sekme()
         Me.TabPage2 = New Form6Sekme()
-        Me.PictureBox67 = New System.Windows.Forms.PictureBox()
         Me.Label207 = New System.Windows.Forms.Label()
+        Me.PictureBox67 = New System.Windows.Forms.PictureBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.Label68 = New System.Windows.Forms.Label()
@@ -298,8 +298,8 @@ Partial Class Form6
         Me.PictureBox22 = New System.Windows.Forms.PictureBox()
         Me.Label219 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.PictureBox48 = New System.Windows.Forms.PictureBox()
         Me.Label204 = New System.Windows.Forms.Label()
+        Me.PictureBox48 = New System.Windows.Forms.PictureBox()
         Me.Label241 = New System.Windows.Forms.Label()
         Me.TextBox10 = New System.Windows.Forms.TextBox()
         Me.Label103 = New System.Windows.Forms.Label()
@@ -324,8 +324,8 @@ Partial Class Form6
         Me.TextBox20 = New System.Windows.Forms.TextBox()
         Me.Label122 = New System.Windows.Forms.Label()
         Me.Label116 = New System.Windows.Forms.Label()
-        Me.PictureBox52 = New System.Windows.Forms.PictureBox()
         Me.Label205 = New System.Windows.Forms.Label()
+        Me.PictureBox52 = New System.Windows.Forms.PictureBox()
         Me.Label247 = New System.Windows.Forms.Label()
         Me.TextBox18 = New System.Windows.Forms.TextBox()
         Me.Label120 = New System.Windows.Forms.Label()
@@ -358,13 +358,13 @@ Partial Class Form6
         Me.TextBox24 = New System.Windows.Forms.TextBox()
         Me.Label152 = New System.Windows.Forms.Label()
         Me.Label153 = New System.Windows.Forms.Label()
-        Me.PictureBox59 = New System.Windows.Forms.PictureBox()
         Me.Label206 = New System.Windows.Forms.Label()
+        Me.PictureBox59 = New System.Windows.Forms.PictureBox()
         Me.Label215 = New System.Windows.Forms.Label()
         Me.Label216 = New System.Windows.Forms.Label()
         Me.Label239 = New System.Windows.Forms.Label()
-        Me.PictureBox71 = New System.Windows.Forms.PictureBox()
         Me.Label208 = New System.Windows.Forms.Label()
+        Me.PictureBox71 = New System.Windows.Forms.PictureBox()
         Me.DataGridView2 = New System.Windows.Forms.DataGridView()
         Me.DataGridViewImageColumn1 = New System.Windows.Forms.DataGridViewImageColumn()
         Me.DataGridViewImageColumn2 = New System.Windows.Forms.DataGridViewImageColumn()
@@ -424,8 +424,8 @@ Partial Class Form6
         Me.Label221 = New System.Windows.Forms.Label()
         Me.Label217 = New System.Windows.Forms.Label()
         Me.Label218 = New System.Windows.Forms.Label()
-        Me.PictureBox31 = New System.Windows.Forms.PictureBox()
         Me.Label66 = New System.Windows.Forms.Label()
+        Me.PictureBox31 = New System.Windows.Forms.PictureBox()
         Me.Label60 = New System.Windows.Forms.Label()
         Me.TextBox4 = New System.Windows.Forms.TextBox()
         Me.Label74 = New System.Windows.Forms.Label()
@@ -442,8 +442,8 @@ Partial Class Form6
         Me.TextBox9 = New System.Windows.Forms.TextBox()
         Me.Label64 = New System.Windows.Forms.Label()
         Me.Label97 = New System.Windows.Forms.Label()
-        Me.PictureBox35 = New System.Windows.Forms.PictureBox()
         Me.Label91 = New System.Windows.Forms.Label()
+        Me.PictureBox35 = New System.Windows.Forms.PictureBox()
         Me.Label67 = New System.Windows.Forms.Label()
         Me.TextBox8 = New System.Windows.Forms.TextBox()
         Me.Label80 = New System.Windows.Forms.Label()
@@ -460,13 +460,13 @@ Partial Class Form6
         Me.TextBox27 = New System.Windows.Forms.TextBox()
         Me.Label94 = New System.Windows.Forms.Label()
         Me.ComboBox5 = New System.Windows.Forms.ComboBox()
-        Me.PictureBox40 = New System.Windows.Forms.PictureBox()
         Me.Label119 = New System.Windows.Forms.Label()
+        Me.PictureBox40 = New System.Windows.Forms.PictureBox()
         Me.Label227 = New System.Windows.Forms.Label()
         Me.Label228 = New System.Windows.Forms.Label()
         Me.Label238 = New System.Windows.Forms.Label()
-        Me.PictureBox21 = New System.Windows.Forms.PictureBox()
         Me.Label113 = New System.Windows.Forms.Label()
+        Me.PictureBox21 = New System.Windows.Forms.PictureBox()
         Me.Label95 = New System.Windows.Forms.Label()
         Me.Label96 = New System.Windows.Forms.Label()
         Me.DataGridView3 = New System.Windows.Forms.DataGridView()
@@ -476,8 +476,8 @@ Partial Class Form6
         Me.DataGridViewCheckBoxColumn2 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.PictureBox98 = New System.Windows.Forms.PictureBox()
         Me.Label98 = New System.Windows.Forms.Label()
+        Me.PictureBox98 = New System.Windows.Forms.PictureBox()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.Pazartesi = New System.Windows.Forms.DataGridViewImageColumn()
         Me.Sali = New System.Windows.Forms.DataGridViewImageColumn()
@@ -1127,6 +1127,7 @@ Partial Class Form6
         '
         Me.BranslarDataGridView.DataSource = Me.BranslarBindingSource
         Me.BranslarDataGridView.Visible = True
+        Me.BranslarDataGridView.AllowUserToAddRows = False
         Me.BranslarDataGridView.Location = New System.Drawing.Point(1100, 110)
         Me.BranslarDataGridView.Name = "BranslarDataGridView"
         Me.BranslarDataGridView.Size = New System.Drawing.Size(60, 40)
@@ -1168,8 +1169,8 @@ Partial Class Form6
         '
         'TabPage1
         '
-        Me.TabPage1.Controls.Add(Me.PictureBox67)
         Me.TabPage1.Controls.Add(Me.Label207)
+        Me.TabPage1.Controls.Add(Me.PictureBox67)
         Me.TabPage1.Controls.Add(Me.Label2)
         Me.TabPage1.Controls.Add(Me.TextBox1)
         Me.TabPage1.Controls.Add(Me.Label68)
@@ -1209,8 +1210,8 @@ Partial Class Form6
         Me.TabPage1.Controls.Add(Me.PictureBox22)
         Me.TabPage1.Controls.Add(Me.Label219)
         Me.TabPage1.Controls.Add(Me.Label5)
-        Me.TabPage1.Controls.Add(Me.PictureBox48)
         Me.TabPage1.Controls.Add(Me.Label204)
+        Me.TabPage1.Controls.Add(Me.PictureBox48)
         Me.TabPage1.Controls.Add(Me.Label241)
         Me.TabPage1.Controls.Add(Me.TextBox10)
         Me.TabPage1.Controls.Add(Me.Label103)
@@ -1235,8 +1236,8 @@ Partial Class Form6
         Me.TabPage1.Controls.Add(Me.TextBox20)
         Me.TabPage1.Controls.Add(Me.Label122)
         Me.TabPage1.Controls.Add(Me.Label116)
-        Me.TabPage1.Controls.Add(Me.PictureBox52)
         Me.TabPage1.Controls.Add(Me.Label205)
+        Me.TabPage1.Controls.Add(Me.PictureBox52)
         Me.TabPage1.Controls.Add(Me.Label247)
         Me.TabPage1.Controls.Add(Me.TextBox18)
         Me.TabPage1.Controls.Add(Me.Label120)
@@ -1269,13 +1270,13 @@ Partial Class Form6
         Me.TabPage1.Controls.Add(Me.TextBox24)
         Me.TabPage1.Controls.Add(Me.Label152)
         Me.TabPage1.Controls.Add(Me.Label153)
-        Me.TabPage1.Controls.Add(Me.PictureBox59)
         Me.TabPage1.Controls.Add(Me.Label206)
+        Me.TabPage1.Controls.Add(Me.PictureBox59)
         Me.TabPage1.Controls.Add(Me.Label215)
         Me.TabPage1.Controls.Add(Me.Label216)
         Me.TabPage1.Controls.Add(Me.Label239)
-        Me.TabPage1.Controls.Add(Me.PictureBox71)
         Me.TabPage1.Controls.Add(Me.Label208)
+        Me.TabPage1.Controls.Add(Me.PictureBox71)
         Me.TabPage1.Controls.Add(Me.DataGridView2)
         Me.TabPage1.Controls.Add(Me.Label161)
         Me.TabPage1.Controls.Add(Me.Label160)
@@ -1335,8 +1336,8 @@ Partial Class Form6
         '
         'TabPage2
         '
-        Me.TabPage2.Controls.Add(Me.PictureBox31)
         Me.TabPage2.Controls.Add(Me.Label66)
+        Me.TabPage2.Controls.Add(Me.PictureBox31)
         Me.TabPage2.Controls.Add(Me.Label60)
         Me.TabPage2.Controls.Add(Me.TextBox4)
         Me.TabPage2.Controls.Add(Me.Label74)
@@ -1353,8 +1354,8 @@ Partial Class Form6
         Me.TabPage2.Controls.Add(Me.TextBox9)
         Me.TabPage2.Controls.Add(Me.Label64)
         Me.TabPage2.Controls.Add(Me.Label97)
-        Me.TabPage2.Controls.Add(Me.PictureBox35)
         Me.TabPage2.Controls.Add(Me.Label91)
+        Me.TabPage2.Controls.Add(Me.PictureBox35)
         Me.TabPage2.Controls.Add(Me.Label67)
         Me.TabPage2.Controls.Add(Me.TextBox8)
         Me.TabPage2.Controls.Add(Me.Label80)
@@ -1371,20 +1372,20 @@ Partial Class Form6
         Me.TabPage2.Controls.Add(Me.TextBox27)
         Me.TabPage2.Controls.Add(Me.Label94)
         Me.TabPage2.Controls.Add(Me.ComboBox5)
-        Me.TabPage2.Controls.Add(Me.PictureBox40)
         Me.TabPage2.Controls.Add(Me.Label119)
+        Me.TabPage2.Controls.Add(Me.PictureBox40)
         Me.TabPage2.Controls.Add(Me.Label227)
         Me.TabPage2.Controls.Add(Me.Label228)
         Me.TabPage2.Controls.Add(Me.Label238)
-        Me.TabPage2.Controls.Add(Me.PictureBox21)
         Me.TabPage2.Controls.Add(Me.Label113)
+        Me.TabPage2.Controls.Add(Me.PictureBox21)
         Me.TabPage2.Controls.Add(Me.Label95)
         Me.TabPage2.Controls.Add(Me.Label96)
         Me.TabPage2.Controls.Add(Me.DataGridView3)
         Me.TabPage2.Controls.Add(Me.DataGridView4)
         Me.TabPage2.Controls.Add(Me.Label6)
-        Me.TabPage2.Controls.Add(Me.PictureBox98)
         Me.TabPage2.Controls.Add(Me.Label98)
+        Me.TabPage2.Controls.Add(Me.PictureBox98)
         Me.TabPage2.Controls.Add(Me.DataGridView1)
         Me.TabPage2.Controls.Add(Me.Label9)
         Me.TabPage2.Controls.Add(Me.Label10)
@@ -1442,15 +1443,6 @@ Partial Class Form6
         Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.Text = "Ogretmen Kaydi"
         '
-        'PictureBox67
-        '
-        Me.PictureBox67.Image = My.Resources.Resources.MenuUstOrta
-        Me.PictureBox67.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox67.TabStop = False
-        Me.PictureBox67.Location = New System.Drawing.Point(8, 6)
-        Me.PictureBox67.Name = "PictureBox67"
-        Me.PictureBox67.Size = New System.Drawing.Size(320, 21)
-        '
         'Label207
         '
         Me.Label207.BackColor = System.Drawing.Color.Transparent
@@ -1461,6 +1453,15 @@ Partial Class Form6
         Me.Label207.Name = "Label207"
         Me.Label207.Size = New System.Drawing.Size(312, 19)
         Me.Label207.Text = "Ogrenci Bilgileri"
+        '
+        'PictureBox67
+        '
+        Me.PictureBox67.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox67.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox67.TabStop = False
+        Me.PictureBox67.Location = New System.Drawing.Point(8, 6)
+        Me.PictureBox67.Name = "PictureBox67"
+        Me.PictureBox67.Size = New System.Drawing.Size(320, 21)
         '
         'Label2
         '
@@ -1824,15 +1825,6 @@ Partial Class Form6
         Me.Label5.Size = New System.Drawing.Size(212, 24)
         Me.Label5.Text = "Son Kaydedilen Ogrenci"
         '
-        'PictureBox48
-        '
-        Me.PictureBox48.Image = My.Resources.Resources.MenuUstOrta
-        Me.PictureBox48.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox48.TabStop = False
-        Me.PictureBox48.Location = New System.Drawing.Point(340, 6)
-        Me.PictureBox48.Name = "PictureBox48"
-        Me.PictureBox48.Size = New System.Drawing.Size(320, 21)
-        '
         'Label204
         '
         Me.Label204.BackColor = System.Drawing.Color.Transparent
@@ -1843,6 +1835,15 @@ Partial Class Form6
         Me.Label204.Name = "Label204"
         Me.Label204.Size = New System.Drawing.Size(312, 19)
         Me.Label204.Text = "Veli Bilgileri"
+        '
+        'PictureBox48
+        '
+        Me.PictureBox48.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox48.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox48.TabStop = False
+        Me.PictureBox48.Location = New System.Drawing.Point(340, 6)
+        Me.PictureBox48.Name = "PictureBox48"
+        Me.PictureBox48.Size = New System.Drawing.Size(320, 21)
         '
         'Label241
         '
@@ -2066,15 +2067,6 @@ Partial Class Form6
         Me.Label116.Size = New System.Drawing.Size(16, 16)
         Me.Label116.Text = "<"
         '
-        'PictureBox52
-        '
-        Me.PictureBox52.Image = My.Resources.Resources.MenuUstOrta
-        Me.PictureBox52.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox52.TabStop = False
-        Me.PictureBox52.Location = New System.Drawing.Point(340, 194)
-        Me.PictureBox52.Name = "PictureBox52"
-        Me.PictureBox52.Size = New System.Drawing.Size(320, 21)
-        '
         'Label205
         '
         Me.Label205.BackColor = System.Drawing.Color.Transparent
@@ -2085,6 +2077,15 @@ Partial Class Form6
         Me.Label205.Name = "Label205"
         Me.Label205.Size = New System.Drawing.Size(312, 19)
         Me.Label205.Text = "Iletisim Bilgileri"
+        '
+        'PictureBox52
+        '
+        Me.PictureBox52.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox52.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox52.TabStop = False
+        Me.PictureBox52.Location = New System.Drawing.Point(340, 194)
+        Me.PictureBox52.Name = "PictureBox52"
+        Me.PictureBox52.Size = New System.Drawing.Size(320, 21)
         '
         'Label247
         '
@@ -2382,15 +2383,6 @@ Partial Class Form6
         Me.Label153.Size = New System.Drawing.Size(16, 16)
         Me.Label153.Text = "<"
         '
-        'PictureBox59
-        '
-        Me.PictureBox59.Image = My.Resources.Resources.MenuUstOrta
-        Me.PictureBox59.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox59.TabStop = False
-        Me.PictureBox59.Location = New System.Drawing.Point(340, 434)
-        Me.PictureBox59.Name = "PictureBox59"
-        Me.PictureBox59.Size = New System.Drawing.Size(320, 21)
-        '
         'Label206
         '
         Me.Label206.BackColor = System.Drawing.Color.Transparent
@@ -2401,6 +2393,15 @@ Partial Class Form6
         Me.Label206.Name = "Label206"
         Me.Label206.Size = New System.Drawing.Size(312, 19)
         Me.Label206.Text = "Islemler"
+        '
+        'PictureBox59
+        '
+        Me.PictureBox59.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox59.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox59.TabStop = False
+        Me.PictureBox59.Location = New System.Drawing.Point(340, 434)
+        Me.PictureBox59.Name = "PictureBox59"
+        Me.PictureBox59.Size = New System.Drawing.Size(320, 21)
         '
         'Label215
         '
@@ -2438,15 +2439,6 @@ Partial Class Form6
         Me.Label239.Size = New System.Drawing.Size(150, 24)
         Me.Label239.Text = "Yardim Videosu"
         '
-        'PictureBox71
-        '
-        Me.PictureBox71.Image = My.Resources.Resources.MenuUstOrta
-        Me.PictureBox71.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox71.TabStop = False
-        Me.PictureBox71.Location = New System.Drawing.Point(672, 6)
-        Me.PictureBox71.Name = "PictureBox71"
-        Me.PictureBox71.Size = New System.Drawing.Size(340, 21)
-        '
         'Label208
         '
         Me.Label208.BackColor = System.Drawing.Color.Transparent
@@ -2458,11 +2450,21 @@ Partial Class Form6
         Me.Label208.Size = New System.Drawing.Size(332, 19)
         Me.Label208.Text = "Bos / Dolu Saatler"
         '
+        'PictureBox71
+        '
+        Me.PictureBox71.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox71.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox71.TabStop = False
+        Me.PictureBox71.Location = New System.Drawing.Point(672, 6)
+        Me.PictureBox71.Name = "PictureBox71"
+        Me.PictureBox71.Size = New System.Drawing.Size(340, 21)
+        '
         'DataGridView2
         '
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewImageColumn1, Me.DataGridViewImageColumn2, Me.DataGridViewImageColumn3, Me.DataGridViewImageColumn4, Me.DataGridViewImageColumn5, Me.DataGridViewImageColumn6, Me.DataGridViewImageColumn7})
         Me.DataGridView2.ColumnHeadersVisible = False
         Me.DataGridView2.RowHeadersVisible = False
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.AllowUserToResizeRows = False
         Me.DataGridView2.AllowUserToResizeColumns = False
         Me.DataGridView2.ReadOnly = True
@@ -2993,15 +2995,6 @@ Partial Class Form6
         Me.Label218.Size = New System.Drawing.Size(160, 24)
         Me.Label218.Text = "Plan Yukle"
         '
-        'PictureBox31
-        '
-        Me.PictureBox31.Image = My.Resources.Resources.MenuUstOrta
-        Me.PictureBox31.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox31.TabStop = False
-        Me.PictureBox31.Location = New System.Drawing.Point(8, 6)
-        Me.PictureBox31.Name = "PictureBox31"
-        Me.PictureBox31.Size = New System.Drawing.Size(320, 21)
-        '
         'Label66
         '
         Me.Label66.BackColor = System.Drawing.Color.Transparent
@@ -3012,6 +3005,15 @@ Partial Class Form6
         Me.Label66.Name = "Label66"
         Me.Label66.Size = New System.Drawing.Size(312, 19)
         Me.Label66.Text = "Ogretmen Bilgileri"
+        '
+        'PictureBox31
+        '
+        Me.PictureBox31.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox31.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox31.TabStop = False
+        Me.PictureBox31.Location = New System.Drawing.Point(8, 6)
+        Me.PictureBox31.Name = "PictureBox31"
+        Me.PictureBox31.Size = New System.Drawing.Size(320, 21)
         '
         'Label60
         '
@@ -3161,15 +3163,6 @@ Partial Class Form6
         Me.Label97.Size = New System.Drawing.Size(16, 16)
         Me.Label97.Text = "<"
         '
-        'PictureBox35
-        '
-        Me.PictureBox35.Image = My.Resources.Resources.MenuUstOrta
-        Me.PictureBox35.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox35.TabStop = False
-        Me.PictureBox35.Location = New System.Drawing.Point(8, 142)
-        Me.PictureBox35.Name = "PictureBox35"
-        Me.PictureBox35.Size = New System.Drawing.Size(320, 21)
-        '
         'Label91
         '
         Me.Label91.BackColor = System.Drawing.Color.Transparent
@@ -3180,6 +3173,15 @@ Partial Class Form6
         Me.Label91.Name = "Label91"
         Me.Label91.Size = New System.Drawing.Size(312, 19)
         Me.Label91.Text = "Ucretler (TL , Kurus)"
+        '
+        'PictureBox35
+        '
+        Me.PictureBox35.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox35.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox35.TabStop = False
+        Me.PictureBox35.Location = New System.Drawing.Point(8, 142)
+        Me.PictureBox35.Name = "PictureBox35"
+        Me.PictureBox35.Size = New System.Drawing.Size(320, 21)
         '
         'Label67
         '
@@ -3305,15 +3307,6 @@ Partial Class Form6
         Me.ComboBox5.Name = "ComboBox5"
         Me.ComboBox5.Size = New System.Drawing.Size(50, 21)
         '
-        'PictureBox40
-        '
-        Me.PictureBox40.Image = My.Resources.Resources.MenuUstOrta
-        Me.PictureBox40.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox40.TabStop = False
-        Me.PictureBox40.Location = New System.Drawing.Point(8, 278)
-        Me.PictureBox40.Name = "PictureBox40"
-        Me.PictureBox40.Size = New System.Drawing.Size(320, 21)
-        '
         'Label119
         '
         Me.Label119.BackColor = System.Drawing.Color.Transparent
@@ -3324,6 +3317,15 @@ Partial Class Form6
         Me.Label119.Name = "Label119"
         Me.Label119.Size = New System.Drawing.Size(312, 19)
         Me.Label119.Text = "Islemler"
+        '
+        'PictureBox40
+        '
+        Me.PictureBox40.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox40.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox40.TabStop = False
+        Me.PictureBox40.Location = New System.Drawing.Point(8, 278)
+        Me.PictureBox40.Name = "PictureBox40"
+        Me.PictureBox40.Size = New System.Drawing.Size(320, 21)
         '
         'Label227
         '
@@ -3361,15 +3363,6 @@ Partial Class Form6
         Me.Label238.Size = New System.Drawing.Size(150, 24)
         Me.Label238.Text = "Yardim Videosu"
         '
-        'PictureBox21
-        '
-        Me.PictureBox21.Image = My.Resources.Resources.MenuUstOrta
-        Me.PictureBox21.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox21.TabStop = False
-        Me.PictureBox21.Location = New System.Drawing.Point(340, 6)
-        Me.PictureBox21.Name = "PictureBox21"
-        Me.PictureBox21.Size = New System.Drawing.Size(320, 21)
-        '
         'Label113
         '
         Me.Label113.BackColor = System.Drawing.Color.Transparent
@@ -3380,6 +3373,15 @@ Partial Class Form6
         Me.Label113.Name = "Label113"
         Me.Label113.Size = New System.Drawing.Size(312, 19)
         Me.Label113.Text = "Ana Brans / Yan Branslar"
+        '
+        'PictureBox21
+        '
+        Me.PictureBox21.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox21.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox21.TabStop = False
+        Me.PictureBox21.Location = New System.Drawing.Point(340, 6)
+        Me.PictureBox21.Name = "PictureBox21"
+        Me.PictureBox21.Size = New System.Drawing.Size(320, 21)
         '
         'Label95
         '
@@ -3443,15 +3445,6 @@ Partial Class Form6
         Me.Label6.Size = New System.Drawing.Size(155, 24)
         Me.Label6.Text = "Brans Ekle"
         '
-        'PictureBox98
-        '
-        Me.PictureBox98.Image = My.Resources.Resources.MenuUstOrta
-        Me.PictureBox98.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox98.TabStop = False
-        Me.PictureBox98.Location = New System.Drawing.Point(672, 6)
-        Me.PictureBox98.Name = "PictureBox98"
-        Me.PictureBox98.Size = New System.Drawing.Size(340, 21)
-        '
         'Label98
         '
         Me.Label98.BackColor = System.Drawing.Color.Transparent
@@ -3463,11 +3456,21 @@ Partial Class Form6
         Me.Label98.Size = New System.Drawing.Size(332, 19)
         Me.Label98.Text = "Bos / Dolu Saatler"
         '
+        'PictureBox98
+        '
+        Me.PictureBox98.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox98.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox98.TabStop = False
+        Me.PictureBox98.Location = New System.Drawing.Point(672, 6)
+        Me.PictureBox98.Name = "PictureBox98"
+        Me.PictureBox98.Size = New System.Drawing.Size(340, 21)
+        '
         'DataGridView1
         '
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Pazartesi, Me.Sali, Me.Carsamba, Me.Persembe, Me.Cuma, Me.Cumartesi, Me.Pazar})
         Me.DataGridView1.ColumnHeadersVisible = False
         Me.DataGridView1.RowHeadersVisible = False
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AllowUserToResizeRows = False
         Me.DataGridView1.AllowUserToResizeColumns = False
         Me.DataGridView1.ReadOnly = True

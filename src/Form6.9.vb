@@ -77,7 +77,8 @@ Partial Public Class Form6
         Dim no As String = Trim(TextBox1.Text)
         Dim ad As String = StrConv(LCase(Trim(TextBox2.Text)), VbStrConv.ProperCase)
         Dim soyad As String = StrConv(LCase(Trim(TextBox3.Text)), VbStrConv.ProperCase)
-        If OgrencilerTableAdapter1.OgrenciNoKayitliMi(no) = True Then
+        Dim KayitliMi As Boolean = OgrencilerTableAdapter1.OgrenciNoKayitliMi(no)
+        If KayitliMi Then
             MsgBox("       Numarasi " & no & " olan bir ogrenci sisteme daha once kaydedilmistir. Lutfen baska bir ogrenci numarasi giriniz.", MsgBoxStyle.OkOnly, "Ogrenci Numarasi Sistemde Zaten Kayitli")
             TextBox1.Select()
             Exit Sub

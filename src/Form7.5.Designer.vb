@@ -42,8 +42,8 @@ Partial Class Form7
     Friend WithEvents Label61 As System.Windows.Forms.Label
     Friend WithEvents Label62 As System.Windows.Forms.Label
     Friend WithEvents OgrenciSiniflariDataGridView As System.Windows.Forms.DataGridView
-    Friend WithEvents PictureBox33 As System.Windows.Forms.PictureBox
     Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox33 As System.Windows.Forms.PictureBox
     Friend WithEvents Label44 As System.Windows.Forms.Label
     Friend WithEvents Label45 As System.Windows.Forms.Label
     Friend WithEvents Label69 As System.Windows.Forms.Label
@@ -52,10 +52,10 @@ Partial Class Form7
     Friend WithEvents Label66 As System.Windows.Forms.Label
     Friend WithEvents Label67 As System.Windows.Forms.Label
     Friend WithEvents Label68 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox37 As System.Windows.Forms.PictureBox
     Friend WithEvents Label63 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox41 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox37 As System.Windows.Forms.PictureBox
     Friend WithEvents Label155 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox41 As System.Windows.Forms.PictureBox
     Friend WithEvents MaskedTextBox1 As System.Windows.Forms.MaskedTextBox
     Friend WithEvents Label71 As System.Windows.Forms.Label
     Friend WithEvents Label72 As System.Windows.Forms.Label
@@ -274,8 +274,8 @@ Partial Class Form7
         Me.Label167 = New System.Windows.Forms.Label()
         Me.OgrenciSiniflariDataGridView = New System.Windows.Forms.DataGridView()
         Me.Label180 = New System.Windows.Forms.Label()
-        Me.PictureBox33 = New System.Windows.Forms.PictureBox()
         Me.Label163 = New System.Windows.Forms.Label()
+        Me.PictureBox33 = New System.Windows.Forms.PictureBox()
         Me.Label47 = New System.Windows.Forms.Label()
         Me.MaskedTextBox41 = New System.Windows.Forms.MaskedTextBox()
         Me.Label44 = New System.Windows.Forms.Label()
@@ -296,10 +296,10 @@ Partial Class Form7
         Me.Label170 = New System.Windows.Forms.Label()
         Me.Label171 = New System.Windows.Forms.Label()
         Me.Label181 = New System.Windows.Forms.Label()
-        Me.PictureBox37 = New System.Windows.Forms.PictureBox()
         Me.Label63 = New System.Windows.Forms.Label()
-        Me.PictureBox41 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox37 = New System.Windows.Forms.PictureBox()
         Me.Label155 = New System.Windows.Forms.Label()
+        Me.PictureBox41 = New System.Windows.Forms.PictureBox()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.MaskedTextBox1 = New System.Windows.Forms.MaskedTextBox()
         Me.Label71 = New System.Windows.Forms.Label()
@@ -453,8 +453,8 @@ Partial Class Form7
         Me.KonularDataGridView = New System.Windows.Forms.DataGridView()
         Me.Label182 = New System.Windows.Forms.Label()
         Me.Panel17 = New System.Windows.Forms.Panel()
-        Me.PictureBox49 = New System.Windows.Forms.PictureBox()
         Me.Label46 = New System.Windows.Forms.Label()
+        Me.PictureBox49 = New System.Windows.Forms.PictureBox()
         Me.Panel14 = New System.Windows.Forms.Panel()
         Me.Label52 = New System.Windows.Forms.Label()
         Me.TextBox5 = New System.Windows.Forms.TextBox()
@@ -464,8 +464,8 @@ Partial Class Form7
         Me.Label174 = New System.Windows.Forms.Label()
         Me.DigerGelirTurleriDataGridView = New System.Windows.Forms.DataGridView()
         Me.Panel16 = New System.Windows.Forms.Panel()
-        Me.PictureBox54 = New System.Windows.Forms.PictureBox()
         Me.Label166 = New System.Windows.Forms.Label()
+        Me.PictureBox54 = New System.Windows.Forms.PictureBox()
         Me.Panel15 = New System.Windows.Forms.Panel()
         Me.Label53 = New System.Windows.Forms.Label()
         Me.TextBox6 = New System.Windows.Forms.TextBox()
@@ -752,8 +752,8 @@ Partial Class Form7
         '
         'TabPage4
         '
-        Me.TabPage4.Controls.Add(Me.PictureBox33)
         Me.TabPage4.Controls.Add(Me.Label163)
+        Me.TabPage4.Controls.Add(Me.PictureBox33)
         Me.TabPage4.Controls.Add(Me.Label47)
         Me.TabPage4.Controls.Add(Me.MaskedTextBox41)
         Me.TabPage4.Controls.Add(Me.Label44)
@@ -774,10 +774,10 @@ Partial Class Form7
         Me.TabPage4.Controls.Add(Me.Label170)
         Me.TabPage4.Controls.Add(Me.Label171)
         Me.TabPage4.Controls.Add(Me.Label181)
-        Me.TabPage4.Controls.Add(Me.PictureBox37)
         Me.TabPage4.Controls.Add(Me.Label63)
-        Me.TabPage4.Controls.Add(Me.PictureBox41)
+        Me.TabPage4.Controls.Add(Me.PictureBox37)
         Me.TabPage4.Controls.Add(Me.Label155)
+        Me.TabPage4.Controls.Add(Me.PictureBox41)
         Me.TabPage4.Controls.Add(Me.Label5)
         Me.TabPage4.Controls.Add(Me.MaskedTextBox1)
         Me.TabPage4.Controls.Add(Me.Label71)
@@ -1219,15 +1219,6 @@ Partial Class Form7
         Me.Label180.Size = New System.Drawing.Size(120, 24)
         Me.Label180.Text = "Yardim Videosu"
         '
-        'PictureBox33
-        '
-        Me.PictureBox33.Image = My.Resources.Resources.MenuUstOrta
-        Me.PictureBox33.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox33.TabStop = False
-        Me.PictureBox33.Location = New System.Drawing.Point(8, 6)
-        Me.PictureBox33.Name = "PictureBox33"
-        Me.PictureBox33.Size = New System.Drawing.Size(250, 21)
-        '
         'Label163
         '
         Me.Label163.BackColor = System.Drawing.Color.Transparent
@@ -1238,6 +1229,15 @@ Partial Class Form7
         Me.Label163.Name = "Label163"
         Me.Label163.Size = New System.Drawing.Size(242, 19)
         Me.Label163.Text = "Saatleri Olustur"
+        '
+        'PictureBox33
+        '
+        Me.PictureBox33.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox33.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox33.TabStop = False
+        Me.PictureBox33.Location = New System.Drawing.Point(8, 6)
+        Me.PictureBox33.Name = "PictureBox33"
+        Me.PictureBox33.Size = New System.Drawing.Size(250, 21)
         '
         'Label47
         '
@@ -1443,15 +1443,6 @@ Partial Class Form7
         Me.Label181.Size = New System.Drawing.Size(120, 24)
         Me.Label181.Text = "Yardim Videosu"
         '
-        'PictureBox37
-        '
-        Me.PictureBox37.Image = My.Resources.Resources.MenuUstOrta
-        Me.PictureBox37.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox37.TabStop = False
-        Me.PictureBox37.Location = New System.Drawing.Point(290, 6)
-        Me.PictureBox37.Name = "PictureBox37"
-        Me.PictureBox37.Size = New System.Drawing.Size(140, 21)
-        '
         'Label63
         '
         Me.Label63.BackColor = System.Drawing.Color.Transparent
@@ -1463,14 +1454,14 @@ Partial Class Form7
         Me.Label63.Size = New System.Drawing.Size(132, 19)
         Me.Label63.Text = "Hafta Ici"
         '
-        'PictureBox41
+        'PictureBox37
         '
-        Me.PictureBox41.Image = My.Resources.Resources.MenuUstOrta
-        Me.PictureBox41.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox41.TabStop = False
-        Me.PictureBox41.Location = New System.Drawing.Point(446, 6)
-        Me.PictureBox41.Name = "PictureBox41"
-        Me.PictureBox41.Size = New System.Drawing.Size(140, 21)
+        Me.PictureBox37.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox37.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox37.TabStop = False
+        Me.PictureBox37.Location = New System.Drawing.Point(290, 6)
+        Me.PictureBox37.Name = "PictureBox37"
+        Me.PictureBox37.Size = New System.Drawing.Size(140, 21)
         '
         'Label155
         '
@@ -1482,6 +1473,15 @@ Partial Class Form7
         Me.Label155.Name = "Label155"
         Me.Label155.Size = New System.Drawing.Size(132, 19)
         Me.Label155.Text = "Hafta Sonu"
+        '
+        'PictureBox41
+        '
+        Me.PictureBox41.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox41.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox41.TabStop = False
+        Me.PictureBox41.Location = New System.Drawing.Point(446, 6)
+        Me.PictureBox41.Name = "PictureBox41"
+        Me.PictureBox41.Size = New System.Drawing.Size(140, 21)
         '
         'Label5
         '
@@ -2935,22 +2935,13 @@ Partial Class Form7
         '
         'Panel17
         '
-        Me.Panel17.Controls.Add(Me.PictureBox49)
         Me.Panel17.Controls.Add(Me.Label46)
+        Me.Panel17.Controls.Add(Me.PictureBox49)
         Me.Panel17.Controls.Add(Me.Panel14)
         Me.Panel17.Controls.Add(Me.DigerGelirTurleriDataGridView)
         Me.Panel17.Location = New System.Drawing.Point(50, 10)
         Me.Panel17.Name = "Panel17"
         Me.Panel17.Size = New System.Drawing.Size(250, 330)
-        '
-        'PictureBox49
-        '
-        Me.PictureBox49.Image = My.Resources.Resources.MenuUstOrta
-        Me.PictureBox49.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox49.TabStop = False
-        Me.PictureBox49.Location = New System.Drawing.Point(0, 0)
-        Me.PictureBox49.Name = "PictureBox49"
-        Me.PictureBox49.Size = New System.Drawing.Size(250, 21)
         '
         'Label46
         '
@@ -2962,6 +2953,15 @@ Partial Class Form7
         Me.Label46.Name = "Label46"
         Me.Label46.Size = New System.Drawing.Size(242, 19)
         Me.Label46.Text = "Gelir Turleri"
+        '
+        'PictureBox49
+        '
+        Me.PictureBox49.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox49.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox49.TabStop = False
+        Me.PictureBox49.Location = New System.Drawing.Point(0, 0)
+        Me.PictureBox49.Name = "PictureBox49"
+        Me.PictureBox49.Size = New System.Drawing.Size(250, 21)
         '
         'Panel14
         '
@@ -3054,22 +3054,13 @@ Partial Class Form7
         '
         'Panel16
         '
-        Me.Panel16.Controls.Add(Me.PictureBox54)
         Me.Panel16.Controls.Add(Me.Label166)
+        Me.Panel16.Controls.Add(Me.PictureBox54)
         Me.Panel16.Controls.Add(Me.Panel15)
         Me.Panel16.Controls.Add(Me.DigerGiderTurleriDataGridView)
         Me.Panel16.Location = New System.Drawing.Point(330, 10)
         Me.Panel16.Name = "Panel16"
         Me.Panel16.Size = New System.Drawing.Size(250, 330)
-        '
-        'PictureBox54
-        '
-        Me.PictureBox54.Image = My.Resources.Resources.MenuUstOrta
-        Me.PictureBox54.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox54.TabStop = False
-        Me.PictureBox54.Location = New System.Drawing.Point(0, 0)
-        Me.PictureBox54.Name = "PictureBox54"
-        Me.PictureBox54.Size = New System.Drawing.Size(250, 21)
         '
         'Label166
         '
@@ -3081,6 +3072,15 @@ Partial Class Form7
         Me.Label166.Name = "Label166"
         Me.Label166.Size = New System.Drawing.Size(242, 19)
         Me.Label166.Text = "Gider Turleri"
+        '
+        'PictureBox54
+        '
+        Me.PictureBox54.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox54.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox54.TabStop = False
+        Me.PictureBox54.Location = New System.Drawing.Point(0, 0)
+        Me.PictureBox54.Name = "PictureBox54"
+        Me.PictureBox54.Size = New System.Drawing.Size(250, 21)
         '
         'Panel15
         '
