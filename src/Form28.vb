@@ -16,6 +16,7 @@ Public Class Form28
         Form5.Kullanici = Me.Database2DataSet.Kullanicilar.Rows(0).Item("KullaniciAdi").ToString
         Form5.HardDiskNo = MakineKodu()
         Form5.Sayfa_Adresi = My.Settings.LisansSayfasi
+        Form5.Label3.Text = Form5.Kullanici
         TextBox2.Clear()
         Form5.Show()
         Me.Hide()

@@ -259,6 +259,9 @@ Partial Class Form5
         Me.BilgilerDataGridView.AutoGenerateColumns = False
         Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BilgilerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2})
+        ' Mono: gorunur sutunu olmayan gizli tabloda yeni satir, doldurmadan once AddNew baslatmaz.
+        Me.DataGridViewTextBoxColumn1.Visible = False
+        Me.DataGridViewTextBoxColumn2.Visible = False
         Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
         Me.BilgilerDataGridView.Location = New System.Drawing.Point(1036, 107)
         Me.BilgilerDataGridView.Name = "BilgilerDataGridView"
@@ -352,6 +355,9 @@ Partial Class Form5
         Me.BilgiSonDataGridView.AutoGenerateColumns = False
         Me.BilgiSonDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BilgiSonDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18})
+        ' Mono: gorunur sutunu olmayan gizli tabloda yeni satir, doldurmadan once AddNew baslatmaz.
+        Me.DataGridViewTextBoxColumn17.Visible = False
+        Me.DataGridViewTextBoxColumn18.Visible = False
         Me.BilgiSonDataGridView.DataSource = Me.BilgiSonBindingSource
         Me.BilgiSonDataGridView.Location = New System.Drawing.Point(1113, 168)
         Me.BilgiSonDataGridView.Name = "BilgiSonDataGridView"
