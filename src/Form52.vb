@@ -122,6 +122,8 @@ Public Class Form52
         ' hold the two header lines and rows 3 and 4 hold the logo width and height, so the fill
         ' must come before any page is drawn.
         Me.BilgilerTableAdapter.Fill(Me.Database2DataSet.Bilgiler)
+        ' Mono adds the rows of this hidden grid during the Fill without their values; binding it again reads them.
+        BilgilerDataGridView.DataSource = Nothing : BilgilerDataGridView.DataSource = BilgilerBindingSource
 
         PrintPreviewControl1.Zoom = 1
         ' These defaults (logo shown, single copy) fire the CheckedChanged handlers, which assign

@@ -108,6 +108,8 @@ Public Class Form53
         ' are header lines, rows 3 and 4 are the logo width and height. This fill must happen
         ' before the preview first renders.
         Me.BilgilerTableAdapter.Fill(Me.Database2DataSet.Bilgiler)
+        ' Mono adds the rows of this hidden grid during the Fill without their values; binding it again reads them.
+        BilgilerDataGridView.DataSource = Nothing : BilgilerDataGridView.DataSource = BilgilerBindingSource
 
         PrintPreviewControl1.Zoom = 1
 

@@ -87,6 +87,7 @@ Public Class AccountingTests
                                                   g.Close()
                                               End Sub)
         Assert.Equal("00", Makbuz.OdenecekKurus)
+        Assert.Equal(Ortam.Deger(2, "SELECT Bilgi FROM Bilgiler WHERE BilgiKodu = 1"), Makbuz.BilgilerDataGridView.Rows(0).Cells(1).Value)
         Assert.Equal("1", Makbuz.MakbuzNo)
         Assert.Equal({TL(150), TL(300)}, Ortam.Satirlar(3, "SELECT VadeTutari FROM TaksitPlanlari ORDER BY VadeTarihi").Rows.Cast(Of DataRow).Select(Function(r) r(0)).ToArray())
         Assert.Equal({TL(450), TL(450)}, Ortam.Satirlar(3, "SELECT ToplamOdeme, KalanBorc FROM TaksitKalanBorclar").Rows(0).ItemArray)
