@@ -303,7 +303,7 @@ Partial Class Form100
         'Alt_Sol
         '
         Me.Alt_Sol.Image = My.Resources.Resources.PencereAltSol
-        Me.Alt_Sol.Location = New System.Drawing.Point(2, 575)
+        Me.Alt_Sol.Location = New System.Drawing.Point(2, 565)
         Me.Alt_Sol.Size = New System.Drawing.Size(223, 23)
         Me.Alt_Sol.TabStop = False
         Me.Alt_Sol.Name = "Alt_Sol"
@@ -459,7 +459,7 @@ Partial Class Form100
         Me.Label34.BackColor = System.Drawing.Color.White
         Me.Label34.Location = New System.Drawing.Point(360, 128)
         Me.Label34.Size = New System.Drawing.Size(88, 20)
-        Me.Label34.Text = "Ogretmen Ucreti"
+        Me.Label34.Text = "Ucret :"
         Me.Label34.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Label34.Name = "Label34"
         Me.Label34.TabIndex = 321
@@ -1808,10 +1808,9 @@ Partial Class Form100
         '
         'Form100
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(720, 600)
+        Me.ClientSize = New System.Drawing.Size(720, 590)
         Me.Controls.Add(Me.Kapat)
         Me.Controls.Add(Me.Baslik_Sol)
         Me.Controls.Add(Me.Baslik_Orta)

@@ -93,7 +93,7 @@ Partial Class Form103
         'Alt_Sol
         '
         Me.Alt_Sol.Image = My.Resources.Resources.PencereAltSol
-        Me.Alt_Sol.Location = New System.Drawing.Point(2, 315)
+        Me.Alt_Sol.Location = New System.Drawing.Point(2, 305)
         Me.Alt_Sol.Size = New System.Drawing.Size(223, 23)
         Me.Alt_Sol.TabStop = False
         Me.Alt_Sol.Name = "Alt_Sol"
@@ -161,10 +161,9 @@ Partial Class Form103
         '
         'Form103
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(560, 340)
+        Me.ClientSize = New System.Drawing.Size(560, 330)
         Me.Controls.Add(Me.Kapat)
         Me.Controls.Add(Me.Baslik_Sol)
         Me.Controls.Add(Me.Baslik_Orta)

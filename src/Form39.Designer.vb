@@ -110,7 +110,7 @@ Partial Class Form39
         'Alt_Sol
         '
         Me.Alt_Sol.Image = My.Resources.Resources.PencereAltSol
-        Me.Alt_Sol.Location = New System.Drawing.Point(2, 495)
+        Me.Alt_Sol.Location = New System.Drawing.Point(2, 475)
         Me.Alt_Sol.Size = New System.Drawing.Size(223, 23)
         Me.Alt_Sol.TabStop = False
         Me.Alt_Sol.Name = "Alt_Sol"
@@ -272,10 +272,9 @@ Partial Class Form39
         '
         'Form39
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(520, 520)
+        Me.ClientSize = New System.Drawing.Size(520, 500)
         Me.Controls.Add(Me.Kapat)
         Me.Controls.Add(Me.Baslik_Sol)
         Me.Controls.Add(Me.Baslik_Orta)

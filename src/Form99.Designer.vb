@@ -107,7 +107,7 @@ Partial Class Form99
         'Alt_Sol
         '
         Me.Alt_Sol.Image = My.Resources.Resources.PencereAltSol
-        Me.Alt_Sol.Location = New System.Drawing.Point(2, 275)
+        Me.Alt_Sol.Location = New System.Drawing.Point(2, 235)
         Me.Alt_Sol.Size = New System.Drawing.Size(223, 23)
         Me.Alt_Sol.TabStop = False
         Me.Alt_Sol.Name = "Alt_Sol"
@@ -128,7 +128,7 @@ Partial Class Form99
         'Label1
         '
         Me.Label1.Location = New System.Drawing.Point(30, 60)
-        Me.Label1.Size = New System.Drawing.Size(90, 20)
+        Me.Label1.Size = New System.Drawing.Size(100, 20)
         Me.Label1.Text = "Ogrenci Adi"
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -137,7 +137,7 @@ Partial Class Form99
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(120, 60)
+        Me.Label3.Location = New System.Drawing.Point(130, 60)
         Me.Label3.Size = New System.Drawing.Size(240, 20)
         Me.Label3.Text = ""
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -147,7 +147,7 @@ Partial Class Form99
         'Label2
         '
         Me.Label2.Location = New System.Drawing.Point(30, 85)
-        Me.Label2.Size = New System.Drawing.Size(90, 20)
+        Me.Label2.Size = New System.Drawing.Size(100, 20)
         Me.Label2.Text = "Ogrenci Soyadi"
         Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -156,7 +156,7 @@ Partial Class Form99
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(120, 85)
+        Me.Label4.Location = New System.Drawing.Point(130, 85)
         Me.Label4.Size = New System.Drawing.Size(240, 20)
         Me.Label4.Text = ""
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -166,7 +166,7 @@ Partial Class Form99
         'Label5
         '
         Me.Label5.Location = New System.Drawing.Point(30, 115)
-        Me.Label5.Size = New System.Drawing.Size(90, 21)
+        Me.Label5.Size = New System.Drawing.Size(100, 21)
         Me.Label5.Text = "Ders Ucreti :"
         Me.Label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -176,8 +176,8 @@ Partial Class Form99
         'TextBox1
         '
         Me.TextBox1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox1.Location = New System.Drawing.Point(120, 115)
-        Me.TextBox1.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox1.Location = New System.Drawing.Point(130, 115)
+        Me.TextBox1.Size = New System.Drawing.Size(70, 20)
         Me.TextBox1.MaxLength = 15
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.TabIndex = 312
@@ -293,10 +293,9 @@ Partial Class Form99
         '
         'Form99
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.ClientSize = New System.Drawing.Size(400, 260)
         Me.Controls.Add(Me.Kapat)
         Me.Controls.Add(Me.Baslik_Sol)
         Me.Controls.Add(Me.Baslik_Orta)

@@ -126,7 +126,7 @@ Partial Class YeniDersYazForm
         'Alt_Sol
         '
         Me.Alt_Sol.Image = My.Resources.Resources.PencereAltSol
-        Me.Alt_Sol.Location = New System.Drawing.Point(2, 445)
+        Me.Alt_Sol.Location = New System.Drawing.Point(2, 375)
         Me.Alt_Sol.Size = New System.Drawing.Size(223, 23)
         Me.Alt_Sol.TabStop = False
         Me.Alt_Sol.Name = "Alt_Sol"
@@ -285,8 +285,8 @@ Partial Class YeniDersYazForm
         'TextBox2
         '
         Me.TextBox2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox2.Location = New System.Drawing.Point(140, 235)
-        Me.TextBox2.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox2.Location = New System.Drawing.Point(145, 235)
+        Me.TextBox2.Size = New System.Drawing.Size(75, 20)
         Me.TextBox2.MaxLength = 15
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.TabIndex = 321
@@ -322,7 +322,7 @@ Partial Class YeniDersYazForm
         'Label7
         '
         Me.Label7.Location = New System.Drawing.Point(30, 265)
-        Me.Label7.Size = New System.Drawing.Size(110, 21)
+        Me.Label7.Size = New System.Drawing.Size(115, 21)
         Me.Label7.Text = "Ogretmen Ucreti :"
         Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -332,8 +332,8 @@ Partial Class YeniDersYazForm
         'TextBox3
         '
         Me.TextBox3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox3.Location = New System.Drawing.Point(140, 265)
-        Me.TextBox3.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox3.Location = New System.Drawing.Point(145, 265)
+        Me.TextBox3.Size = New System.Drawing.Size(75, 20)
         Me.TextBox3.MaxLength = 15
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.TabIndex = 326
@@ -439,10 +439,9 @@ Partial Class YeniDersYazForm
         '
         'YeniDersYazForm
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(520, 470)
+        Me.ClientSize = New System.Drawing.Size(520, 400)
         Me.Controls.Add(Me.Kapat)
         Me.Controls.Add(Me.Baslik_Sol)
         Me.Controls.Add(Me.Baslik_Orta)
