@@ -1036,7 +1036,7 @@ Partial Class Form7
         Me.Label178.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Label178.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Label178.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
-        Me.Label178.Location = New System.Drawing.Point(10, 500)
+        Me.Label178.Location = New System.Drawing.Point(10, 462)
         Me.Label178.Name = "Label178"
         Me.Label178.Size = New System.Drawing.Size(120, 24)
         Me.Label178.Text = "Yardim Videosu"
@@ -1125,7 +1125,7 @@ Partial Class Form7
         Me.Label179.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Label179.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Label179.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
-        Me.Label179.Location = New System.Drawing.Point(10, 500)
+        Me.Label179.Location = New System.Drawing.Point(10, 462)
         Me.Label179.Name = "Label179"
         Me.Label179.Size = New System.Drawing.Size(120, 24)
         Me.Label179.Text = "Yardim Videosu"
@@ -1214,7 +1214,7 @@ Partial Class Form7
         Me.Label180.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Label180.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Label180.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
-        Me.Label180.Location = New System.Drawing.Point(10, 500)
+        Me.Label180.Location = New System.Drawing.Point(10, 462)
         Me.Label180.Name = "Label180"
         Me.Label180.Size = New System.Drawing.Size(120, 24)
         Me.Label180.Text = "Yardim Videosu"
@@ -1438,7 +1438,7 @@ Partial Class Form7
         Me.Label181.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Label181.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Label181.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
-        Me.Label181.Location = New System.Drawing.Point(14, 500)
+        Me.Label181.Location = New System.Drawing.Point(14, 462)
         Me.Label181.Name = "Label181"
         Me.Label181.Size = New System.Drawing.Size(120, 24)
         Me.Label181.Text = "Yardim Videosu"
@@ -2928,7 +2928,7 @@ Partial Class Form7
         Me.Label182.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Label182.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Label182.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
-        Me.Label182.Location = New System.Drawing.Point(10, 500)
+        Me.Label182.Location = New System.Drawing.Point(10, 462)
         Me.Label182.Name = "Label182"
         Me.Label182.Size = New System.Drawing.Size(120, 24)
         Me.Label182.Text = "Yardim Videosu"
@@ -2939,9 +2939,9 @@ Partial Class Form7
         Me.Panel17.Controls.Add(Me.PictureBox49)
         Me.Panel17.Controls.Add(Me.Panel14)
         Me.Panel17.Controls.Add(Me.DigerGelirTurleriDataGridView)
-        Me.Panel17.Location = New System.Drawing.Point(50, 10)
+        Me.Panel17.Location = New System.Drawing.Point(106, 10)
         Me.Panel17.Name = "Panel17"
-        Me.Panel17.Size = New System.Drawing.Size(250, 330)
+        Me.Panel17.Size = New System.Drawing.Size(240, 330)
         '
         'Label46
         '
@@ -2951,7 +2951,7 @@ Partial Class Form7
         Me.Label46.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Label46.Location = New System.Drawing.Point(4, 1)
         Me.Label46.Name = "Label46"
-        Me.Label46.Size = New System.Drawing.Size(242, 19)
+        Me.Label46.Size = New System.Drawing.Size(232, 19)
         Me.Label46.Text = "Gelir Turleri"
         '
         'PictureBox49
@@ -2961,7 +2961,7 @@ Partial Class Form7
         Me.PictureBox49.TabStop = False
         Me.PictureBox49.Location = New System.Drawing.Point(0, 0)
         Me.PictureBox49.Name = "PictureBox49"
-        Me.PictureBox49.Size = New System.Drawing.Size(250, 21)
+        Me.PictureBox49.Size = New System.Drawing.Size(240, 21)
         '
         'Panel14
         '
@@ -2973,7 +2973,7 @@ Partial Class Form7
         Me.Panel14.Controls.Add(Me.Label174)
         Me.Panel14.Location = New System.Drawing.Point(0, 24)
         Me.Panel14.Name = "Panel14"
-        Me.Panel14.Size = New System.Drawing.Size(250, 90)
+        Me.Panel14.Size = New System.Drawing.Size(240, 90)
         '
         'Label52
         '
@@ -2982,7 +2982,7 @@ Partial Class Form7
         Me.Label52.Location = New System.Drawing.Point(8, 6)
         Me.Label52.Name = "Label52"
         Me.Label52.Size = New System.Drawing.Size(150, 20)
-        Me.Label52.Text = "Yeni Gelir T Kalemi"
+        Me.Label52.Text = "Yeni Gelir Kalemi"
         '
         'TextBox5
         '
@@ -3048,7 +3048,7 @@ Partial Class Form7
         Me.DigerGelirTurleriDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DigerGelirTurleriDataGridView.RowTemplate.Height = 22
         Me.DigerGelirTurleriDataGridView.MultiSelect = False
-        Me.DigerGelirTurleriDataGridView.Location = New System.Drawing.Point(60, 122)
+        Me.DigerGelirTurleriDataGridView.Location = New System.Drawing.Point(58, 122)
         Me.DigerGelirTurleriDataGridView.Name = "DigerGelirTurleriDataGridView"
         Me.DigerGelirTurleriDataGridView.Size = New System.Drawing.Size(123, 177)
         '
@@ -3058,9 +3058,9 @@ Partial Class Form7
         Me.Panel16.Controls.Add(Me.PictureBox54)
         Me.Panel16.Controls.Add(Me.Panel15)
         Me.Panel16.Controls.Add(Me.DigerGiderTurleriDataGridView)
-        Me.Panel16.Location = New System.Drawing.Point(330, 10)
+        Me.Panel16.Location = New System.Drawing.Point(368, 10)
         Me.Panel16.Name = "Panel16"
-        Me.Panel16.Size = New System.Drawing.Size(250, 330)
+        Me.Panel16.Size = New System.Drawing.Size(240, 330)
         '
         'Label166
         '
@@ -3070,7 +3070,7 @@ Partial Class Form7
         Me.Label166.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Label166.Location = New System.Drawing.Point(4, 1)
         Me.Label166.Name = "Label166"
-        Me.Label166.Size = New System.Drawing.Size(242, 19)
+        Me.Label166.Size = New System.Drawing.Size(232, 19)
         Me.Label166.Text = "Gider Turleri"
         '
         'PictureBox54
@@ -3080,7 +3080,7 @@ Partial Class Form7
         Me.PictureBox54.TabStop = False
         Me.PictureBox54.Location = New System.Drawing.Point(0, 0)
         Me.PictureBox54.Name = "PictureBox54"
-        Me.PictureBox54.Size = New System.Drawing.Size(250, 21)
+        Me.PictureBox54.Size = New System.Drawing.Size(240, 21)
         '
         'Panel15
         '
@@ -3092,7 +3092,7 @@ Partial Class Form7
         Me.Panel15.Controls.Add(Me.Label176)
         Me.Panel15.Location = New System.Drawing.Point(0, 24)
         Me.Panel15.Name = "Panel15"
-        Me.Panel15.Size = New System.Drawing.Size(250, 90)
+        Me.Panel15.Size = New System.Drawing.Size(240, 90)
         '
         'Label53
         '
@@ -3101,7 +3101,7 @@ Partial Class Form7
         Me.Label53.Location = New System.Drawing.Point(8, 6)
         Me.Label53.Name = "Label53"
         Me.Label53.Size = New System.Drawing.Size(150, 20)
-        Me.Label53.Text = "Yeni Gider T Kalemi"
+        Me.Label53.Text = "Yeni Gider Kalemi"
         '
         'TextBox6
         '
@@ -3167,7 +3167,7 @@ Partial Class Form7
         Me.DigerGiderTurleriDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DigerGiderTurleriDataGridView.RowTemplate.Height = 22
         Me.DigerGiderTurleriDataGridView.MultiSelect = False
-        Me.DigerGiderTurleriDataGridView.Location = New System.Drawing.Point(60, 122)
+        Me.DigerGiderTurleriDataGridView.Location = New System.Drawing.Point(58, 122)
         Me.DigerGiderTurleriDataGridView.Name = "DigerGiderTurleriDataGridView"
         Me.DigerGiderTurleriDataGridView.Size = New System.Drawing.Size(123, 177)
         '
@@ -3178,7 +3178,7 @@ Partial Class Form7
         Me.Label183.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Label183.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Label183.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
-        Me.Label183.Location = New System.Drawing.Point(10, 500)
+        Me.Label183.Location = New System.Drawing.Point(10, 462)
         Me.Label183.Name = "Label183"
         Me.Label183.Size = New System.Drawing.Size(120, 24)
         Me.Label183.Text = "Yardim Videosu"
