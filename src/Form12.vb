@@ -62,6 +62,8 @@ Public Class Form12
     '#### FORM YUKLENIRKEN YAPILACAKLAR ####
     Private Sub Form12_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BilgilerTableAdapter.Fill(Database2DataSet.Bilgiler)
+        ' Mono adds the rows of this hidden grid during the Fill without their values; binding it again reads them.
+        BilgilerDataGridView.DataSource = Nothing : BilgilerDataGridView.DataSource = BilgilerBindingSource
         Giydir()
         DateTimePicker1.Value = DateSerial(Today.Year, Today.Month, 1)
         DateTimePicker2.Value = Today

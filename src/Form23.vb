@@ -65,6 +65,8 @@ Public Class Form23
     Private Sub Form23_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Ogrenciler As New Database3DataSet.OgrencilerDataTable
         BilgilerTableAdapter.Fill(Database2DataSet.Bilgiler)
+        ' Mono adds the rows of this hidden grid during the Fill without their values; binding it again reads them.
+        BilgilerDataGridView.DataSource = Nothing : BilgilerDataGridView.DataSource = BilgilerBindingSource
         OgrencilerTableAdapter.Fill(Ogrenciler)
         Giydir()
         ' Label7 holds "Rap" when the reports menu opened the list.

@@ -234,6 +234,8 @@ Public Class Form42
 
         '1.Veritabaninin yonetilmesi
         BilgilerTableAdapter.Fill(Database2DataSet.Bilgiler)
+        ' Mono adds the rows of this hidden grid during the Fill without their values; binding it again reads them.
+        BilgilerDataGridView.DataSource = Nothing : BilgilerDataGridView.DataSource = BilgilerBindingSource
         ' Both fills must come before the sort and SiniflariDoldur, which read the bound student
         ' grid. ClearBeforeFill means a refill replaces the rows rather than adding to them.
         OgrencilerTableAdapter.Fill(Database3DataSet.Ogrenciler)

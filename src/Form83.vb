@@ -68,6 +68,8 @@ Public Class Form83
     Private Sub Form83_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Ogrenciler As New Database3DataSet.OgrencilerDataTable
         BilgilerTableAdapter.Fill(Database2DataSet.Bilgiler)
+        ' Mono adds the rows of this hidden grid during the Fill without their values; binding it again reads them.
+        BilgilerDataGridView.DataSource = Nothing : BilgilerDataGridView.DataSource = BilgilerBindingSource
         Giydir()
         OgrencilerTableAdapter.Fill(Ogrenciler)
         DataGridView1.Rows.Clear()
