@@ -210,11 +210,12 @@ Public Class Form52
                 P2 = (Val(Trim(BilgilerDataGridView.Rows.Item(4).Cells.Item(1).Value)) / 4)
                 ' Form5.GeciciMi selects the Gecici.bmp image instead of logo.bmp. Both files are
                 ' loaded from the Logo folder under the current directory on every page.
+                ' The paths use / because the image file is opened by native code, which MONO_IOMAP does not map.
                 If Form5.GeciciMi = False Then
-                    e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\logo.bmp"), X + 40, Y + 50, M, P2)
+                    e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp"), X + 40, Y + 50, M, P2)
                 End If
                 If Form5.GeciciMi = True Then
-                    e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\Gecici.bmp"), X + 40, Y + 50, M, P2)
+                    e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp"), X + 40, Y + 50, M, P2)
                 End If
                 ' Kazan shifts the two header lines down to line up with the logo's height. For
                 ' example, P2 = 100 gives (85/2) = 42.5, which rounds to 42, so the first line
@@ -227,10 +228,10 @@ Public Class Form52
 
                 If RadioButton4.Checked Then
                     If Form5.GeciciMi = False Then
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\logo.bmp"), X + 40, Y + 620, M, P2)
+                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp"), X + 40, Y + 620, M, P2)
                     End If
                     If Form5.GeciciMi = True Then
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\Gecici.bmp"), X + 40, Y + 620, M, P2)
+                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp"), X + 40, Y + 620, M, P2)
                     End If
                     e.Graphics.DrawString(Trim(BilgilerDataGridView.Rows.Item(0).Cells.Item(1).Value), XUst, Firca, X + 45 + M, Y + 606 + Kazan)
                     e.Graphics.DrawString(Trim(BilgilerDataGridView.Rows.Item(1).Cells.Item(1).Value), XUst, Firca, X + 45 + M, Y + 630 + Kazan)

@@ -193,11 +193,12 @@ Public Class Form53
                 Dim LogoYukseklik As Integer = (Val(Trim(BilgilerDataGridView.Rows(4).Cells(1).Value)) / 4)
                 ' The Boolean Form5.GeciciMi picks which bitmap is loaded. Both are looked up
                 ' under the process's current directory, not the executable's folder.
+                ' The paths use / because the image file is opened by native code, which MONO_IOMAP does not map.
                 If Not Form5.GeciciMi Then
-                    e.Graphics.DrawImage(System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "\Logo\logo.bmp")), x + 40, y + 50, LogoGenislik, LogoYukseklik)
+                    e.Graphics.DrawImage(System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp")), x + 40, y + 50, LogoGenislik, LogoYukseklik)
                 End If
                 If Form5.GeciciMi Then
-                    e.Graphics.DrawImage(System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "\Logo\Gecici.bmp")), x + 40, y + 50, LogoGenislik, LogoYukseklik)
+                    e.Graphics.DrawImage(System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp")), x + 40, y + 50, LogoGenislik, LogoYukseklik)
                 End If
                 ' This offset centres the two 24-unit-spaced text lines against the logo. For a
                 ' height of 50, (50-15)/2 = 17.5 rounds to 18, so the lines land at y+54 and y+78
@@ -208,10 +209,10 @@ Public Class Form53
                 e.Graphics.DrawString(Trim(BilgilerDataGridView.Rows(1).Cells(1).Value), myFont1, myBrush, x + 45 + LogoGenislik, y + 60 + Boslugunuz)
                 If RadioButton4.Checked Then
                     If Not Form5.GeciciMi Then
-                        e.Graphics.DrawImage(System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "\Logo\logo.bmp")), x + 40, y + 620, LogoGenislik, LogoYukseklik)
+                        e.Graphics.DrawImage(System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp")), x + 40, y + 620, LogoGenislik, LogoYukseklik)
                     End If
                     If Form5.GeciciMi Then
-                        e.Graphics.DrawImage(System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "\Logo\Gecici.bmp")), x + 40, y + 620, LogoGenislik, LogoYukseklik)
+                        e.Graphics.DrawImage(System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp")), x + 40, y + 620, LogoGenislik, LogoYukseklik)
                     End If
                     e.Graphics.DrawString(Trim(BilgilerDataGridView.Rows(0).Cells(1).Value), myFont1, myBrush, x + 45 + LogoGenislik, y + 606 + Boslugunuz)
                     e.Graphics.DrawString(Trim(BilgilerDataGridView.Rows(1).Cells(1).Value), myFont1, myBrush, x + 45 + LogoGenislik, y + 630 + Boslugunuz)
