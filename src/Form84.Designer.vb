@@ -371,6 +371,7 @@ Partial Class Form84
         'CezaBaslangicDateTimePicker
         '
         Me.CezaBaslangicDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.OgrencilerBindingSource, "CezaBaslangic", True))
+        Me.CezaBaslangicDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.CezaBaslangicDateTimePicker.Location = New System.Drawing.Point(922, 136)
         Me.CezaBaslangicDateTimePicker.Name = "CezaBaslangicDateTimePicker"
         Me.CezaBaslangicDateTimePicker.Size = New System.Drawing.Size(100, 20)
@@ -379,6 +380,7 @@ Partial Class Form84
         'CezaBitisDateTimePicker
         '
         Me.CezaBitisDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.OgrencilerBindingSource, "CezaBitis", True))
+        Me.CezaBitisDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.CezaBitisDateTimePicker.Location = New System.Drawing.Point(922, 162)
         Me.CezaBitisDateTimePicker.Name = "CezaBitisDateTimePicker"
         Me.CezaBitisDateTimePicker.Size = New System.Drawing.Size(100, 20)
@@ -404,6 +406,7 @@ Partial Class Form84
         'DogumTarihiDateTimePicker
         '
         Me.DogumTarihiDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MuhOgrenciDetayBindingSource, "DogumTarihi", True))
+        Me.DogumTarihiDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DogumTarihiDateTimePicker.Location = New System.Drawing.Point(922, 214)
         Me.DogumTarihiDateTimePicker.Name = "DogumTarihiDateTimePicker"
         Me.DogumTarihiDateTimePicker.Size = New System.Drawing.Size(100, 20)
@@ -540,6 +543,7 @@ Partial Class Form84
         'KayitTarihiDateTimePicker
         '
         Me.KayitTarihiDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.OgrencilerBindingSource, "KayitTarihi", True))
+        Me.KayitTarihiDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.KayitTarihiDateTimePicker.Location = New System.Drawing.Point(1028, 448)
         Me.KayitTarihiDateTimePicker.Name = "KayitTarihiDateTimePicker"
         Me.KayitTarihiDateTimePicker.Size = New System.Drawing.Size(74, 20)
