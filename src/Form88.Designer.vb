@@ -387,7 +387,7 @@ Partial Public Class Form88
         Me.Label3.Text = "Secilen Ogrenci :"
         Me.Label13.AutoSize = True
         Me.Label13.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.Label13.Location = New System.Drawing.Point(395, 370)
+        Me.Label13.Location = New System.Drawing.Point(410, 370)
         Me.Label13.Name = "Label13"
         Me.Label13.Text = "0"
         Me.Label4.AutoSize = True
@@ -396,7 +396,7 @@ Partial Public Class Form88
         Me.Label4.Text = "Secilen Ogretmen :"
         Me.Label14.AutoSize = True
         Me.Label14.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.Label14.Location = New System.Drawing.Point(955, 346)
+        Me.Label14.Location = New System.Drawing.Point(975, 346)
         Me.Label14.Name = "Label14"
         Me.Label14.Text = "0"
         '
@@ -418,16 +418,16 @@ Partial Public Class Form88
         Me.Label5.Text = "Karakter Sayisi :"
         Me.Label9.AutoSize = True
         Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.Label9.Location = New System.Drawing.Point(110, 584)
+        Me.Label9.Location = New System.Drawing.Point(125, 584)
         Me.Label9.Name = "Label9"
         Me.Label9.Text = "0"
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(160, 584)
+        Me.Label6.Location = New System.Drawing.Point(175, 584)
         Me.Label6.Name = "Label6"
         Me.Label6.Text = "Kisi Basi Kontor :"
         Me.Label10.AutoSize = True
         Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.Label10.Location = New System.Drawing.Point(255, 584)
+        Me.Label10.Location = New System.Drawing.Point(285, 584)
         Me.Label10.Name = "Label10"
         Me.Label10.Text = "0"
         '
@@ -584,7 +584,7 @@ Partial Public Class Form88
         'Form88
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(1104, 670)
         Me.Controls.Add(Me.Panel5)
