@@ -139,7 +139,6 @@ Public Class Form45
             MsgBox("          Lutfen Odeme Yapacaginiz Ogretmeni Seciniz.", MsgBoxStyle.OkOnly, "Ogretmen Secilmemis")
             Exit Sub
         End If
-        If Trim(TextBox7.Text) = "" Then TextBox7.Text = "0"
         Dim Odenen As Decimal = CDec(Val(Trim(TextBox7.Text)) + Val(ComboBox3.Text) / 100)
         If Odenen = 0 Then
             MsgBox("          Sifir (0) Liralik Bir Odeme Yapamazsiniz. Lutfen Sifir Liradan Buyuk Bir Tutar Giriniz.", MsgBoxStyle.OkOnly, "Odeme Tutari Gecersiz")
@@ -155,7 +154,7 @@ Public Class Form45
         MuhMakbuzTakipTableAdapter.MakbuzNoGuncelle(MakbuzNo, Val(Sayac("Ogrenci").ToString))
 
         MsgBox("          Odeme Isleminiz Basariyla Gerceklestirilmistir. Simdi Tediye Makbuzu Yazdirma Ekranina Yonlendirileceksiniz.", MsgBoxStyle.OkOnly, "Odeme Islemi Basarili")
-        Form53.OdenecekTutar = Trim(TextBox7.Text)
+        Form53.OdenecekTutar = Int(Odenen)
         Form53.OdenecekKurus = Trim(ComboBox3.Text)
         Form53.TeslimAlan = Trim(TextBox3.Text)
         Form53.TeslimEden = Trim(TextBox2.Text)

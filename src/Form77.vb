@@ -161,7 +161,6 @@ Public Class Form77
             MsgBox("          Lutfen Bir Gider Kalemi Seciniz.", MsgBoxStyle.OkOnly, "Gider Kalemi Secilmemis")
             Return Nothing
         End If
-        If Trim(TextBox7.Text) = "" Then TextBox7.Text = "0"
         Dim Tutar As Decimal = CDec(Val(Trim(TextBox7.Text)) + Val(ComboBox3.Text) / 100)
         If Tutar = 0 Then
             MsgBox("          Sifir (0) Liralik Bir Gider Kaydedemezsiniz. Lutfen Sifir Liradan Buyuk Bir Tutar Giriniz.", MsgBoxStyle.OkOnly, "Tutar Gecersiz")

@@ -168,7 +168,6 @@ Public Class Form86
             MsgBox("          Lutfen Bir Gelir Kalemi Seciniz.", MsgBoxStyle.OkOnly, "Gelir Kalemi Secilmemis")
             Return Nothing
         End If
-        If Trim(TextBox7.Text) = "" Then TextBox7.Text = "0"
         Dim Tutar As Decimal = CDec(Val(Trim(TextBox7.Text)) + Val(ComboBox3.Text) / 100)
         If Tutar = 0 Then
             MsgBox("          Sifir (0) Liralik Bir Gelir Kaydedemezsiniz. Lutfen Sifir Liradan Buyuk Bir Tutar Giriniz.", MsgBoxStyle.OkOnly, "Tutar Gecersiz")

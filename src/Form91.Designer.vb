@@ -289,7 +289,7 @@ Partial Class Form91
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(200, 16)
         Me.Label9.TabIndex = 17
-        Me.Label9.Text = "0,00"
+        Me.Label9.Text = ""
         '
         'Label13
         '
@@ -308,7 +308,7 @@ Partial Class Form91
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(200, 16)
         Me.Label10.TabIndex = 19
-        Me.Label10.Text = "0,00"
+        Me.Label10.Text = ""
         '
         'Label2
         '

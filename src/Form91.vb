@@ -88,6 +88,7 @@ Public Class Form91
         Next
         ComboBox3.SelectedIndex = 0
         DateTimePicker1.Value = Today.Date
+        Label9.Text = Format(0, "#,##0.00") : Label10.Text = Label9.Text
         DataGridView1.RowsDefaultCellStyle.BackColor = Color.FromArgb(232, 232, 232)
         DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
@@ -131,7 +132,6 @@ Public Class Form91
     ''' takes the kurus left over, so 1000 in 3 gives 333.33, 333.33 and 333.34.
     ''' </summary>
     Private Sub Label1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label1.Click
-        If Trim(TextBox7.Text) = "" Then TextBox7.Text = "0"
         Dim Toplam As Decimal = CDec(Val(Trim(TextBox7.Text)) + Val(ComboBox3.Text) / 100)
         If Toplam = 0 Then
             MsgBox("          Sifir (0) Liralik Bir Taksit Plani Olusturamazsiniz. Lutfen Sifir Liradan Buyuk Bir Tutar Giriniz.", MsgBoxStyle.OkOnly, "Tutar Gecersiz")
