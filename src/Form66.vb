@@ -86,6 +86,7 @@ Public Class Form66
         For Each Satir As DataRow In Database3DataSet.TaksitKalanBorclar.Rows
             DataGridView2.Rows.Add(Trim(Satir("OgrenciNo")), Trim(Satir("Adi")), Trim(Satir("Soyadi")), Trim(Satir("Sinifi") & ""), Trim(Satir("PlanAdi")), Trim(Satir("KalanBorc")))
         Next
+        DataGridView2.ClearSelection()
         DataGridView1.Rows.Clear()
         DateTimePicker1.Value = Today.Date
     End Sub

@@ -117,6 +117,7 @@ Public Class Form77
             DataGridView1.Rows.Add(Format(CDate(Satir("GiderTarihi")), "Short date"), Trim(Satir("GiderTuru")), Trim(Satir("Aciklamasi") & ""), Trim(Satir("Tutari")), Trim(Satir("KayitKodu")))
         Next
         SeciliKod = ""
+        DataGridView1.ClearSelection()
         Return 1
     End Function
 

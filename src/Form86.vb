@@ -118,6 +118,7 @@ Public Class Form86
             DataGridView1.Rows.Add(Format(CDate(Satir("GelirTarihi")), "Short date"), Trim(Satir("GelirTuru")), Trim(Satir("Aciklama") & ""), Trim(Satir("PesinKart") & ""), Trim(Satir("GelirTutari")), Trim(Satir("KayitKodu")))
         Next
         SeciliKod = ""
+        DataGridView1.ClearSelection()
         Return 1
     End Function
 

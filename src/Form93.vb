@@ -98,6 +98,7 @@ Public Class Form93
         For Each Satir As DataRow In Database3DataSet.TaksitKalanBorclar.Rows
             DataGridView2.Rows.Add(Trim(Satir("OgrenciNo")), Trim(Satir("Adi")), Trim(Satir("Soyadi")), Trim(Satir("Sinifi") & ""), Trim(Satir("PlanAdi")), Trim(Satir("KalanBorc")))
         Next
+        DataGridView2.ClearSelection()
         PlaniGoster()
         Return 1
     End Function
