@@ -6,13 +6,14 @@ Public Class AccountingTests
         Return Format(d, "#,##0.00")
     End Function
 
-    ' A student and a teacher to work on (other areas register them).
+    ' A student and a teacher to work on (other areas register them), and receipt counters already in use.
     Private Sub Kisiler()
         Using b As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(Environment.CurrentDirectory, "VeriTabanlari", "Database3.sdf"))
             b.Open()
             Using k = b.CreateCommand()
                 k.CommandText = "INSERT INTO Ogrenciler (OgrenciNo, Adi, Soyadi, Sinifi) VALUES ('101', 'Ali', 'Kaya', '9A');" &
-                                "INSERT INTO Ogretmenler (OgretmenKodu, Adi, Soyadi, Bransi, VerdigiDers) VALUES ('T1', 'Ayse', 'Demir', 'Matematik', 0)"
+                                "INSERT INTO Ogretmenler (OgretmenKodu, Adi, Soyadi, Bransi, VerdigiDers) VALUES ('T1', 'Ayse', 'Demir', 'Matematik', 0);" &
+                                "UPDATE MuhMakbuzTakip SET Ogretmen = 7, Ogrenci = 41"
                 k.ExecuteNonQuery()
             End Using
         End Using
@@ -88,11 +89,11 @@ Public Class AccountingTests
                                               End Sub)
         Assert.Equal("00", Makbuz.OdenecekKurus)
         Assert.Equal(Ortam.Deger(2, "SELECT Bilgi FROM Bilgiler WHERE BilgiKodu = 1"), Makbuz.BilgilerDataGridView.Rows(0).Cells(1).Value)
-        Assert.Equal("1", Makbuz.MakbuzNo)
+        Assert.Equal("42", Makbuz.MakbuzNo)
         Assert.Equal({TL(150), TL(300)}, Ortam.Satirlar(3, "SELECT VadeTutari FROM TaksitPlanlari ORDER BY VadeTarihi").Rows.Cast(Of DataRow).Select(Function(r) r(0)).ToArray())
         Assert.Equal({TL(450), TL(450)}, Ortam.Satirlar(3, "SELECT ToplamOdeme, KalanBorc FROM TaksitKalanBorclar").Rows(0).ItemArray)
-        Assert.Equal(1L, Ortam.Deger(3, "SELECT MakbuzNo FROM TaksitOdemeleri WHERE OdemeTutari = '" & TL(450) & "' AND PesinKart = 'NAKIT'"))
-        Assert.Equal(1L, Ortam.Deger(3, "SELECT Ogrenci FROM MuhMakbuzTakip"))
+        Assert.Equal(42L, Ortam.Deger(3, "SELECT MakbuzNo FROM TaksitOdemeleri WHERE OdemeTutari = '" & TL(450) & "' AND PesinKart = 'NAKIT'"))
+        Assert.Equal({"7", "42"}, Ortam.Satirlar(3, "SELECT Ogretmen, Ogrenci FROM MuhMakbuzTakip").Rows(0).ItemArray.Select(Function(o) CStr(o)).ToArray())
         Assert.Equal(TL(450), h.Label14.Text)
         Assert.Equal(2, h.TaksitPlanlariDataGridView.Rows.Count)
     End Sub
@@ -196,9 +197,9 @@ Public Class AccountingTests
                                                                                Makbuz = CType(g, WindowsApplication1.Form53)
                                                                                g.Close()
                                                                            End Sub)
-        Assert.Equal({"T1", TL(250.5), "1", "Ayse Demir"}, Ortam.Satirlar(3, "SELECT OgretmenNo, OdemeTutari, MakbuzNo, OdemeyiAlan FROM MuhOgretmenOdeme").Rows(0).ItemArray.Select(Function(o) CStr(o)).ToArray())
-        Assert.Equal({"1", "0"}, Ortam.Satirlar(3, "SELECT Ogretmen, Ogrenci FROM MuhMakbuzTakip").Rows(0).ItemArray.Select(Function(o) CStr(o)).ToArray())
-        Assert.Equal({"250", "50", "1", "Ayse Demir", "Matematik"}, {Makbuz.OdenecekTutar, Makbuz.OdenecekKurus, Makbuz.MakbuzNo, Makbuz.AdiSoyadi, Makbuz.Bransi})
+        Assert.Equal({"T1", TL(250.5), "8", "Ayse Demir"}, Ortam.Satirlar(3, "SELECT OgretmenNo, OdemeTutari, MakbuzNo, OdemeyiAlan FROM MuhOgretmenOdeme").Rows(0).ItemArray.Select(Function(o) CStr(o)).ToArray())
+        Assert.Equal({"8", "41"}, Ortam.Satirlar(3, "SELECT Ogretmen, Ogrenci FROM MuhMakbuzTakip").Rows(0).ItemArray.Select(Function(o) CStr(o)).ToArray())
+        Assert.Equal({"250", "50", "8", "Ayse Demir", "Matematik"}, {Makbuz.OdenecekTutar, Makbuz.OdenecekKurus, Makbuz.MakbuzNo, Makbuz.AdiSoyadi, Makbuz.Bransi})
     End Sub
 
     <Fact>
