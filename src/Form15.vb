@@ -90,11 +90,12 @@ Public Class Form15
                     Dim W As Integer = Val(Trim(Form12.BilgilerDataGridView.Rows(3).Cells(1).Value)) / 4
                     Dim H As Integer = Val(Trim(Form12.BilgilerDataGridView.Rows(4).Cells(1).Value)) / 4
 
+                    ' The paths use / because the image file is opened by native code, which MONO_IOMAP does not map.
                     If Form5.GeciciMi = False Then
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\logo.bmp"), leftMargin, topMargin, W, H)
+                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp"), leftMargin, topMargin, W, H)
                     End If
                     If Form5.GeciciMi = True Then
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\Gecici.bmp"), leftMargin, topMargin, W, H)
+                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp"), leftMargin, topMargin, W, H)
                     End If
 
                     ' The name from grid rows 0 and 1 is drawn just to the right of the logo, one
@@ -296,6 +297,8 @@ Public Class Form15
         PrintDialog1.ShowHelp = True
         result = PrintDialog1.ShowDialog
         If (result = Windows.Forms.DialogResult.OK) Then
+            ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
+            PrintDocument1.PrintController = New StandardPrintController
             PrintDocument1.Print()
         End If
     End Sub
@@ -306,6 +309,8 @@ Public Class Form15
         Toplam = 0
         SiraTut = 0
         SayfaNo = 1
+        ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
+        PrintDocument1.PrintController = New StandardPrintController
         PrintDocument1.Print()
     End Sub
 

@@ -120,11 +120,12 @@ Public Class Form20
                     LLogoX = Val(Trim(Form19.BilgilerDataGridView.Rows(4).Cells(1).Value)) / 4
                     ' GeciciMi picks which bitmap from the Logo folder next to the current
                     ' directory is drawn.
+                    ' The paths use / because the image file is opened by native code, which MONO_IOMAP does not map.
                     If Form5.GeciciMi = False Then
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\logo.bmp"), leftMargin, topMargin, WLogoX, LLogoX)
+                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp"), leftMargin, topMargin, WLogoX, LLogoX)
                     End If
                     If Form5.GeciciMi = True Then
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\Gecici.bmp"), leftMargin, topMargin, WLogoX, LLogoX)
+                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp"), leftMargin, topMargin, WLogoX, LLogoX)
                     End If
                     ' Rows 0 and 1 of the info grid are joined and drawn 1 unit to the right of
                     ' the logo.
@@ -369,6 +370,8 @@ Public Class Form20
         PrintDialog1.ShowHelp = True
         result = PrintDialog1.ShowDialog()
         If result = Windows.Forms.DialogResult.OK Then
+            ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
             PrintDocument1.Print()
         End If
     End Sub
@@ -379,6 +382,8 @@ Public Class Form20
     Private Sub Label15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label15.Click
         SiraTut = 0
         SayfaNo = 1
+        ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
+        PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
         PrintDocument1.Print()
     End Sub
 

@@ -143,14 +143,15 @@ Public Class Form22
                     Dim Resim1GenisY As Integer = Val(Trim(Form21.BilgilerDataGridView.Rows(3).Cells(1).Value)) / 4
                     Dim Resim1UzunY As Integer = Val(Trim(Form21.BilgilerDataGridView.Rows(4).Cells(1).Value)) / 4
 
+                    ' The paths use / because the image file is opened by native code, which MONO_IOMAP does not map.
                     If Form5.GeciciMi = False Then
                         ' Form5.GeciciMi picks which bitmap is drawn from the Logo folder under
                         ' the current directory; the image is scaled into the quarter-size box at
                         ' the top-left corner of the margin.
-                        e.Graphics.DrawImage(Drawing.Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\logo.bmp"), SayfaSol, SayfaUst, Resim1GenisY, Resim1UzunY)
+                        e.Graphics.DrawImage(Drawing.Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp"), SayfaSol, SayfaUst, Resim1GenisY, Resim1UzunY)
                     End If
                     If Form5.GeciciMi = True Then
-                        e.Graphics.DrawImage(Drawing.Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\Gecici.bmp"), SayfaSol, SayfaUst, Resim1GenisY, Resim1UzunY)
+                        e.Graphics.DrawImage(Drawing.Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp"), SayfaSol, SayfaUst, Resim1GenisY, Resim1UzunY)
                     End If
 
 
@@ -433,6 +434,8 @@ Public Class Form22
 
         deger = PrintDialog1.ShowDialog()
         If deger = Windows.Forms.DialogResult.OK Then
+            ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
+            Me.PrintDocument1.PrintController = New StandardPrintController
             Me.PrintDocument1.Print()
         End If
 
@@ -446,6 +449,8 @@ Public Class Form22
 
         SiraTut = 0
         SayfaNo = 1
+        ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
+        Me.PrintDocument1.PrintController = New StandardPrintController
         Me.PrintDocument1.Print()
 
     End Sub

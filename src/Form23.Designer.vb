@@ -207,8 +207,8 @@ Partial Class Form23
         '
         Me.Basligimiz.AutoSize = True
         Me.Basligimiz.BackColor = System.Drawing.Color.Transparent
-        Me.Basligimiz.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Basligimiz.ForeColor = System.Drawing.Color.White
+        Me.Basligimiz.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Basligimiz.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
         Me.Basligimiz.Location = New System.Drawing.Point(46, 8)
         Me.Basligimiz.Text = "Ogrenci El Listesi"
         Me.Basligimiz.Name = "Basligimiz"

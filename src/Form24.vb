@@ -505,6 +505,8 @@ Public Class Form24
         PrintDialog1.ShowHelp = True
         Sonuc = PrintDialog1.ShowDialog()
         If (Sonuc = Windows.Forms.DialogResult.OK) Then
+            ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
             PrintDocument1.Print()
         End If
     End Sub
@@ -515,6 +517,8 @@ Public Class Form24
     Private Sub Label14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label14.Click
         SiraTut = 0
         SayfaNo = 1
+        ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
+        PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
         PrintDocument1.Print()
     End Sub
 

@@ -105,8 +105,8 @@ Public Class Form43
                 Try
                     Dim W As Integer = Val(Trim(Form42.BilgilerDataGridView.Rows(3).Cells(1).Value)) / 4
                     Dim H As Integer = Val(Trim(Form42.BilgilerDataGridView.Rows(4).Cells(1).Value)) / 4
-                    Dim LogoYolu As String = My.Computer.FileSystem.CurrentDirectory & "\Logo\logo.bmp"
-                    If Form5.GeciciMi = True Then LogoYolu = My.Computer.FileSystem.CurrentDirectory & "\Logo\Gecici.bmp"
+                    Dim LogoYolu As String = My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp"
+                    If Form5.GeciciMi = True Then LogoYolu = My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp"
                     Using Logo As Image = Image.FromFile(LogoYolu)
                         e.Graphics.DrawImage(Logo, SolKenar, UstKenar, W, H)
                     End Using
@@ -125,7 +125,7 @@ Public Class Form43
             Dim OgrNo As String = Trim(Form42.DataGridView1.Rows(BilgiSiraNo).Cells(3).Value)
             If Form42.CheckBox6.Checked = True Then
                 Try
-                    Using Foto As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Fotograflar\" & Trim(Form42.BilgilerDataGridView.Rows(5).Cells(1).Value) & OgrNo & ".bmp")
+                    Using Foto As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Fotograflar/" & Trim(Form42.BilgilerDataGridView.Rows(5).Cells(1).Value) & OgrNo & ".bmp")
                         e.Graphics.DrawImage(Foto, e.MarginBounds.Right - 90, UstKenar, 90, 110)
                     End Using
                     UstKenar = UstKenar + 56
@@ -233,6 +233,7 @@ Public Class Form43
         Sifirla()
         result = PrintDialog1.ShowDialog
         If (result = Windows.Forms.DialogResult.OK) Then
+            PrintDocument1.PrintController = New StandardPrintController
             PrintDocument1.Print()
         End If
     End Sub
@@ -242,6 +243,7 @@ Public Class Form43
     ''' </summary>
     Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
         Sifirla()
+        PrintDocument1.PrintController = New StandardPrintController
         PrintDocument1.Print()
     End Sub
 

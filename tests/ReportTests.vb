@@ -36,11 +36,15 @@ Public Class ReportTests
         Return String.Join("|", Grid.Rows(Satir).Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value & "")))
     End Function
 
-    ' Clicks the preview's print label with a preview controller in place and returns the pages drawn.
+    ' Clicks the preview's print label and returns the pages it drew. The label puts the printer's
+    ' controller on the document; a preview controller takes its place at BeginPrint (Mono reads the
+    ' controller after that event), so the pages are counted instead of sent to the printer.
     Private Function Sayfalar(ByVal Belge As PrintDocument, ByVal Yazdir As Control) As Integer
         Dim Denetci As New PreviewPrintController
-        Belge.PrintController = Denetci
+        Dim Degistir As PrintEventHandler = Sub() Belge.PrintController = Denetci
+        AddHandler Belge.BeginPrint, Degistir
         Ortam.Tikla(Yazdir)
+        RemoveHandler Belge.BeginPrint, Degistir
         Return Denetci.GetPreviewPageInfo().Length
     End Function
 
