@@ -15,7 +15,7 @@ Partial Public Class Form55
     ''' array and writes it to that teacher's lesson record, creating the teacher first when no
     ''' match is found by name.
     ''' </summary>
-    Private Sub Label1_Click(sender As Object, e As EventArgs)
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
         ' Stops before Excel is started, so nothing needs closing on this path.
         If Len(TextBox1.Text) = 0 Then
             MsgBox("          Ogretmenlerinizin Programlarinin Kayitli Oldugu Kasif Programi Excel Dosyasini Secmemissiniz. Lutfen Once Yukaridaki Gozat Butonuna Basarak Excel Dosyanizi Bulun.", vbOKOnly, "Dosya Secilmemis")

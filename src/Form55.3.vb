@@ -3,7 +3,7 @@ Partial Public Class Form55
 
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
 
-    Private Sub Label4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label4_Click(sender As System.Object, e As System.EventArgs) Handles Label4.Click
         ' Users whose trimmed name is not Yonetici need permission 33. After Form5.YetkiBul(33),
         ' an empty YetkilerDataGridView is read as lacking it, so a warning is shown and the file
         ' dialog never opens.
@@ -28,7 +28,7 @@ Partial Public Class Form55
         End If
     End Sub
 
-    Private Sub Label11_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label11_Click(sender As System.Object, e As System.EventArgs) Handles Label11.Click
         Try
             ' Any failure to launch the video is ignored, so the user sees no message.
             System.Diagnostics.Process.Start("www.evrivex.com/videolar/2_kasiften_veri_alma.mp4")
