@@ -85,6 +85,7 @@ Partial Class Form6
     Friend WithEvents Label215 As System.Windows.Forms.Label
     Friend WithEvents Label216 As System.Windows.Forms.Label
     Friend WithEvents Label239 As System.Windows.Forms.Label
+    Friend WithEvents Label279 As System.Windows.Forms.Label
     Friend WithEvents Label208 As System.Windows.Forms.Label
     Friend WithEvents PictureBox71 As System.Windows.Forms.PictureBox
     Friend WithEvents DataGridViewImageColumn1 As System.Windows.Forms.DataGridViewImageColumn
@@ -363,6 +364,7 @@ Partial Class Form6
         Me.Label215 = New System.Windows.Forms.Label()
         Me.Label216 = New System.Windows.Forms.Label()
         Me.Label239 = New System.Windows.Forms.Label()
+        Me.Label279 = New System.Windows.Forms.Label()
         Me.Label208 = New System.Windows.Forms.Label()
         Me.PictureBox71 = New System.Windows.Forms.PictureBox()
         Me.DataGridView2 = New System.Windows.Forms.DataGridView()
@@ -1275,6 +1277,7 @@ Partial Class Form6
         Me.TabPage1.Controls.Add(Me.Label215)
         Me.TabPage1.Controls.Add(Me.Label216)
         Me.TabPage1.Controls.Add(Me.Label239)
+        Me.TabPage1.Controls.Add(Me.Label279)
         Me.TabPage1.Controls.Add(Me.Label208)
         Me.TabPage1.Controls.Add(Me.PictureBox71)
         Me.TabPage1.Controls.Add(Me.DataGridView2)
@@ -2438,6 +2441,18 @@ Partial Class Form6
         Me.Label239.Name = "Label239"
         Me.Label239.Size = New System.Drawing.Size(150, 24)
         Me.Label239.Text = "Yardim Videosu"
+        '
+        'Label279 (Excel'den ogrenci alma, Form35)
+        '
+        Me.Label279.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label279.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label279.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label279.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label279.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Label279.Location = New System.Drawing.Point(504, 492)
+        Me.Label279.Name = "Label279"
+        Me.Label279.Size = New System.Drawing.Size(150, 24)
+        Me.Label279.Text = "Excel'den Ogrenci Al"
         '
         'Label208
         '

@@ -182,6 +182,10 @@ Partial Public Class Form6
         End Try
     End Sub
 
+    Private Sub Label279_Click(sender As Object, e As EventArgs) Handles Label279.Click
+        Form35.ShowDialog()
+    End Sub
+
 End Class
 
 'Mono raises a tab page's Enter on every focus move inside the page; .NET raises it only when the
