@@ -7,9 +7,9 @@ Public Class Form113
     Dim Surum As String
     Dim HardDiskNo As String
     Dim Kaynak_Yolu As String = My.Computer.FileSystem.CurrentDirectory & "\"
-    Dim Hedef_Yolu As String = "http://backup.example/yukle_etut.php"
-    Dim Eski_Yedek_Bul_Adres As String = "http://backup.example/yedek_al_etut.php"
-    Dim Yedekler_Adres As String = "http://backup.example/yedekler/etut/"
+    Dim Hedef_Yolu As String = My.Settings.YedekSunucusu & "yukle_etut.php"
+    Dim Eski_Yedek_Bul_Adres As String = My.Settings.YedekSunucusu & "yedek_al_etut.php"
+    Dim Yedekler_Adres As String = My.Settings.YedekSunucusu & "yedekler/etut/"
     Declare Sub SetLicenseKey Lib "GetDiskSerial.dll" (ByVal RegCode As String)
     Declare Function GetSerialNumber Lib "GetDiskSerial.dll" (ByVal DriveIndex As Byte) As String
     Public Function BEKLE()
@@ -194,7 +194,7 @@ Public Class Form113
                 Exit Sub
             End Try
             ZipFile.CreateFromDirectory(Kaynak_Yolu + "blttampon\", Tampon_Yol_Zip)
-            My.Computer.Network.UploadFile(Tampon_Yol_Zip, Hedef_Yolu, "", "", True, 1000)
+            My.Computer.Network.UploadFile(Tampon_Yol_Zip, Hedef_Yolu, "", "", False, 1000) ' no progress dialog: under Mono it throws
             Tamponlari_Temizle()
             MsgBox("Yedeginiz Buluta Basariyla Yuklenmistir.!")
             Me.Dispose()

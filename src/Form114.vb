@@ -14,10 +14,10 @@ Public Class Form114
 
     Private Kaynak_Yolu As String = My.Computer.FileSystem.CurrentDirectory & "\"
 
-    Private Hedef_Yolu As String = "http://data.backup-service.example/yukle_etut.php"
-    Dim Eski_Yedek_Bul_Adres As String = "http://data.backup-service.example/yedek_al_etut.php"
+    Private Hedef_Yolu As String = My.Settings.GeriYuklemeSunucusu & "yukle_etut.php"
+    Dim Eski_Yedek_Bul_Adres As String = My.Settings.GeriYuklemeSunucusu & "yedek_al_etut.php"
 
-    Private Yedekler_Adres As String = "http://data.backup-service.example/yedekler/etut/"
+    Private Yedekler_Adres As String = My.Settings.GeriYuklemeSunucusu & "yedekler/etut/"
 
     Public Function BEKLE()
         Me.WebBrowser1.Tag = "Loading"
@@ -180,6 +180,7 @@ Public Class Form114
                 Dim saat As String = ""
                 For i = 0 To Dosyalar.Length - 1
                     If Dosyalar(i).Length > 0 Then
+                        saat = ""
                         s = Split(Dosyalar(i), ".")
                         Isim = s(0)
                         If Isim.Contains("Ä") Then
@@ -226,7 +227,7 @@ Public Class Form114
 
         Tamponlari_Temizle()
 
-        My.Computer.Network.DownloadFile(Yedekler_Adres & YedekPath, Kaynak_Yolu & "blttampon\dvc.zip", "", "", True, 1000, True)
+        My.Computer.Network.DownloadFile(Yedekler_Adres & YedekPath, Kaynak_Yolu & "blttampon\dvc.zip", "", "", False, 1000, True) ' no progress dialog: under Mono it throws
         Dim zip_yol As String = Kaynak_Yolu & "blttampon\dvc.zip"
         Dim zipTO As String = Kaynak_Yolu & "blttampon2"
         ZipFile.ExtractToDirectory(zip_yol, zipTO)
@@ -240,7 +241,7 @@ Public Class Form114
         For Each foundFile2 As String In My.Computer.FileSystem.GetFiles(Kaynak_Yolu & "blttampon2")
             Dosya_Yolu = foundFile2
             Dosya_Yolu1 = Dosya_Yolu
-            Sure = Split(Dosya_Yolu1, "~")
+            Sure = Split(IO.Path.GetFileName(Dosya_Yolu1), "~")
             If Sure(2) = "Database1.sdf" Then
                 Yeni_Etut_Dosya_Yolu1 = Dosya_Yolu
             End If

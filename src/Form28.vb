@@ -28,7 +28,7 @@ Public Class Form28
 
     ' A code that stays the same on this machine: the system's machine id, else the machine name.
     Private Function MakineKodu() As String
-        If IO.File.Exists("/etc/machine-id") Then Return Trim(IO.File.ReadAllText("/etc/machine-id"))
+        If IO.File.Exists("/etc/machine-id") Then Return IO.File.ReadAllText("/etc/machine-id").Trim()
         Return Environment.MachineName
     End Function
 End Class

@@ -91,6 +91,24 @@ Namespace My
                 Return CType(Me("LisansSayfasi"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://backup.example/")>  _
+        Public ReadOnly Property YedekSunucusu() As String
+            Get
+                Return CType(Me("YedekSunucusu"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://data.backup-service.example/")>  _
+        Public ReadOnly Property GeriYuklemeSunucusu() As String
+            Get
+                Return CType(Me("GeriYuklemeSunucusu"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

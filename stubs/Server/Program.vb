@@ -103,7 +103,7 @@ Public Module Program
         Log(Now.ToString("s") & " " & I.Yontem & " " & Baglam.Request.RawUrl & " [" & Tur & "]" &
             If(Baglam.Request.Headers("SOAPAction") IsNot Nothing, " SOAPAction: " & Baglam.Request.Headers("SOAPAction"), ""))
         If I.Govde.Length > 0 Then
-            If Tur.Contains("json") OrElse Tur.Contains("xml") OrElse Tur.Contains("text") OrElse Tur.Contains("form") Then
+            If Tur.Contains("json") OrElse Tur.Contains("xml") OrElse Tur.Contains("text") OrElse (Tur.Contains("form") AndAlso Not Tur.StartsWith("multipart")) Then
                 Log("  > " & I.Metin)
             Else
                 Log("  > (" & I.Govde.Length & " bytes)")
