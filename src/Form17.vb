@@ -57,6 +57,7 @@ Public Class Form17
 
     Dim DerslerTableAdapter As New Database3DataSetTableAdapters.DerslerTableAdapter
     Dim GrupDersOgretmenTableAdapter As New Database3DataSetTableAdapters.GrupDersOgretmenTableAdapter
+    Dim GrupDersTableAdapter As New Database3DataSetTableAdapters.GrupDersTableAdapter
     Dim OgretmenlerTableAdapter As New Database3DataSetTableAdapters.OgretmenlerTableAdapter
 
     '#### FORM YUKLENIRKEN YAPILACAKLAR ####
@@ -80,6 +81,7 @@ Public Class Form17
     Function Listele()
         Dim Dersler As New Database3DataSet.DerslerDataTable
         Dim GrupDersler As New Database3DataSet.GrupDersOgretmenDataTable
+        Dim GrupOgrencileri As New Database3DataSet.GrupDersDataTable
         Dim Liste As New DataTable
         DataGridView2.Rows.Clear()
         If DataGridView1.CurrentRow Is Nothing Then Return 1
@@ -92,7 +94,11 @@ Public Class Form17
         Next
         GrupDersOgretmenTableAdapter.IkiTarihArasiOgretmenDersleri(GrupDersler, DateTimePicker1.Value.Date, DateTimePicker2.Value.Date, Kodu)
         For Each Ders As DataRow In GrupDersler.Rows
-            Liste.Rows.Add(Ders("Tarih"), Val(Ders("DersNo") & ""), Trim(Ders("Saat") & ""), Trim(Ders("GrupAdi") & ""), Trim(Ders("DersAdi") & ""), Trim(Ders("Konu") & ""), "")
+            ' The room of a group lesson is kept on its students' GrupDers rows.
+            Dim Derslik As String = ""
+            GrupDersTableAdapter.DersKodunaGoreBul(GrupOgrencileri, Trim(Ders("DersKodu") & ""))
+            If GrupOgrencileri.Rows.Count > 0 Then Derslik = Trim(GrupOgrencileri.Rows(0)("derslik") & "")
+            Liste.Rows.Add(Ders("Tarih"), Val(Ders("DersNo") & ""), Trim(Ders("Saat") & ""), Trim(Ders("GrupAdi") & ""), Trim(Ders("DersAdi") & ""), Trim(Ders("Konu") & ""), Derslik)
         Next
         For Each Satir As DataRow In Liste.Select("", "Tarih, DersNo")
             DataGridView2.Rows.Add(CDate(Satir("Tarih")).ToShortDateString, Satir("Saat"), Satir("Ogrenci"), Satir("Ders"), Satir("Konu"), Satir("Derslik"))

@@ -68,6 +68,7 @@ Public Class Form51
         For Each Ogrenci As DataRow In Ogrenciler.Select("", "Sinifi, Adi, Soyadi")
             DataGridView1.Rows.Add(Trim(Ogrenci("Sinifi") & ""), Trim(Ogrenci("Adi") & ""), Trim(Ogrenci("Soyadi") & ""), Trim(Ogrenci("OgrenciNo") & ""))
         Next
+        RaporlariListele()
     End Sub
 
     ''' <summary>

@@ -144,7 +144,7 @@ Public Class ReportTests
         f17.Show() : Aralik(f17.DateTimePicker1, f17.DateTimePicker2)
         Assert.Equal("Mehmet", f17.DataGridView1.CurrentRow.Cells(1).Value)
         Assert.Equal(2, f17.DataGridView2.Rows.Count)
-        Assert.Equal("Grup A", f17.DataGridView2.Rows(1).Cells(2).Value)
+        Assert.Equal("Grup A|Fizik|Optik|D3", String.Join("|", f17.DataGridView2.Rows(1).Cells(2).Value, f17.DataGridView2.Rows(1).Cells(3).Value, f17.DataGridView2.Rows(1).Cells(4).Value, f17.DataGridView2.Rows(1).Cells(5).Value))
         f70.Show() : Aralik(f70.DateTimePicker1, f70.DateTimePicker2)
         Assert.Equal("AYSE KAYA|Matematik|2|1", Hucreler(f70.DataGridView1, 0))
         Assert.Equal("MEHMET DEMIR|Fizik|1|0", Hucreler(f70.DataGridView1, 1))
