@@ -98,15 +98,16 @@ Partial Class Form35
         'Baslik_Orta
         '
         Me.Baslik_Orta.Image = My.Resources.Resources.PencereUstOrta
-        Me.Baslik_Orta.Location = New System.Drawing.Point(43, 4)
-        Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.Baslik_Orta.Location = New System.Drawing.Point(42, 2)
+        Me.Baslik_Orta.Size = New System.Drawing.Size(415, 31)
         Me.Baslik_Orta.TabStop = False
         Me.Baslik_Orta.Name = "Baslik_Orta"
         '
         'Baslik_Sag
         '
         Me.Baslik_Sag.Image = My.Resources.Resources.PencereUstSag
-        Me.Baslik_Sag.Location = New System.Drawing.Point(132, 4)
+        Me.Baslik_Sag.Location = New System.Drawing.Point(457, 2)
         Me.Baslik_Sag.Size = New System.Drawing.Size(101, 31)
         Me.Baslik_Sag.TabStop = False
         Me.Baslik_Sag.Name = "Baslik_Sag"
@@ -114,7 +115,7 @@ Partial Class Form35
         'Baslik_Sol
         '
         Me.Baslik_Sol.Image = My.Resources.Resources.PencereUstSolmsvr
-        Me.Baslik_Sol.Location = New System.Drawing.Point(3, 4)
+        Me.Baslik_Sol.Location = New System.Drawing.Point(2, 2)
         Me.Baslik_Sol.Size = New System.Drawing.Size(40, 44)
         Me.Baslik_Sol.TabStop = False
         Me.Baslik_Sol.Name = "Baslik_Sol"
@@ -396,7 +397,8 @@ Partial Class Form35
         '
         'Form35
         '
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(560, 400)
         Me.Controls.Add(Me.Zaman)
