@@ -155,7 +155,7 @@ Public Class Form20
             ' date format; then 30 units are left below it.
             e.Graphics.DrawString(CDate(Form19.DateTimePicker1.Text) & " - " & CDate(Form19.DateTimePicker2.Text) & " TARIHLERI ARASI GENEL DERS LISTESI (OGRETMEN BAZLI)", fntSayi, BrushSiyah, leftMargin, topMargin)
             topMargin = topMargin + 30
-            ' EskiTarih is cleared, so the first row's date differs from it, so the loop flips this to
+            ' EskiTarih is cleared, so the first row's date differs from it and the loop flips this to
             ' White. The first date group is therefore white and the next one silver.
             FonRenk = Brushes.Silver
             FonRenkSirasi = 1
