@@ -506,7 +506,7 @@ Partial Class Form4
         Me.Label14.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Label14.Location = New System.Drawing.Point(62, 275)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(109, 15)
+        Me.Label14.Size = New System.Drawing.Size(109, 17)
         Me.Label14.TabIndex = 63
         Me.Label14.Text = "Yoklama"
         '
@@ -573,7 +573,7 @@ Partial Class Form4
         Me.Label13.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Label13.Location = New System.Drawing.Point(172, 275)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(109, 15)
+        Me.Label13.Size = New System.Drawing.Size(109, 17)
         Me.Label13.TabIndex = 64
         Me.Label13.Text = "Adi"
         '
@@ -584,7 +584,7 @@ Partial Class Form4
         Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Label15.Location = New System.Drawing.Point(282, 275)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(109, 15)
+        Me.Label15.Size = New System.Drawing.Size(109, 17)
         Me.Label15.TabIndex = 65
         Me.Label15.Text = "Soyadi"
         '
@@ -595,7 +595,7 @@ Partial Class Form4
         Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Label16.Location = New System.Drawing.Point(392, 275)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(99, 15)
+        Me.Label16.Size = New System.Drawing.Size(99, 17)
         Me.Label16.TabIndex = 66
         Me.Label16.Text = "Numarasi"
         '
@@ -1322,7 +1322,7 @@ Partial Class Form4
         'Form4
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(1250, 710)
         Me.Controls.Add(Me.PictureBox1)
