@@ -98,7 +98,7 @@ Public Class MainPageTests
     End Sub
 
     <Fact>
-    Public Sub GirisYetkisizKullaniciyiReddederYetkiliyiVeYoneticiyiAcar()
+    Public Sub GirisYetkisizKullaniciyiReddederYetkiliyiAcar()
         Ortam.Yeni()
         Yaz(2, "INSERT INTO Kullanicilar VALUES ('Ayse', 'gizli')")
         Dim f5 = Giris("Ayse", "gizli")
