@@ -85,6 +85,10 @@ Public Class Form35
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
+        ' Under Mono a number typed into a box reaches its Value only with Enter; take what the boxes show.
+        For Each Kutu As NumericUpDown In {NumericUpDown1, NumericUpDown2, NumericUpDown4, NumericUpDown5, NumericUpDown6, NumericUpDown9, NumericUpDown10, NumericUpDown11, NumericUpDown8, NumericUpDown7, NumericUpDown3}
+            If IsNumeric(Kutu.Text) Then Kutu.Value = Math.Min(Math.Max(CDec(Kutu.Text), Kutu.Minimum), Kutu.Maximum)
+        Next
         If Len(TextBox1.Text) = 0 Then
             MsgBox("          Ogrencilerinizin Kayitli Oldugu Excel Dosyasini Secmemissiniz. Lutfen Once Gozat Butonuna Basarak Excel Dosyanizi Bulun.", vbOKOnly, "Dosya Secilmemis")
             Exit Sub

@@ -741,6 +741,7 @@ Partial Class Form36
         'PictureBox15
         '
         Me.PictureBox15.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox15.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox15.Location = New System.Drawing.Point(71, 61)
         Me.PictureBox15.Name = "PictureBox15"
         Me.PictureBox15.Size = New System.Drawing.Size(506, 21)
@@ -895,6 +896,7 @@ Partial Class Form36
         'PictureBox19
         '
         Me.PictureBox19.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox19.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox19.Location = New System.Drawing.Point(644, 61)
         Me.PictureBox19.Name = "PictureBox19"
         Me.PictureBox19.Size = New System.Drawing.Size(326, 21)
@@ -934,6 +936,7 @@ Partial Class Form36
         'PictureBox8
         '
         Me.PictureBox8.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox8.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox8.Location = New System.Drawing.Point(644, 306)
         Me.PictureBox8.Name = "PictureBox8"
         Me.PictureBox8.Size = New System.Drawing.Size(326, 21)
