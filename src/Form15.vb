@@ -298,7 +298,7 @@ Public Class Form15
         result = PrintDialog1.ShowDialog
         If (result = Windows.Forms.DialogResult.OK) Then
             ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
-            PrintDocument1.PrintController = New StandardPrintController
+            PrintDocument1.PrintController = New YaziciDenetleyici
             PrintDocument1.Print()
         End If
     End Sub
@@ -310,7 +310,7 @@ Public Class Form15
         SiraTut = 0
         SayfaNo = 1
         ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
-        PrintDocument1.PrintController = New StandardPrintController
+        PrintDocument1.PrintController = New YaziciDenetleyici
         PrintDocument1.Print()
     End Sub
 

@@ -371,7 +371,7 @@ Public Class Form20
         result = PrintDialog1.ShowDialog()
         If result = Windows.Forms.DialogResult.OK Then
             ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
-            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
+            PrintDocument1.PrintController = New YaziciDenetleyici
             PrintDocument1.Print()
         End If
     End Sub
@@ -383,7 +383,7 @@ Public Class Form20
         SiraTut = 0
         SayfaNo = 1
         ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
-        PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
+        PrintDocument1.PrintController = New YaziciDenetleyici
         PrintDocument1.Print()
     End Sub
 

@@ -435,7 +435,7 @@ Public Class Form22
         deger = PrintDialog1.ShowDialog()
         If deger = Windows.Forms.DialogResult.OK Then
             ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
-            Me.PrintDocument1.PrintController = New StandardPrintController
+            Me.PrintDocument1.PrintController = New YaziciDenetleyici
             Me.PrintDocument1.Print()
         End If
 
@@ -450,7 +450,7 @@ Public Class Form22
         SiraTut = 0
         SayfaNo = 1
         ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
-        Me.PrintDocument1.PrintController = New StandardPrintController
+        Me.PrintDocument1.PrintController = New YaziciDenetleyici
         Me.PrintDocument1.Print()
 
     End Sub

@@ -506,7 +506,7 @@ Public Class Form24
         Sonuc = PrintDialog1.ShowDialog()
         If (Sonuc = Windows.Forms.DialogResult.OK) Then
             ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
-            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
+            PrintDocument1.PrintController = New YaziciDenetleyici
             PrintDocument1.Print()
         End If
     End Sub
@@ -518,7 +518,7 @@ Public Class Form24
         SiraTut = 0
         SayfaNo = 1
         ' Mono's preview control leaves its own controller on the document; the printer's is put back first.
-        PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
+        PrintDocument1.PrintController = New YaziciDenetleyici
         PrintDocument1.Print()
     End Sub
 

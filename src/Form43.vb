@@ -233,7 +233,7 @@ Public Class Form43
         Sifirla()
         result = PrintDialog1.ShowDialog
         If (result = Windows.Forms.DialogResult.OK) Then
-            PrintDocument1.PrintController = New StandardPrintController
+            PrintDocument1.PrintController = New YaziciDenetleyici
             PrintDocument1.Print()
         End If
     End Sub
@@ -243,7 +243,7 @@ Public Class Form43
     ''' </summary>
     Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
         Sifirla()
-        PrintDocument1.PrintController = New StandardPrintController
+        PrintDocument1.PrintController = New YaziciDenetleyici
         PrintDocument1.Print()
     End Sub
 

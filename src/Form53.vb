@@ -412,7 +412,7 @@ Public Class Form53
             answer = PrintDialog1.ShowDialog()
             If answer = Windows.Forms.DialogResult.OK Then
                 ' Mono: once the preview has drawn the document, its Print goes to the preview; this sends it to the printer.
-                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController()
+                PrintDocument1.PrintController = New YaziciDenetleyici
                 PrintDocument1.Print()
             End If
         End If

@@ -615,7 +615,7 @@ Public Class Form68
         If resultat = Windows.Forms.DialogResult.OK Then
             ' Runs the PrintPage sequence on the chosen printer, starting from note 1.
             ' Mono: once the preview has drawn the document, its Print goes to the preview; this sends it to the printer.
-            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController()
+            PrintDocument1.PrintController = New YaziciDenetleyici
             PrintDocument1.Print()
         End If
     End Sub

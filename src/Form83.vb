@@ -173,7 +173,7 @@ Public Class Form83
         End If
         SiraTut = 0
         SayfaNo = 1
-        PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
+        PrintDocument1.PrintController = New YaziciDenetleyici
         PrintDocument1.Print()
     End Sub
 End Class
