@@ -252,7 +252,7 @@ Public Class Form102
         Next
         If MsgBox("          " & GrupAdi() & " Grubuna " & Format(Tarih, "Short Date") & " Gunu Saat " & Saat & " Icin " & OgrtAd & " " & OgrtSoyad & " Ile " & DersAdi & " Grup Dersi Yazilacaktir. Onayliyor musunuz?", MsgBoxStyle.YesNo, "Grup Ders Yazma Onayi") = MsgBoxResult.No Then Return 0
 
-        Dim DersKodu As String = Format(Now, "ddMMyyHHmmss")
+        Dim DersKodu As String = Format(Now, "ddMMyyHHmmssfff")
         Dim Zaman As String = Format(Now, "HH:mm")
         Dim OgrtUcret As Decimal = Val(Trim(TextBox1.Text))
         For Each Ogr In Ogrenciler

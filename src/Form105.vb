@@ -111,7 +111,7 @@ Public Class Form105
                 Exit Sub
             End If
         Next
-        Dim Kod As String = "G" & Format(Now, "ddMMyyHHmmss")
+        Dim Kod As String = "G" & Format(Now, "ddMMyyHHmmssfff")
         GruplarTableAdapter1.Insert(Trim(TextBox1.Text), Kod)
         GruplariDoldur(Kod)
     End Sub
