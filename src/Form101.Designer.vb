@@ -66,6 +66,7 @@ Partial Class Form101
         Me.Baslik_Orta.TabStop = False
         Me.Baslik_Orta.Name = "Baslik_Orta"
         Me.Baslik_Orta.TabIndex = 302
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         '
         'Baslik_Sag
         '

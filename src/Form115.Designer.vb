@@ -308,6 +308,7 @@ Partial Class Form115
         'Baslik_Orta
         '
         Me.Baslik_Orta.Image = My.Resources.Resources.PencereUstOrta
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Baslik_Orta.Location = New System.Drawing.Point(52, 12)
         Me.Baslik_Orta.Name = "Baslik_Orta"
         Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
