@@ -96,20 +96,31 @@ Friend Module Ortam
         Dim Bilinen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim Zamanlayici As New Timer With {.Interval = 150}
         Dim Hata As Exception = Nothing
+        ' A window is answered one tick after it is first seen, once its own modal loop runs (under
+        ' Mono a close that comes before can be lost); one closed by default is closed again while it
+        ' stays open.
+        Dim Ilk As New HashSet(Of Form)
+        Dim Kapanacak As New List(Of Form)
         AddHandler Zamanlayici.Tick,
             Sub()
+                For Each f As Form In Kapanacak.ToList()
+                    If f.IsDisposed OrElse Not f.Visible Then Kapanacak.Remove(f) Else Kapat(f)
+                Next
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     If Bilinen.Contains(f) OrElse Not f.Visible OrElse Not f.Modal Then Continue For
+                    If Ilk.Add(f) Then Continue For
                     Bilinen.Add(f)
                     Gorulen.Add(f.Text & "|" & MesajMetni(f))
                     Try
                         If Sira.Count > 0 Then
                             Sira.Dequeue()(f)
                         Else
+                            Kapanacak.Add(f)
                             Kapat(f)
                         End If
                     Catch ex As Exception
                         If Hata Is Nothing Then Hata = ex
+                        Kapanacak.Add(f)
                         Kapat(f)
                     End Try
                 Next
