@@ -10,6 +10,8 @@ adres() { sed -i "/<setting name=\"$1\"/,/<\/value>/ s#<value>.*</value>#<value>
 adres SmsApiAdresi "http://127.0.0.1:$PORT/json/syncreply/"
 adres WindowsApplication1_com_vatansms_panel_OztekSmsWebService "http://127.0.0.1:$PORT/webservis/service.php"
 adres LisansSayfasi "http://127.0.0.1:$PORT/lisans"
+adres YedekSunucusu "http://127.0.0.1:$PORT/"
+adres GeriYuklemeSunucusu "http://127.0.0.1:$PORT/"
 mono Server.exe "$PORT" server.log &
 SUNUCU=$!
 trap 'kill $SUNUCU 2>/dev/null' EXIT
