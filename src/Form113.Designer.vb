@@ -78,6 +78,7 @@ Partial Class Form113
         Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
         Me.Baslik_Orta.TabIndex = 208
         Me.Baslik_Orta.TabStop = False
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         '
         'Baslik_Sag
         '

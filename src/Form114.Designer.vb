@@ -87,6 +87,7 @@ Partial Class Form114
         Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
         Me.Baslik_Orta.TabIndex = 213
         Me.Baslik_Orta.TabStop = False
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         '
         'Baslik_Sag
         '
