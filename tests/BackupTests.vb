@@ -137,11 +137,12 @@ Public Class BackupTests
     Public Sub Form114SecilenYedegiGeriYukler()
         Hazirla()
         Dim Klasor = Environment.CurrentDirectory & "~kopya"
-        For Each Dosya In Directory.GetFiles(Environment.CurrentDirectory, "*", SearchOption.AllDirectories)
-            Directory.CreateDirectory(Path.GetDirectoryName(Dosya.Replace(Environment.CurrentDirectory, Klasor)))
+        For Each Alt In Directory.GetDirectories(Environment.CurrentDirectory)
+            Directory.CreateDirectory(Alt.Replace(Environment.CurrentDirectory, Klasor))
+        Next
+        For Each Dosya In Directory.GetFiles(Path.Combine(Environment.CurrentDirectory, "VeriTabanlari"))
             File.Copy(Dosya, Dosya.Replace(Environment.CurrentDirectory, Klasor))
         Next
-        Directory.CreateDirectory(Path.Combine(Klasor, "blttampon2"))
         Environment.CurrentDirectory = Klasor
         AppDomain.CurrentDomain.SetData("DataDirectory", Klasor)
         Yaz(3, "INSERT INTO Ogrenciler (OgrenciNo, Adi, Soyadi, Sinifi) VALUES ('901', 'Ali', 'Yedek', '9A')")
