@@ -122,11 +122,11 @@ Namespace Mono.WebKit
                 If o.TagName <> "input" AndAlso o.TagName <> "button" Then Continue For
                 Alanlar.Add(Uri.EscapeDataString(o.GetAttribute("name")) & "=" & Uri.EscapeDataString(o.GetAttribute("value")))
             Next
-            Dim Hedef = New Uri(New Uri(Adres), Form.GetAttribute("action")).ToString()
+            Dim Eylem = New Uri(New Uri(Adres), Form.GetAttribute("action")).ToString()
             If Form.GetAttribute("method").ToLowerInvariant() = "post" Then
-                Motor.Yukle(Hedef, String.Join("&", Alanlar))
+                Motor.Yukle(Eylem, String.Join("&", Alanlar))
             Else
-                Motor.Yukle(Hedef.Split("?"c)(0) & "?" & String.Join("&", Alanlar))
+                Motor.Yukle(Eylem.Split("?"c)(0) & "?" & String.Join("&", Alanlar))
             End If
         End Sub
 
