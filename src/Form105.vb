@@ -135,7 +135,7 @@ Public Class Form105
                 Exit Sub
             End If
         Next
-        GrupAtamaTableAdapter1.Insert(No, Trim(DataGridView1.CurrentRow.Cells(1).Value), Trim(DataGridView1.CurrentRow.Cells(2).Value), Trim(TextBox1.Text), GrupKodu())
+        GrupAtamaTableAdapter1.Insert(No, Trim(DataGridView1.CurrentRow.Cells(1).Value), Trim(DataGridView1.CurrentRow.Cells(2).Value), Trim(Mid(ComboBox1.Text, Len(GrupKodu()) + 4)), GrupKodu())
         UyeleriDoldur()
     End Sub
 

@@ -208,12 +208,14 @@ Public Class LessonTests
         Assert.Equal(TL(90), Ortam.Deger(3, "SELECT Alacagi FROM MuhDersOgretmen"))
     End Sub
 
-    ' Group "Grup A" with 101 and 102 made on Form105, and Form102 on next week with it and teacher T1.
+    ' Group "Grup A" with 101 and 102 made on Form105 (a name typed but not saved is not theirs),
+    ' and Form102 on next week with it and teacher T1.
     Private Shared Function Grup() As WindowsApplication1.Form102
         Dim g = Ortam.Forms.Form105
         g.Show()
         g.TextBox1.Text = "Grup A"
         Ortam.Tikla(g.Label1)
+        g.TextBox1.Text = "Grup B"
         For Each Satir In {0, 1}
             g.DataGridView1.CurrentCell = g.DataGridView1(0, Satir)
             Ortam.Tikla(g.Label3)
