@@ -83,6 +83,7 @@ Public Class Form51
         For Each Rapor As DataRow In Raporlar.Rows
             DataGridView2.Rows.Add(Microsoft.VisualBasic.Left(Rapor("Tarihi") & "", 10), Trim(Rapor("BaslangicSaat") & "") & " - " & Trim(Rapor("BitisSaat") & ""), Trim(Rapor("OgretmenAdi") & "") & " " & Trim(Rapor("OgretmenSoyadi") & ""), Trim(Rapor("Bransi") & ""), Trim(Rapor("KonuDusunce") & ""), Trim(Rapor("Odev") & ""))
         Next
+        DataGridView2.CurrentCell = Nothing
         TextBox1.Text = "" : TextBox2.Text = "" : TextBox3.Text = "" : TextBox4.Text = ""
         Return 1
     End Function

@@ -74,6 +74,8 @@ Public Class Form82
         For Each Ogretmen As DataRow In Ogretmenler.Select("", "Bransi, Adi, Soyadi")
             DataGridView2.Rows.Add(Trim(Ogretmen("Bransi") & ""), Trim(Ogretmen("Adi") & ""), Trim(Ogretmen("Soyadi") & ""), Trim(Ogretmen("OgretmenKodu") & ""))
         Next
+        DataGridView1.CurrentCell = Nothing
+        DataGridView2.CurrentCell = Nothing
         DateTimePicker1.Value = Today
     End Sub
 

@@ -193,6 +193,10 @@ Public Class ReportTests
         DersleriKur()
         Dim f82 = Ortam.Forms.Form82
         f82.Show()
+        ' Nothing is picked when the screen opens, so an empty choice is refused (Form51's update too).
+        Ortam.Calistir(Sub() Ortam.Tikla(f82.Label8))
+        Assert.StartsWith("Secim Yapilmadi|", Ortam.Gorulen.Last())
+        Assert.Equal(0L, Ortam.Deger(3, "SELECT COUNT(*) FROM DanismanRapor"))
         f82.DataGridView1.CurrentCell = f82.DataGridView1.Rows(1).Cells(1)
         f82.DataGridView2.CurrentCell = f82.DataGridView2.Rows(1).Cells(1)
         f82.DateTimePicker1.Value = Gun
@@ -209,6 +213,8 @@ Public Class ReportTests
         Dim f51 = Ortam.Forms.Form51
         f51.Show()
         f51.DataGridView1.CurrentCell = f51.DataGridView1.Rows(1).Cells(1)
+        Ortam.Calistir(Sub() Ortam.Tikla(f51.Label8))
+        Assert.StartsWith("Secim Yapilmadi|", Ortam.Gorulen.Last())
         f51.DataGridView2.CurrentCell = f51.DataGridView2.Rows(0).Cells(0)
         Ortam.Olay(f51.DataGridView2, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
         Assert.Equal("Turev iyi", f51.TextBox3.Text)
