@@ -101,7 +101,7 @@ Public Class Form35
         ' Columns of Form36's list: sheet row, number, name, surname, class, check flag, two phones.
         Form36.DataGridView1.Rows.Clear()
         For R As Integer = NumericUpDown1.Value To NumericUpDown2.Value
-            Form36.DataGridView1.Rows.Add(R, Trim(xlApp.Cells(R, CInt(NumericUpDown4.Value)).Value), Trim(xlApp.Cells(R, CInt(NumericUpDown5.Value)).Value), Trim(xlApp.Cells(R, CInt(NumericUpDown6.Value)).Value), Trim(xlApp.Cells(R, CInt(NumericUpDown9.Value)).Value), "H", Trim(xlApp.Cells(R, CInt(NumericUpDown10.Value)).Value), Trim(xlApp.Cells(R, CInt(NumericUpDown11.Value)).Value))
+            If Trim(xlApp.Cells(R, CInt(NumericUpDown4.Value)).Value & xlApp.Cells(R, CInt(NumericUpDown5.Value)).Value & xlApp.Cells(R, CInt(NumericUpDown6.Value)).Value) <> "" Then Form36.DataGridView1.Rows.Add(R, Trim(xlApp.Cells(R, CInt(NumericUpDown4.Value)).Value), Trim(xlApp.Cells(R, CInt(NumericUpDown5.Value)).Value), Trim(xlApp.Cells(R, CInt(NumericUpDown6.Value)).Value), Trim(xlApp.Cells(R, CInt(NumericUpDown9.Value)).Value), "H", Trim(xlApp.Cells(R, CInt(NumericUpDown10.Value)).Value), Trim(xlApp.Cells(R, CInt(NumericUpDown11.Value)).Value))
         Next
 
         xlApp.Workbooks.Close()

@@ -152,4 +152,21 @@ Public Class ImportTests
         Assert.Equal("1002 Numarali ve Veli Can", Ortam.Deger(2, "SELECT Bilgi FROM BilgiSon WHERE BilgiKodu = 1"))
         Assert.Equal(2L, Ortam.Deger(1, "SELECT COUNT(*) FROM IslemGecmisiOgrenciYeni WHERE IslemTuru = 'Kayit' AND Kullanici = 'Yonetici' AND OgrenciNo IN ('1001', '1002')"))
     End Sub
+
+    <Fact>
+    Public Sub BosSayfaBosOgrenciKaydetmez()
+        Ortam.Yeni()
+        Dim f35 = Ortam.Forms.Form35
+        f35.Show()
+        f35.TextBox1.Text = Xlsx(1, 1, "No", 1, 2, "Adi")
+        ' Rows 2 to 2 of a sheet with a header only: step 2 gets no rows, so its check refuses.
+        Ortam.Calistir(Sub() Ortam.Tikla(f35.Label1),
+                       Sub(g) g.BeginInvoke(Sub()
+                                                Dim f36 = CType(g, WindowsApplication1.Form36)
+                                                Ortam.Tikla(f36.Label3)
+                                                If Not f36.IsDisposed Then Ortam.Tikla(f36.Label6)
+                                            End Sub))
+        Assert.Contains(Ortam.Gorulen, Function(m) m.StartsWith("Liste Bos!|"))
+        Assert.Equal(0L, Ortam.Deger(3, "SELECT COUNT(*) FROM Ogrenciler"))
+    End Sub
 End Class
