@@ -279,7 +279,7 @@ Partial Public Class Form7
 #Region "Konular"
 
     ''' <summary>
-    ''' Deletes the topic shown in the grid's current cell, after confirmation. It then reloads the
+    ''' Deletes the topic of the grid's current row, after confirmation. It then reloads the
     ''' table and calls KonuDgvBoyutlandir, so the grid reflects the database.
     ''' </summary>
     Private Sub Label172_Click(sender As System.Object, e As System.EventArgs) Handles Label172.Click
@@ -293,9 +293,9 @@ Partial Public Class Form7
             Exit Sub
         End If
 
-        ' The trimmed cell text is the key passed to KonuSil, and it is whatever column the
-        ' current cell is in.
-        KonularTableAdapter.KonuSil(Trim(KonularDataGridView.CurrentCell.Value))
+        ' The current row's topic name (first column) is the key passed to KonuSil, whichever
+        ' column the current cell is in.
+        KonularTableAdapter.KonuSil(Trim(KonularDataGridView.CurrentRow.Cells(0).Value))
         KonularTableAdapter.Fill(Database2DataSet.Konular)
         KonuDgvBoyutlandir()
 
