@@ -91,7 +91,7 @@ Partial Public Class Form6
         End If
 
         OgrencilerTableAdapter1.Insert(no, ad, soyad, Trim(ComboBox1.Text), NumericUpDown1.Value, "01.01.2010", "02.01.2010", 0, NumericUpDown2.Value, "T", "H", Format(Today.Date, "Short Date"), NumericUpDown3.Value)
-        MuhOgrenciDetayTableAdapter.Insert(no, ad, soyad, Trim(ComboBox1.Text), DateTimePicker1.Value.Date, Trim(TextBox10.Text), Trim(TextBox12.Text), Trim(TextBox16.Text), Trim(TextBox13.Text), Trim(TextBox14.Text), Trim(TextBox17.Text), Trim(TextBox24.Text), Trim(TextBox18.Text), Trim(TextBox19.Text), Trim(TextBox20.Text), Trim(TextBox22.Text), Trim(TextBox21.Text), Trim(TextBox23.Text), Trim(TextBox11.Text), Trim(TextBox15.Text))
+        MuhOgrenciDetayTableAdapter.Insert(no, ad, soyad, Trim(ComboBox1.Text), DateTimePicker1.Value.Date, Trim(TextBox10.Text), Trim(TextBox12.Text), Trim(TextBox16.Text), Trim(TextBox13.Text), Trim(TextBox14.Text), Trim(TextBox17.Text), Trim(TextBox24.Text), Trim(TextBox18.Text), Trim(TextBox19.Text), Trim(TextBox20.Text), Trim(TextBox22.Text), Trim(TextBox21.Text), Trim(TextBox11.Text), Trim(TextBox15.Text), Trim(TextBox23.Text))
 
         'Bos saatler "a", dolu saatler "k"; sira: satir + 20 * gun (ogretmenin DersKapatma kaydi gibi).
         Dim slot(140) As String

@@ -79,11 +79,12 @@ Public Class RegistrationTests
         f.Show()
         f.TextBox1.Text = "1001" : f.TextBox2.Text = "zeynep" : f.TextBox3.Text = "KAYA" : f.TextBox14.Text = "05329998877"
         f.NumericUpDown1.Value = 12
+        f.TextBox11.Text = "Muhendis" : f.TextBox15.Text = "Ogretmen" : f.TextBox23.Text = "veli@ornek.com"
         Hucre(f.DataGridView2, 4, 1)
         Ortam.Calistir(Sub() Ortam.Tikla(f.Label215))
         Assert.Contains(Ortam.Gorulen, Function(m) m.StartsWith("Kayit Basarili.!"))
         Assert.Equal(12L, Ortam.Deger(3, "SELECT DersHakki FROM Ogrenciler WHERE OgrenciNo = '1001' AND Adi = 'Zeynep' AND Soyadi = 'Kaya' AND Sinifi = '9. Sinif'"))
-        Assert.Equal("05329998877", Ortam.Deger(3, "SELECT VeliCep FROM MuhOgrenciDetay WHERE OgrenciNo = '1001'"))
+        Assert.Equal({"05329998877", "Muhendis", "Ogretmen", "veli@ornek.com"}, Ortam.Satirlar(3, "SELECT VeliCep, AnneMeslek, BabaMeslek, Eposta2 FROM MuhOgrenciDetay WHERE OgrenciNo = '1001'").Rows(0).ItemArray.Select(Function(o) CStr(o)).ToArray())
         Assert.Equal({"a", "k"}, Ortam.Satirlar(3, "SELECT m2m, m82m FROM DersKapatmaOgr WHERE OgrenciNo = '1001'").Rows(0).ItemArray.Select(Function(o) CStr(o)).ToArray())
         Assert.Equal("Kayit", Ortam.Deger(1, "SELECT IslemTuru FROM IslemGecmisiOgrenciYeni WHERE OgrenciNo = '1001'"))
         Assert.Equal("", f.TextBox1.Text)
