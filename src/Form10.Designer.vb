@@ -247,6 +247,7 @@ Partial Class Form10
         'PictureBox5
         '
         Me.PictureBox5.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox5.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox5.Location = New System.Drawing.Point(78, 96)
         Me.PictureBox5.Name = "PictureBox5"
         Me.PictureBox5.Size = New System.Drawing.Size(194, 21)
@@ -301,6 +302,7 @@ Partial Class Form10
         'Baslik_Orta
         '
         Me.Baslik_Orta.Image = My.Resources.Resources.PencereUstOrta
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Baslik_Orta.Location = New System.Drawing.Point(50, 12)
         Me.Baslik_Orta.Name = "Baslik_Orta"
         Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
@@ -380,6 +382,7 @@ Partial Class Form10
         'PictureBox14
         '
         Me.PictureBox14.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox14.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox14.Location = New System.Drawing.Point(353, 96)
         Me.PictureBox14.Name = "PictureBox14"
         Me.PictureBox14.Size = New System.Drawing.Size(326, 21)
@@ -584,6 +587,7 @@ Partial Class Form10
         'PictureBox20
         '
         Me.PictureBox20.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox20.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox20.Location = New System.Drawing.Point(760, 96)
         Me.PictureBox20.Name = "PictureBox20"
         Me.PictureBox20.Size = New System.Drawing.Size(194, 21)

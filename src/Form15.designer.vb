@@ -297,6 +297,7 @@ Partial Class Form15
         'PictureBox23
         '
         Me.PictureBox23.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox23.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox23.Location = New System.Drawing.Point(48, 423)
         Me.PictureBox23.Name = "PictureBox23"
         Me.PictureBox23.Size = New System.Drawing.Size(106, 21)
@@ -378,6 +379,7 @@ Partial Class Form15
         'PictureBox19
         '
         Me.PictureBox19.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox19.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox19.Location = New System.Drawing.Point(48, 265)
         Me.PictureBox19.Name = "PictureBox19"
         Me.PictureBox19.Size = New System.Drawing.Size(106, 21)
@@ -468,6 +470,7 @@ Partial Class Form15
         'PictureBox15
         '
         Me.PictureBox15.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox15.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox15.Location = New System.Drawing.Point(48, 17)
         Me.PictureBox15.Name = "PictureBox15"
         Me.PictureBox15.Size = New System.Drawing.Size(106, 21)

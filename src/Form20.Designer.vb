@@ -299,6 +299,7 @@ Partial Class Form20
         'PictureBox23
         '
         Me.PictureBox23.Image = Global.WindowsApplication1.My.Resources.Resources.MenuUstOrta
+        Me.PictureBox23.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox23.Location = New System.Drawing.Point(48, 453)
         Me.PictureBox23.Name = "PictureBox23"
         Me.PictureBox23.Size = New System.Drawing.Size(106, 21)
@@ -392,6 +393,7 @@ Partial Class Form20
         'PictureBox19
         '
         Me.PictureBox19.Image = Global.WindowsApplication1.My.Resources.Resources.MenuUstOrta
+        Me.PictureBox19.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox19.Location = New System.Drawing.Point(48, 295)
         Me.PictureBox19.Name = "PictureBox19"
         Me.PictureBox19.Size = New System.Drawing.Size(106, 21)
@@ -470,6 +472,7 @@ Partial Class Form20
         'PictureBox15
         '
         Me.PictureBox15.Image = Global.WindowsApplication1.My.Resources.Resources.MenuUstOrta
+        Me.PictureBox15.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox15.Location = New System.Drawing.Point(48, 17)
         Me.PictureBox15.Name = "PictureBox15"
         Me.PictureBox15.Size = New System.Drawing.Size(106, 21)

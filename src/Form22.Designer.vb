@@ -322,6 +322,7 @@ Partial Class Form22
         'PictureBox23
         '
         Me.PictureBox23.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox23.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox23.Location = New System.Drawing.Point(58, 473)
         Me.PictureBox23.Name = "PictureBox23"
         Me.PictureBox23.Size = New System.Drawing.Size(106, 21)
@@ -382,6 +383,7 @@ Partial Class Form22
         'PictureBox19
         '
         Me.PictureBox19.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox19.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox19.Location = New System.Drawing.Point(57, 315)
         Me.PictureBox19.Name = "PictureBox19"
         Me.PictureBox19.Size = New System.Drawing.Size(106, 21)
@@ -472,6 +474,7 @@ Partial Class Form22
         'PictureBox15
         '
         Me.PictureBox15.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox15.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox15.Location = New System.Drawing.Point(57, 17)
         Me.PictureBox15.Name = "PictureBox15"
         Me.PictureBox15.Size = New System.Drawing.Size(106, 21)

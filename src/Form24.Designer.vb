@@ -319,6 +319,7 @@ Partial Class Form24
         'PictureBox23
         '
         Me.PictureBox23.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox23.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox23.Location = New System.Drawing.Point(48, 443)
         Me.PictureBox23.Name = "PictureBox23"
         Me.PictureBox23.Size = New System.Drawing.Size(106, 21)
@@ -379,6 +380,7 @@ Partial Class Form24
         'PictureBox19
         '
         Me.PictureBox19.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox19.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox19.Location = New System.Drawing.Point(48, 285)
         Me.PictureBox19.Name = "PictureBox19"
         Me.PictureBox19.Size = New System.Drawing.Size(106, 21)
@@ -469,6 +471,7 @@ Partial Class Form24
         'PictureBox15
         '
         Me.PictureBox15.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox15.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox15.Location = New System.Drawing.Point(48, 17)
         Me.PictureBox15.Name = "PictureBox15"
         Me.PictureBox15.Size = New System.Drawing.Size(106, 21)

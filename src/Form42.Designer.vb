@@ -756,6 +756,7 @@ Partial Class Form42
         'Baslik_Orta
         '
         Me.Baslik_Orta.Image = My.Resources.Resources.PencereUstOrta
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Baslik_Orta.Location = New System.Drawing.Point(43, 4)
         Me.Baslik_Orta.Name = "Baslik_Orta"
         Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
@@ -861,6 +862,7 @@ Partial Class Form42
         'PictureBox15
         '
         Me.PictureBox15.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox15.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox15.Location = New System.Drawing.Point(63, 57)
         Me.PictureBox15.Name = "PictureBox15"
         Me.PictureBox15.Size = New System.Drawing.Size(474, 21)
@@ -978,6 +980,7 @@ Partial Class Form42
         'PictureBox6
         '
         Me.PictureBox6.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox6.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox6.Location = New System.Drawing.Point(604, 57)
         Me.PictureBox6.Name = "PictureBox6"
         Me.PictureBox6.Size = New System.Drawing.Size(474, 21)
