@@ -383,6 +383,7 @@ Partial Class Form86
         'Baslik_Orta
         '
         Me.Baslik_Orta.Image = My.Resources.Resources.PencereUstOrta
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Baslik_Orta.TabStop = False
         Me.Baslik_Orta.Location = New System.Drawing.Point(42, 2)
         Me.Baslik_Orta.Name = "Baslik_Orta"
