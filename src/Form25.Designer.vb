@@ -1046,6 +1046,7 @@ Partial Class Form25
         'Baslik_Orta
         '
         Me.Baslik_Orta.Image = My.Resources.Resources.PencereUstOrta
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Baslik_Orta.Location = New System.Drawing.Point(42, 2)
         Me.Baslik_Orta.Name = "Baslik_Orta"
         Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
@@ -1151,6 +1152,7 @@ Partial Class Form25
         'PictureBox35
         '
         Me.PictureBox35.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox35.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox35.Location = New System.Drawing.Point(83, 44)
         Me.PictureBox35.Name = "PictureBox35"
         Me.PictureBox35.Size = New System.Drawing.Size(976, 21)
@@ -1240,6 +1242,7 @@ Partial Class Form25
         'PictureBox21
         '
         Me.PictureBox21.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox21.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox21.Location = New System.Drawing.Point(83, 190)
         Me.PictureBox21.Name = "PictureBox21"
         Me.PictureBox21.Size = New System.Drawing.Size(478, 21)
@@ -1369,6 +1372,7 @@ Partial Class Form25
         'PictureBox18
         '
         Me.PictureBox18.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox18.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox18.Location = New System.Drawing.Point(629, 190)
         Me.PictureBox18.Name = "PictureBox18"
         Me.PictureBox18.Size = New System.Drawing.Size(430, 21)
@@ -1459,6 +1463,7 @@ Partial Class Form25
         'PictureBox12
         '
         Me.PictureBox12.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox12.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox12.Location = New System.Drawing.Point(83, 439)
         Me.PictureBox12.Name = "PictureBox12"
         Me.PictureBox12.Size = New System.Drawing.Size(976, 21)

@@ -1387,6 +1387,7 @@ Partial Class Form75
         'Baslik_Orta
         '
         Me.Baslik_Orta.Image = My.Resources.Resources.PencereUstOrta
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Baslik_Orta.Location = New System.Drawing.Point(43, -2)
         Me.Baslik_Orta.Name = "Baslik_Orta"
         Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
@@ -1492,6 +1493,7 @@ Partial Class Form75
         'PictureBox35
         '
         Me.PictureBox35.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox35.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox35.Location = New System.Drawing.Point(83, 50)
         Me.PictureBox35.Name = "PictureBox35"
         Me.PictureBox35.Size = New System.Drawing.Size(976, 21)
@@ -1605,6 +1607,7 @@ Partial Class Form75
         'PictureBox21
         '
         Me.PictureBox21.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox21.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox21.Location = New System.Drawing.Point(83, 166)
         Me.PictureBox21.Name = "PictureBox21"
         Me.PictureBox21.Size = New System.Drawing.Size(478, 21)
@@ -1707,6 +1710,7 @@ Partial Class Form75
         'PictureBox18
         '
         Me.PictureBox18.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox18.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox18.Location = New System.Drawing.Point(629, 166)
         Me.PictureBox18.Name = "PictureBox18"
         Me.PictureBox18.Size = New System.Drawing.Size(430, 21)
@@ -1797,6 +1801,7 @@ Partial Class Form75
         'PictureBox12
         '
         Me.PictureBox12.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox12.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox12.Location = New System.Drawing.Point(83, 430)
         Me.PictureBox12.Name = "PictureBox12"
         Me.PictureBox12.Size = New System.Drawing.Size(976, 21)

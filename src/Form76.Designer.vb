@@ -1129,6 +1129,7 @@ Partial Class Form76
         'Baslik_Orta
         '
         Me.Baslik_Orta.Image = Global.WindowsApplication1.My.Resources.Resources.PencereUstOrta
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Baslik_Orta.Location = New System.Drawing.Point(35, 2)
         Me.Baslik_Orta.Name = "Baslik_Orta"
         Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
@@ -1234,6 +1235,7 @@ Partial Class Form76
         'PictureBox35
         '
         Me.PictureBox35.Image = Global.WindowsApplication1.My.Resources.Resources.MenuUstOrta
+        Me.PictureBox35.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox35.Location = New System.Drawing.Point(83, 50)
         Me.PictureBox35.Name = "PictureBox35"
         Me.PictureBox35.Size = New System.Drawing.Size(976, 21)
@@ -1323,6 +1325,7 @@ Partial Class Form76
         'PictureBox21
         '
         Me.PictureBox21.Image = Global.WindowsApplication1.My.Resources.Resources.MenuUstOrta
+        Me.PictureBox21.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox21.Location = New System.Drawing.Point(83, 166)
         Me.PictureBox21.Name = "PictureBox21"
         Me.PictureBox21.Size = New System.Drawing.Size(478, 21)
@@ -1424,6 +1427,7 @@ Partial Class Form76
         'PictureBox18
         '
         Me.PictureBox18.Image = Global.WindowsApplication1.My.Resources.Resources.MenuUstOrta
+        Me.PictureBox18.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox18.Location = New System.Drawing.Point(629, 166)
         Me.PictureBox18.Name = "PictureBox18"
         Me.PictureBox18.Size = New System.Drawing.Size(430, 21)
@@ -1513,6 +1517,7 @@ Partial Class Form76
         'PictureBox12
         '
         Me.PictureBox12.Image = Global.WindowsApplication1.My.Resources.Resources.MenuUstOrta
+        Me.PictureBox12.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox12.Location = New System.Drawing.Point(83, 430)
         Me.PictureBox12.Name = "PictureBox12"
         Me.PictureBox12.Size = New System.Drawing.Size(976, 21)

@@ -58,6 +58,7 @@ Partial Class Form78
         'Baslik_Orta
         '
         Me.Baslik_Orta.Image = My.Resources.PencereUstOrta
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Baslik_Orta.Name = "Baslik_Orta"
         Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
         Me.Baslik_Orta.TabStop = False

@@ -173,6 +173,7 @@ Partial Class Form79
         'PictureBox31
         '
         Me.PictureBox31.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox31.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox31.Location = New System.Drawing.Point(82, 54)
         Me.PictureBox31.Name = "PictureBox31"
         Me.PictureBox31.Size = New System.Drawing.Size(655, 21)
@@ -395,6 +396,7 @@ Partial Class Form79
         'Baslik_Orta
         '
         Me.Baslik_Orta.Image = My.Resources.Resources.PencereUstOrta
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Baslik_Orta.Location = New System.Drawing.Point(41, -1)
         Me.Baslik_Orta.Name = "Baslik_Orta"
         Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
@@ -601,6 +603,7 @@ Partial Class Form79
         'PictureBox21
         '
         Me.PictureBox21.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox21.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox21.Location = New System.Drawing.Point(804, 54)
         Me.PictureBox21.Name = "PictureBox21"
         Me.PictureBox21.Size = New System.Drawing.Size(246, 21)

@@ -160,6 +160,7 @@ Partial Public Class Form88
         'Baslik_Orta
         '
         Me.Baslik_Orta.Image = My.Resources.PencereUstOrta
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Baslik_Orta.Name = "Baslik_Orta"
         Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
         Me.Baslik_Orta.TabStop = False
@@ -197,16 +198,19 @@ Partial Public Class Form88
         'PictureBox21, PictureBox16, PictureBox9 (bolum basliklari; Load etiketleri bunlarin ustune tasir)
         '
         Me.PictureBox21.Image = My.Resources.MenuUstOrta
+        Me.PictureBox21.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox21.Location = New System.Drawing.Point(20, 52)
         Me.PictureBox21.Name = "PictureBox21"
         Me.PictureBox21.Size = New System.Drawing.Size(530, 21)
         Me.PictureBox21.TabStop = False
         Me.PictureBox16.Image = My.Resources.MenuUstOrta
+        Me.PictureBox16.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox16.Location = New System.Drawing.Point(570, 52)
         Me.PictureBox16.Name = "PictureBox16"
         Me.PictureBox16.Size = New System.Drawing.Size(510, 21)
         Me.PictureBox16.TabStop = False
         Me.PictureBox9.Image = My.Resources.MenuUstOrta
+        Me.PictureBox9.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox9.Location = New System.Drawing.Point(20, 400)
         Me.PictureBox9.Name = "PictureBox9"
         Me.PictureBox9.Size = New System.Drawing.Size(1060, 21)
