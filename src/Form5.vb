@@ -163,7 +163,7 @@ Public Class Form5
             ' Overwrites logo.bmp with Gecici.bmp and then loads logo.bmp. Image.FromFile keeps
             ' the file locked until the image is disposed, which the logout handler does.
             My.Computer.FileSystem.CopyFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\Gecici.bmp", My.Computer.FileSystem.CurrentDirectory & "\Logo\logo.bmp", True)
-            PictureBox1.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\logo.bmp")
+            PictureBox1.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp")
             ' Val reads leading digits, so "120px" gives a width of 120 and an empty cell gives 0.
             PictureBox1.Width = Val(Trim(BilgilerDataGridView.Rows(3).Cells(1).Value))
             PictureBox1.Height = Val(Trim(BilgilerDataGridView.Rows(4).Cells(1).Value))
