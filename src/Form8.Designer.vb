@@ -98,6 +98,49 @@ Partial Class Form8
     Friend WithEvents DataGridViewImageColumn5 As System.Windows.Forms.DataGridViewImageColumn
     Friend WithEvents DataGridViewImageColumn6 As System.Windows.Forms.DataGridViewImageColumn
     Friend WithEvents DataGridViewImageColumn7 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents OgretmenlerTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.OgretmenlerTableAdapter
+    Friend WithEvents OgretmenTelTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.OgretmenTelTableAdapter
+    Friend WithEvents MuhOgretmenUcretleriTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.MuhOgretmenUcretleriTableAdapter
+    Friend WithEvents MuhDersOgretmenTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgretmenTableAdapter
+    Friend WithEvents MuhOgretmenOdemeTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.MuhOgretmenOdemeTableAdapter
+    Friend WithEvents DerslerTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.DerslerTableAdapter
+    Friend WithEvents GrupAtamaTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.GrupAtamaTableAdapter
+    Friend WithEvents GrupDersTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.GrupDersTableAdapter
+    Friend WithEvents GrupDersOgrenciTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.GrupDersOgrenciTableAdapter
+    Friend WithEvents GrupDersOgretmenTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.GrupDersOgretmenTableAdapter
+    Friend WithEvents MuhDersOgrenciTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgrenciTableAdapter
+    Friend WithEvents MuhOgrenciOdemeTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.MuhOgrenciOdemeTableAdapter
+    Friend WithEvents DanismanRaporTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.DanismanRaporTableAdapter
+    Friend WithEvents NotlarTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.NotlarTableAdapter
+    Friend WithEvents TaksitKalanBorclarTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.TaksitKalanBorclarTableAdapter
+    Friend WithEvents TaksitOdemeleriTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.TaksitOdemeleriTableAdapter
+    Friend WithEvents TaksitPlanlariTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.TaksitPlanlariTableAdapter
+    Friend WithEvents YanBranslarTableAdapter As WindowsApplication1.Database1DataSetTableAdapters.YanBranslarTableAdapter
+    Friend WithEvents SilinenOgrencilerTableAdapter As WindowsApplication1.Database1DataSetTableAdapters.SilinenOgrencilerTableAdapter
+    Friend WithEvents SilinenOgretmenlerTableAdapter As WindowsApplication1.Database1DataSetTableAdapters.SilinenOgretmenlerTableAdapter
+    Friend WithEvents IslemGecmisiOgretmenYeniTableAdapter As WindowsApplication1.Database1DataSetTableAdapters.IslemGecmisiOgretmenYeniTableAdapter
+    Friend WithEvents OgretmenlerBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents OgretmenlerDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents OgrtKodu As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents OgrtAdi As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents OgrtSoyadi As System.Windows.Forms.TextBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents OgrtTel As System.Windows.Forms.TextBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents Label207 As System.Windows.Forms.Label
 
     Private components As System.ComponentModel.IContainer
 
@@ -215,6 +258,49 @@ Partial Class Form8
         Me.DataGridViewImageColumn5 = New System.Windows.Forms.DataGridViewImageColumn()
         Me.DataGridViewImageColumn6 = New System.Windows.Forms.DataGridViewImageColumn()
         Me.DataGridViewImageColumn7 = New System.Windows.Forms.DataGridViewImageColumn()
+        Me.OgretmenlerTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.OgretmenlerTableAdapter()
+        Me.OgretmenTelTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.OgretmenTelTableAdapter()
+        Me.MuhOgretmenUcretleriTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhOgretmenUcretleriTableAdapter()
+        Me.MuhDersOgretmenTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgretmenTableAdapter()
+        Me.MuhOgretmenOdemeTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhOgretmenOdemeTableAdapter()
+        Me.DerslerTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.DerslerTableAdapter()
+        Me.GrupAtamaTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.GrupAtamaTableAdapter()
+        Me.GrupDersTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.GrupDersTableAdapter()
+        Me.GrupDersOgrenciTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.GrupDersOgrenciTableAdapter()
+        Me.GrupDersOgretmenTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.GrupDersOgretmenTableAdapter()
+        Me.MuhDersOgrenciTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgrenciTableAdapter()
+        Me.MuhOgrenciOdemeTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhOgrenciOdemeTableAdapter()
+        Me.DanismanRaporTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.DanismanRaporTableAdapter()
+        Me.NotlarTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.NotlarTableAdapter()
+        Me.TaksitKalanBorclarTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.TaksitKalanBorclarTableAdapter()
+        Me.TaksitOdemeleriTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.TaksitOdemeleriTableAdapter()
+        Me.TaksitPlanlariTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.TaksitPlanlariTableAdapter()
+        Me.YanBranslarTableAdapter = New WindowsApplication1.Database1DataSetTableAdapters.YanBranslarTableAdapter()
+        Me.SilinenOgrencilerTableAdapter = New WindowsApplication1.Database1DataSetTableAdapters.SilinenOgrencilerTableAdapter()
+        Me.SilinenOgretmenlerTableAdapter = New WindowsApplication1.Database1DataSetTableAdapters.SilinenOgretmenlerTableAdapter()
+        Me.IslemGecmisiOgretmenYeniTableAdapter = New WindowsApplication1.Database1DataSetTableAdapters.IslemGecmisiOgretmenYeniTableAdapter()
+        Me.OgretmenlerBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.OgretmenlerDataGridView = New System.Windows.Forms.DataGridView()
+        Me.PictureBox4 = New System.Windows.Forms.PictureBox()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.OgrtKodu = New System.Windows.Forms.TextBox()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.OgrtAdi = New System.Windows.Forms.TextBox()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.OgrtSoyadi = New System.Windows.Forms.TextBox()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.OgrtTel = New System.Windows.Forms.TextBox()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.ComboBox3 = New System.Windows.Forms.ComboBox()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.DataGridView2 = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewCheckBoxColumn1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Label204 = New System.Windows.Forms.Label()
+        Me.Label205 = New System.Windows.Forms.Label()
+        Me.Label206 = New System.Windows.Forms.Label()
+        Me.Label207 = New System.Windows.Forms.Label()
         CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -235,6 +321,10 @@ Partial Class Form8
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.OgretmenlerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.OgretmenlerDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Baslik_Sol
@@ -354,7 +444,7 @@ Partial Class Form8
         Me.SaatlerDataGridView.DataSource = Me.SaatlerBindingSource
         Me.SaatlerDataGridView.Visible = True
         Me.SaatlerDataGridView.AllowUserToAddRows = False
-        Me.SaatlerDataGridView.Location = New System.Drawing.Point(780, 10)
+        Me.SaatlerDataGridView.Location = New System.Drawing.Point(1100, 10)
         Me.SaatlerDataGridView.Name = "SaatlerDataGridView"
         Me.SaatlerDataGridView.Size = New System.Drawing.Size(60, 40)
         '
@@ -363,13 +453,13 @@ Partial Class Form8
         Me.DersKapatmaOgrDataGridView.DataSource = Me.DersKapatmaOgrBindingSource
         Me.DersKapatmaOgrDataGridView.Visible = True
         Me.DersKapatmaOgrDataGridView.AllowUserToAddRows = False
-        Me.DersKapatmaOgrDataGridView.Location = New System.Drawing.Point(780, 60)
+        Me.DersKapatmaOgrDataGridView.Location = New System.Drawing.Point(1100, 60)
         Me.DersKapatmaOgrDataGridView.Name = "DersKapatmaOgrDataGridView"
         Me.DersKapatmaOgrDataGridView.Size = New System.Drawing.Size(60, 40)
         '
         'SinifiTextBox
         '
-        Me.SinifiTextBox.Location = New System.Drawing.Point(780, 110)
+        Me.SinifiTextBox.Location = New System.Drawing.Point(1100, 110)
         Me.SinifiTextBox.Name = "SinifiTextBox"
         Me.SinifiTextBox.Size = New System.Drawing.Size(100, 20)
         '
@@ -954,14 +1044,164 @@ Partial Class Form8
         '
         'Form8
         '
+        '
+        'Ogretmen Bilgileri: listeden secilen ogretmen duzenlenir / silinir.
+        '
+        Me.OgretmenlerBindingSource.DataMember = "Ogretmenler"
+        Me.OgretmenlerBindingSource.DataSource = Me.Database3DataSet
+        Me.OgretmenlerDataGridView.DataSource = Me.OgretmenlerBindingSource
+        Me.OgretmenlerDataGridView.AllowUserToAddRows = False
+        Me.OgretmenlerDataGridView.AllowUserToDeleteRows = False
+        Me.OgretmenlerDataGridView.RowHeadersVisible = False
+        Me.OgretmenlerDataGridView.ReadOnly = True
+        Me.OgretmenlerDataGridView.BackgroundColor = System.Drawing.Color.White
+        Me.OgretmenlerDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.OgretmenlerDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.OgretmenlerDataGridView.Location = New System.Drawing.Point(720, 66)
+        Me.OgretmenlerDataGridView.Name = "OgretmenlerDataGridView"
+        Me.OgretmenlerDataGridView.Size = New System.Drawing.Size(350, 150)
+        Me.PictureBox4.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox4.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox4.TabStop = False
+        Me.PictureBox4.Location = New System.Drawing.Point(720, 40)
+        Me.PictureBox4.Name = "PictureBox4"
+        Me.PictureBox4.Size = New System.Drawing.Size(350, 21)
+        Me.Label33.BackColor = System.Drawing.Color.Transparent
+        Me.Label33.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Label33.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label33.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label33.Location = New System.Drawing.Point(724, 41)
+        Me.Label33.Name = "Label33"
+        Me.Label33.Size = New System.Drawing.Size(342, 19)
+        Me.Label33.Text = "Ogretmen Bilgileri"
+        Me.Label34.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label34.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Label34.Location = New System.Drawing.Point(720, 222)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Size = New System.Drawing.Size(120, 20)
+        Me.Label34.Text = "Ogretmen Kodu"
+        Me.OgrtKodu.ReadOnly = True
+        Me.OgrtKodu.Location = New System.Drawing.Point(844, 222)
+        Me.OgrtKodu.Name = "OgrtKodu"
+        Me.OgrtKodu.Size = New System.Drawing.Size(220, 20)
+        Me.Label35.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label35.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Label35.Location = New System.Drawing.Point(720, 246)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Size = New System.Drawing.Size(120, 20)
+        Me.Label35.Text = "Adi"
+        Me.OgrtAdi.Location = New System.Drawing.Point(844, 246)
+        Me.OgrtAdi.Name = "OgrtAdi"
+        Me.OgrtAdi.Size = New System.Drawing.Size(220, 20)
+        Me.Label36.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label36.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Label36.Location = New System.Drawing.Point(720, 270)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(120, 20)
+        Me.Label36.Text = "Soyadi"
+        Me.OgrtSoyadi.Location = New System.Drawing.Point(844, 270)
+        Me.OgrtSoyadi.Name = "OgrtSoyadi"
+        Me.OgrtSoyadi.Size = New System.Drawing.Size(220, 20)
+        Me.Label37.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label37.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Label37.Location = New System.Drawing.Point(720, 294)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Size = New System.Drawing.Size(120, 20)
+        Me.Label37.Text = "Cep Telefonu"
+        Me.OgrtTel.Location = New System.Drawing.Point(844, 294)
+        Me.OgrtTel.Name = "OgrtTel"
+        Me.OgrtTel.Size = New System.Drawing.Size(220, 20)
+        Me.Label38.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label38.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Label38.Location = New System.Drawing.Point(720, 318)
+        Me.Label38.Name = "Label38"
+        Me.Label38.Size = New System.Drawing.Size(120, 20)
+        Me.Label38.Text = "Ana Brans"
+        Me.ComboBox3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox3.Location = New System.Drawing.Point(844, 318)
+        Me.ComboBox3.Name = "ComboBox3"
+        Me.ComboBox3.Size = New System.Drawing.Size(220, 20)
+        Me.Label39.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label39.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Label39.Location = New System.Drawing.Point(720, 342)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(120, 20)
+        Me.Label39.Text = "Yan Branslar"
+        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewCheckBoxColumn1, Me.DataGridViewTextBoxColumn1})
+        Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.AllowUserToDeleteRows = False
+        Me.DataGridView2.RowHeadersVisible = False
+        Me.DataGridView2.ReadOnly = True
+        Me.DataGridView2.BackgroundColor = System.Drawing.Color.White
+        Me.DataGridView2.ColumnHeadersVisible = False
+        Me.DataGridViewCheckBoxColumn1.Width = 24
+        Me.DataGridViewTextBoxColumn1.Width = 175
+        Me.DataGridView2.Location = New System.Drawing.Point(844, 342)
+        Me.DataGridView2.Name = "DataGridView2"
+        Me.DataGridView2.Size = New System.Drawing.Size(220, 160)
+        Me.Label204.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label204.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label204.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label204.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label204.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Label204.Location = New System.Drawing.Point(720, 368)
+        Me.Label204.Name = "Label204"
+        Me.Label204.Size = New System.Drawing.Size(120, 24)
+        Me.Label204.Text = "Brans Ekle"
+        Me.Label205.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label205.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label205.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label205.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label205.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Label205.Location = New System.Drawing.Point(844, 510)
+        Me.Label205.Name = "Label205"
+        Me.Label205.Size = New System.Drawing.Size(220, 24)
+        Me.Label205.Text = "Bilgileri Kaydet"
+        Me.Label206.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label206.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label206.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label206.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label206.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Label206.Location = New System.Drawing.Point(844, 540)
+        Me.Label206.Name = "Label206"
+        Me.Label206.Size = New System.Drawing.Size(220, 24)
+        Me.Label206.Text = "Ogretmeni Sil"
+        Me.Label207.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label207.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label207.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label207.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label207.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Label207.Location = New System.Drawing.Point(130, 528)
+        Me.Label207.Name = "Label207"
+        Me.Label207.Size = New System.Drawing.Size(190, 24)
+        Me.Label207.Text = "Ogrenciyi Sil"
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(720, 600)
+        Me.ClientSize = New System.Drawing.Size(1080, 600)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "Form8"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Kayit Guncelle"
+        Me.Controls.Add(Me.Label207)
+        Me.Controls.Add(Me.Label206)
+        Me.Controls.Add(Me.Label205)
+        Me.Controls.Add(Me.Label204)
+        Me.Controls.Add(Me.DataGridView2)
+        Me.Controls.Add(Me.Label39)
+        Me.Controls.Add(Me.ComboBox3)
+        Me.Controls.Add(Me.Label38)
+        Me.Controls.Add(Me.OgrtTel)
+        Me.Controls.Add(Me.Label37)
+        Me.Controls.Add(Me.OgrtSoyadi)
+        Me.Controls.Add(Me.Label36)
+        Me.Controls.Add(Me.OgrtAdi)
+        Me.Controls.Add(Me.Label35)
+        Me.Controls.Add(Me.OgrtKodu)
+        Me.Controls.Add(Me.Label34)
+        Me.Controls.Add(Me.Label33)
+        Me.Controls.Add(Me.PictureBox4)
+        Me.Controls.Add(Me.OgretmenlerDataGridView)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.Label32)
         Me.Controls.Add(Me.PictureBox3)
@@ -1061,6 +1301,10 @@ Partial Class Form8
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.OgretmenlerBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.OgretmenlerDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub

@@ -60,6 +60,8 @@ Public Class Form8
         Catch ex As Exception
         End Try
         FotoYolu = "FotografSecilmemis"
+        OgretmenlerTableAdapter.Fill(Me.Database3DataSet.Ogretmenler)
+        BransDoldur()
     End Sub
 
     Private Sub Form8_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
@@ -67,11 +69,139 @@ Public Class Form8
         e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
     End Sub
 
-    'Ogretmen kaydi duzenlenirken Sabit Bilgiler'den donuste brans listesini yeniler.
+    'Ana brans ve yan brans listelerini doldurur (Sabit Bilgiler'den donuste de), secili olanlar secili kalir.
     Public Function BransDoldur()
+        Dim AnaBrans As String = ComboBox3.Text
+        Dim Yanlar As New List(Of String)
+        For Each Satir As DataGridViewRow In DataGridView2.Rows
+            If Satir.Cells(0).Value = True Then Yanlar.Add(Satir.Cells(1).Value)
+        Next
         BranslarTableAdapter.Fill(Me.Database2DataSet.Branslar)
+        ComboBox3.Items.Clear()
+        DataGridView2.Rows.Clear()
+        For Each Brans As DataRow In Me.Database2DataSet.Branslar.Rows
+            ComboBox3.Items.Add(Trim(Brans(0)))
+            DataGridView2.Rows.Add(Yanlar.Contains(Trim(Brans(0))), Trim(Brans(0)))
+        Next
+        ComboBox3.Text = AnaBrans
         Return 1
     End Function
+
+    'Listeden secilen ogretmenin bilgilerini gosterir.
+    Private Sub OgretmenlerDataGridView_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles OgretmenlerDataGridView.CellClick
+        If e.RowIndex < 0 Then Exit Sub
+        OgrtKodu.Text = Trim(OgretmenlerDataGridView.Rows(e.RowIndex).Cells(0).Value)
+        OgrtAdi.Text = Trim(OgretmenlerDataGridView.Rows(e.RowIndex).Cells(1).Value)
+        OgrtSoyadi.Text = Trim(OgretmenlerDataGridView.Rows(e.RowIndex).Cells(2).Value)
+        ComboBox3.Text = Trim(OgretmenlerDataGridView.Rows(e.RowIndex).Cells(3).Value)
+        OgretmenTelTableAdapter.FillBy(Me.Database3DataSet.OgretmenTel, OgrtKodu.Text)
+        OgrtTel.Text = ""
+        If Me.Database3DataSet.OgretmenTel.Rows.Count > 0 Then OgrtTel.Text = Trim(Me.Database3DataSet.OgretmenTel.Rows(0)(1))
+        YanBranslarTableAdapter.Bul(Me.Database1DataSet.YanBranslar, OgrtKodu.Text)
+        For Each Satir As DataGridViewRow In DataGridView2.Rows
+            Satir.Cells(0).Value = False
+            For Each Yan As DataRow In Me.Database1DataSet.YanBranslar.Rows
+                If Trim(Yan(1)) = Satir.Cells(1).Value Then Satir.Cells(0).Value = True
+            Next
+        Next
+    End Sub
+
+    'Yan brans isaretlenir / isareti kaldirilir.
+    Private Sub DataGridView2_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellClick
+        If e.RowIndex < 0 Then Exit Sub
+        DataGridView2.Rows(e.RowIndex).Cells(0).Value = Not DataGridView2.Rows(e.RowIndex).Cells(0).Value
+    End Sub
+
+    'Brans Ekle: Sabit Bilgiler'in sadece brans sayfasi acilir.
+    Private Sub Label204_Click(sender As Object, e As EventArgs) Handles Label204.Click
+        Form7.TabControl1.Controls.Remove(Form7.TabPage1)
+        Form7.TabControl1.Controls.Remove(Form7.TabPage3)
+        Form7.TabControl1.Controls.Remove(Form7.TabPage4)
+        Form7.TabControl1.Controls.Remove(Form7.TabPage5)
+        Form7.TabControl1.Controls.Remove(Form7.TabPage6)
+        Form7.NerdenGeldin.Text = "Ogretmen Kayit Duzenleme"
+        Form7.ShowDialog()
+    End Sub
+
+    'Ogretmen Bilgilerini Kaydet: ad, soyad, brans ve telefon; ad soyad derslere ve gruplara da yazilir.
+    Private Sub Label205_Click(sender As Object, e As EventArgs) Handles Label205.Click
+        If Trim(OgrtKodu.Text) = "" Then
+            MsgBox("          Lutfen Once Listeden Bilgilerini Guncellemek Istediginiz Ogretmeni Seciniz.", MsgBoxStyle.OkOnly, "Ogretmen Secilmemis")
+            Exit Sub
+        End If
+        If Trim(OgrtAdi.Text) = "" Or Trim(OgrtSoyadi.Text) = "" Then
+            MsgBox("   'Ogretmen Adi' ve 'Ogretmen Soyadi' Bilgileri Bos Birakilamaz.", MsgBoxStyle.OkOnly, "Ogretmen Adi Girilmemis.!")
+            Exit Sub
+        End If
+        Dim kod As String = Trim(OgrtKodu.Text)
+        Dim ad As String = StrConv(LCase(Trim(OgrtAdi.Text)), VbStrConv.ProperCase)
+        Dim soyad As String = StrConv(LCase(Trim(OgrtSoyadi.Text)), VbStrConv.ProperCase)
+        OgretmenlerTableAdapter.OgretmenKayitGuncelle(ad, soyad, StrConv(LCase(Trim(ComboBox3.Text)), VbStrConv.ProperCase), kod)
+        OgretmenTelTableAdapter.AdSoyadGuncelle(ad & " " & soyad, kod)
+        OgretmenTelTableAdapter.TelnoGuncelle(Trim(OgrtTel.Text), kod)
+        YanBranslarTableAdapter.YanBransSil(kod)
+        For Each Satir As DataGridViewRow In DataGridView2.Rows
+            If Satir.Cells(0).Value = True Then YanBranslarTableAdapter.Insert(kod, StrConv(LCase(Trim(Satir.Cells(1).Value)), VbStrConv.ProperCase))
+        Next
+        DerslerTableAdapter.OgretmenGuncellemeDerseEtki(ad, soyad, kod)
+        GrupDersTableAdapter.OgretmenBilgiGuncelle(ad, soyad, kod)
+        GrupDersOgrenciTableAdapter.OgretmenBilgiGuncelle(ad, soyad, kod)
+        GrupDersOgretmenTableAdapter.OgretmenBilgiGuncelle(ad, soyad, kod)
+        MuhDersOgrenciTableAdapter.OgretmenBilgiGuncelle(ad, soyad, kod)
+        IslemGecmisiOgretmenYeniTableAdapter.Insert(kod, ad, soyad, "Guncelleme", Format(Today.Date, "Short Date"), Format(Now, "HH:mm"), "OGRETMEN BILGILERI GUNCELLENDI.", Trim(Form5.Kullanici))
+        OgretmenlerTableAdapter.Fill(Me.Database3DataSet.Ogretmenler)
+        OgrtAdi.Text = ad
+        OgrtSoyadi.Text = soyad
+        MsgBox("         Ogretmen bilgileri basari ile guncellendi.", MsgBoxStyle.OkOnly, "Kayit Basarili.!")
+    End Sub
+
+    'Ogretmeni Sil: once Silinen Ogretmenler'e yazilir, dersleri raporlar icin kalir.
+    Private Sub Label206_Click(sender As Object, e As EventArgs) Handles Label206.Click
+        If Trim(OgrtKodu.Text) = "" Then
+            MsgBox("          Lutfen Once Listeden Silmek Istediginiz Ogretmeni Seciniz.", MsgBoxStyle.OkOnly, "Ogretmen Secilmemis")
+            Exit Sub
+        End If
+        Dim kod As String = Trim(OgrtKodu.Text)
+        If MsgBox("          " & kod & " Kodlu " & Trim(OgrtAdi.Text) & " " & Trim(OgrtSoyadi.Text) & " Adli Ogretmenin Kaydi, Ucret ve Odeme Bilgileri Silinecektir. Silmek Istediginize Emin Misiniz?", MsgBoxStyle.YesNo, "Onay Alma") = MsgBoxResult.No Then Exit Sub
+        SilinenOgretmenlerTableAdapter.Insert(kod, Trim(OgrtAdi.Text), Trim(OgrtSoyadi.Text), Trim(ComboBox3.Text), Today.Date)
+        OgretmenlerTableAdapter.OgretmeniSil(kod)
+        OgretmenTelTableAdapter.TelnoSil(kod)
+        MuhOgretmenUcretleriTableAdapter.OgretmenSil(kod)
+        MuhDersOgretmenTableAdapter.OgretmenSil(kod)
+        MuhOgretmenOdemeTableAdapter.OgretmenSil(kod)
+        YanBranslarTableAdapter.YanBransSil(kod)
+        IslemGecmisiOgretmenYeniTableAdapter.Insert(kod, Trim(OgrtAdi.Text), Trim(OgrtSoyadi.Text), "Silme", Format(Today.Date, "Short Date"), Format(Now, "HH:mm"), "OGRETMEN SISTEMDEN SILINDI.", Trim(Form5.Kullanici))
+        OgretmenlerTableAdapter.Fill(Me.Database3DataSet.Ogretmenler)
+        OgrtKodu.Text = "" : OgrtAdi.Text = "" : OgrtSoyadi.Text = "" : OgrtTel.Text = ""
+        ComboBox3.SelectedIndex = -1
+        For Each Satir As DataGridViewRow In DataGridView2.Rows : Satir.Cells(0).Value = False : Next
+        MsgBox("         Ogretmen kaydi basari ile silindi.", MsgBoxStyle.OkOnly, "Silme Islemi Basarili")
+    End Sub
+
+    'Ogrenciyi Sil: once Silinen Ogrenciler'e yazilir, sonra ders, grup, odeme, not ve taksit kayitlari silinir.
+    Private Sub Label207_Click(sender As Object, e As EventArgs) Handles Label207.Click
+        If Trim(OgrOgrenciNo.Text) = "" Then
+            MsgBox("          Lutfen Once 'Ogrenci Sec' ile Silmek Istediginiz Ogrenciyi Seciniz.", MsgBoxStyle.OkOnly, "Ogrenci Secilmemis")
+            Exit Sub
+        End If
+        Dim no As String = Trim(OgrOgrenciNo.Text)
+        If MsgBox("          " & no & " Numarali " & Trim(OgrAdi.Text) & " " & Trim(OgrSoyadi.Text) & " Adli Ogrencinin Kaydi, Ders, Grup, Odeme ve Taksit Bilgileri Silinecektir. Silmek Istediginize Emin Misiniz?", MsgBoxStyle.YesNo, "Onay Alma") = MsgBoxResult.No Then Exit Sub
+        SilinenOgrencilerTableAdapter.Insert(no, Trim(OgrAdi.Text), Trim(OgrSoyadi.Text), Trim(ComboBox2.Text))
+        OgrencilerTableAdapter.OgrenciyiSil(no)
+        MuhOgrenciDetayTableAdapter.OgrenciSil(no)
+        MuhDersOgrenciTableAdapter.OgrenciSil(no)
+        MuhOgrenciOdemeTableAdapter.OgrenciSil(no)
+        GrupAtamaTableAdapter.OgrenciyiSil(no)
+        DanismanRaporTableAdapter.OgrencininTumRapSil(no)
+        DerslerTableAdapter.OgrencininTumDersleriniSil(no)
+        NotlarTableAdapter.OgrencininTumNotlariniSil("O", no)
+        TaksitKalanBorclarTableAdapter.OgrenciTumBorcSil(no)
+        TaksitOdemeleriTableAdapter.OgrenciTumTaksiOdeSil(no)
+        TaksitPlanlariTableAdapter.OgrenciTumPlanSil(no)
+        IslemGecmisiOgrenciYeniTableAdapter.Insert(no, Trim(OgrAdi.Text), Trim(OgrSoyadi.Text), "Silme", Format(Today.Date, "Short Date"), Format(Now, "HH:mm"), "OGRENCI SISTEMDEN SILINDI.", Trim(Form5.Kullanici))
+        OgrOgrenciNo.Text = "" : OgrAdi.Text = "" : OgrSoyadi.Text = ""
+        MsgBox("         Ogrenci kaydi basari ile silindi.", MsgBoxStyle.OkOnly, "Silme Islemi Basarili")
+    End Sub
 
     'Secilen ogrencinin bos / dolu saatlerini (DersKapatmaOgr) gosterir.
     Public Function DoluBosGunDoldurOgr()
@@ -118,7 +248,7 @@ Public Class Form8
         Form7.ShowDialog()
     End Sub
 
-    'Bilgileri Kaydet: Ogrenciler ve MuhOgrenciDetay'in guncelleme sorgulariyla yazar.
+    'Bilgileri Kaydet: Ogrenciler ve MuhOgrenciDetay'in guncelleme sorgulariyla yazar; ad, soyad ve sinif ders, grup, odeme, rapor ve taksit kayitlarina da yazilir.
     Private Sub Label203_Click(sender As Object, e As EventArgs) Handles Label203.Click
         If Trim(OgrOgrenciNo.Text) = "" Then
             MsgBox("          Lutfen Once 'Ogrenci Sec' ile Bilgilerini Guncellemek Istediginiz Ogrenciyi Seciniz.", MsgBoxStyle.OkOnly, "Ogrenci Secilmemis")
@@ -139,6 +269,15 @@ Public Class Form8
         Dim soyad As String = StrConv(LCase(Trim(OgrSoyadi.Text)), VbStrConv.ProperCase)
         OgrencilerTableAdapter.OgrenciBilgiGuncelle(ad, soyad, Trim(ComboBox2.Text), NumericUpDown1.Value, OgrCezaBaslangic.Value.Date, OgrCezaBitis.Value.Date, NumericUpDown2.Value, KayitTarihi.Value.Date, NumericUpDown3.Value, no)
         MuhOgrenciDetayTableAdapter.BilgiGuncelleDetay2(ad, soyad, Trim(ComboBox2.Text), OgrDogumTarihi.Value.Date, Trim(OgrAnneAdi.Text), Trim(OgrBabaAdi.Text), Trim(OgrEvTel.Text), Trim(OgrOgrenciCep.Text), Trim(OgrVeliCep.Text), Trim(OgrOkulu.Text), Trim(OgrAdres.Text), Trim(OgrNotumuz.Text), Trim(OgrOgrenciTC.Text), Trim(OgrAnneTC.Text), Trim(OgrBabaTC.Text), Trim(OgrEPosta.Text), Trim(OgrEPosta2.Text), Trim(OgrAnneMeslek.Text), Trim(OgrBabaMeslek.Text), no)
+        DerslerTableAdapter.OgrenciGuncellemeDerseEtki(ad, soyad, Trim(ComboBox2.Text), no)
+        GrupAtamaTableAdapter.OgrenciAdiGuncelle(ad, soyad, no)
+        GrupDersTableAdapter.OgrenciAdiGuncelle(ad, soyad, no)
+        MuhDersOgretmenTableAdapter.OgrenciBilgileriniGuncelle(ad, soyad, Trim(ComboBox2.Text), no)
+        TaksitOdemeleriTableAdapter.OgrenciBilgiGunncelle(ad, soyad, Trim(ComboBox2.Text), no)
+        TaksitPlanlariTableAdapter.OgrenciiBilgiGuncelle(ad, soyad, Trim(ComboBox2.Text), no)
+        GrupDersOgrenciTableAdapter.OgrenciBilgiGuncelle(ad, soyad, no)
+        MuhOgrenciOdemeTableAdapter.OgrenciBilgiGuncelle(ad, soyad, Trim(ComboBox2.Text), no)
+        DanismanRaporTableAdapter.OgrenciBilgiGuncelle(ad, soyad, Trim(ComboBox2.Text), no)
         IslemGecmisiOgrenciYeniTableAdapter.Insert(no, ad, soyad, "Guncelleme", Format(Today.Date, "Short Date"), Format(Now, "HH:mm"), "OGRENCI BILGILERI GUNCELLENDI. DERS HAKKI " & Eski11DersHakki & " > " & NumericUpDown1.Value & ", GRUP HAKKI " & EskiGrupDersHakki & " > " & NumericUpDown3.Value & ".", Trim(Form5.Kullanici))
         Eski11DersHakki = NumericUpDown1.Value
         EskiGrupDersHakki = NumericUpDown3.Value

@@ -195,4 +195,54 @@ Public Class RegistrationTests
         Assert.Equal({"Zehra", "Ali", "Fen Lisesi"}, Ortam.Satirlar(3, "SELECT Adi, BabaAdi, VeliCepiki FROM MuhOgrenciDetay").Rows(0).ItemArray.Select(Function(o) CStr(o)).ToArray())
         Assert.Contains("DERS HAKKI 4 > 9", CStr(Ortam.Deger(1, "SELECT Aciklama FROM IslemGecmisiOgrenciYeni WHERE IslemTuru = 'Guncelleme'")))
     End Sub
+
+    <Fact>
+    Public Sub OgretmenSecilirGuncellenirDerslereYazilir()
+        Ortam.Yeni()
+        Yaz(3, "INSERT INTO Ogretmenler VALUES ('T1', 'Ali', 'Veli', 'Matematik', 0); INSERT INTO OgretmenTel VALUES ('T1', '05351112233', 'Ali Veli');" &
+               "INSERT INTO Dersler (OgrenciNo, OgretmenNo, OgretmenAdi, OgretmenSoyadi) VALUES ('501', 'T1', 'Ali', 'Veli')")
+        Yaz(2, "INSERT INTO Branslar VALUES ('Fizik')")
+        Dim f8 = Ortam.Forms.Form8
+        f8.Show()
+        Ortam.Olay(f8.OgretmenlerDataGridView, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
+        Assert.Equal({"T1", "Ali", "05351112233", "Matematik"}, {f8.OgrtKodu.Text, f8.OgrtAdi.Text, f8.OgrtTel.Text, f8.ComboBox3.Text})
+        f8.OgrtAdi.Text = "ayse" : f8.OgrtTel.Text = "05359998877"
+        Ortam.Olay(f8.DataGridView2, "OnCellClick", New DataGridViewCellEventArgs(1, 1))
+        Ortam.Calistir(Sub() Ortam.Tikla(f8.Label205))
+        Assert.StartsWith("Kayit Basarili.!", Ortam.Gorulen.Last())
+        Assert.Equal({"Ayse", "Veli"}, Ortam.Satirlar(3, "SELECT OgretmenAdi, OgretmenSoyadi FROM Dersler").Rows(0).ItemArray.Select(Function(o) CStr(o)).ToArray())
+        Assert.Equal({"05359998877", "Ayse Veli"}, Ortam.Satirlar(3, "SELECT Telno, AdiSoyadi FROM OgretmenTel").Rows(0).ItemArray.Select(Function(o) CStr(o)).ToArray())
+        Assert.Equal("Fizik", Ortam.Deger(1, "SELECT YanBransi FROM YanBranslar WHERE OgretmenNo = 'T1'"))
+    End Sub
+
+    <Fact>
+    Public Sub OgrenciAdiDegisinceTaksitPlaninaYazilir()
+        Ortam.Yeni()
+        Yaz(3, "INSERT INTO Ogrenciler (OgrenciNo, Adi, Soyadi, Sinifi) VALUES ('501', 'Zeynep', 'Kaya', '9. Sinif'); INSERT INTO MuhOgrenciDetay (OgrenciNo) VALUES ('501');" &
+               "INSERT INTO TaksitPlanlari (OgrenciNo, Adi, Soyadi, Sinifi) VALUES ('501', 'Zeynep', 'Kaya', '9. Sinif')")
+        Dim f8 = Ortam.Forms.Form8
+        f8.Show()
+        f8.OgrOgrenciNo.Text = "501" : f8.OgrAdi.Text = "zehra" : f8.OgrSoyadi.Text = "Kaya" : f8.ComboBox2.Text = "10. Sinif"
+        Ortam.Calistir(Sub() Ortam.Tikla(f8.Label203))
+        Assert.Equal({"Zehra", "10. Sinif"}, Ortam.Satirlar(3, "SELECT Adi, Sinifi FROM TaksitPlanlari").Rows(0).ItemArray.Select(Function(o) CStr(o)).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub SilinenOgrenciNumarasiKayittaReddedilir()
+        Ortam.Yeni()
+        Yaz(3, "INSERT INTO Ogrenciler (OgrenciNo, Adi, Soyadi, Sinifi) VALUES ('501', 'Zeynep', 'Kaya', '9. Sinif'); INSERT INTO Dersler (OgrenciNo) VALUES ('501')")
+        Dim f8 = Ortam.Forms.Form8
+        f8.Show()
+        f8.OgrOgrenciNo.Text = "501" : f8.OgrAdi.Text = "Zeynep" : f8.OgrSoyadi.Text = "Kaya"
+        Ortam.Calistir(Sub() Ortam.Tikla(f8.Label207), Sub(m) m.DialogResult = DialogResult.No)
+        Assert.Equal(1L, Ortam.Deger(3, "SELECT COUNT(*) FROM Ogrenciler"))
+        Ortam.Calistir(Sub() Ortam.Tikla(f8.Label207))
+        Assert.Equal(0L, Ortam.Deger(3, "SELECT COUNT(*) FROM Ogrenciler") + Ortam.Deger(3, "SELECT COUNT(*) FROM Dersler"))
+        Dim f6 = Ortam.Forms.Form6
+        f6.Show()
+        f6.TextBox1.Text = "501" : f6.TextBox2.Text = "Ali" : f6.TextBox3.Text = "Can"
+        Ortam.Calistir(Sub() Ortam.Tikla(f6.Label215))
+        Assert.StartsWith("Ogrenci Numarasini Degistirin|", Ortam.Gorulen.Last())
+        Assert.Contains("Zeynep Kaya Adli Ogrenci", Ortam.Gorulen.Last())
+    End Sub
 End Class
