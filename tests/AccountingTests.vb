@@ -3,7 +3,7 @@
 Public Class AccountingTests
 
     Private Shared Function TL(ByVal d As Decimal) As String
-        Return Format(d, "#,##0.00")
+        Return d.ToString("#,##0.00", New Globalization.CultureInfo("tr-TR"))
     End Function
 
     ' A student and a teacher to work on (other areas register them), and receipt counters already in use.

@@ -73,7 +73,7 @@ Public Class ImportTests
         Assert.Equal({"k", "a", "k", "a"}, Ortam.Satirlar(3, "SELECT m1m, m2m, m23m, m140m FROM DersKapatma WHERE OgretmenKodu = 'T1'").Rows(0).ItemArray)
         Assert.Equal({"a", "k", "a", "k"}, Ortam.Satirlar(3, "SELECT m1m, m2m, m23m, m140m FROM DersKapatma WHERE OgretmenKodu = 'KsF42'").Rows(0).ItemArray)
         Assert.Equal({"Mehmet Ali", "Yilmaz", "Belirsiz", 0}, Ortam.Satirlar(3, "SELECT Adi, Soyadi, Bransi, VerdigiDers FROM Ogretmenler WHERE OgretmenKodu = 'KsF42'").Rows(0).ItemArray)
-        Assert.Equal({Format(0D, "#,##0.00"), Format(0D, "#,##0.00")}, Ortam.Satirlar(3, "SELECT KurumaGelen, GRPOgretmeneVerilecek FROM MuhOgretmenUcretleri WHERE OgretmenNo = 'KsF42'").Rows(0).ItemArray)
+        Assert.Equal({"0,00", "0,00"}, Ortam.Satirlar(3, "SELECT KurumaGelen, GRPOgretmeneVerilecek FROM MuhOgretmenUcretleri WHERE OgretmenNo = 'KsF42'").Rows(0).ItemArray)
         Assert.Equal("Mehmet Ali Yilmaz", Ortam.Deger(3, "SELECT AdiSoyadi FROM OgretmenTel WHERE Kod = 'KsF42'"))
         Assert.Equal(42L, Ortam.Deger(3, "SELECT SonOgretmenNosu FROM SonOgretmenNo"))
         Assert.Equal({"T1|Guncelleme|OGRETMENININ DOLU-BOS SAATLERI KASIF PROGRAMINDAN ALINARAK GUNCELLENDI|Yonetici",
@@ -145,7 +145,7 @@ Public Class ImportTests
         Assert.Equal("Asagidaki ogrencilerin disinda kalan 2 ogrenci veritabanina basariyla kaydedildi.", f38.Label2.Text)
         Assert.Equal({"4|1001|Ayse|Gul", "5|555|Eski|Ogrenci"}, f38.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray())
 
-        Assert.Equal({"1001|Ali|Kaya|Fen A|8|3|2|2030-09-01", "1002|Veli|Can|10 B|8|3|2|2030-09-01", "555|Eski|Ogrenci|9A|||"},
+        Assert.Equal({"1001|Alı|Kaya|Fen A|8|3|2|2030-09-01", "1002|Veli|Can|10 B|8|3|2|2030-09-01", "555|Eski|Ogrenci|9A|||"},
                      Ortam.Satirlar(3, "SELECT OgrenciNo || '|' || Adi || '|' || Soyadi || '|' || Sinifi || '|' || IFNULL(DersHakki, '') || '|' || IFNULL(IleriTarihDersSiniri, '') || '|' || IFNULL(GrupHakki, '') || IFNULL('|' || substr(KayitTarihi, 1, 10), '') FROM Ogrenciler ORDER BY OgrenciNo").Rows.Cast(Of DataRow).Select(Function(r) r(0)).ToArray())
         Assert.Equal({"1001|5321112233|0532 444 55 66", "1002||"}, Ortam.Satirlar(3, "SELECT OgrenciNo || '|' || OgrenciCep || '|' || VeliCep FROM MuhOgrenciDetay ORDER BY OgrenciNo").Rows.Cast(Of DataRow).Select(Function(r) r(0)).ToArray())
         Assert.Equal(2L, Ortam.Deger(3, "SELECT COUNT(*) FROM DersKapatmaOgr WHERE OgrenciNo IN ('1001', '1002') AND m1m = 'a' AND m140m = 'a'"))

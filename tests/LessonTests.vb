@@ -4,7 +4,7 @@
 Public Class LessonTests
 
     Private Shared Function TL(ByVal d As Decimal) As String
-        Return Format(d, "#,##0.00")
+        Return d.ToString("#,##0.00", New Globalization.CultureInfo("tr-TR"))
     End Function
 
     Private Shared Sub Yaz(ByVal Db As Integer, ByVal Sql As String)
@@ -184,11 +184,11 @@ Public Class LessonTests
                                                               g.Dispose()
                                                           End Sub),
                        Sonra(Of WindowsApplication1.Form62)(Sub(g)
-                                                               g.DataGridView1(3, 0).Value = "175"
+                                                               g.DataGridView1(3, 0).Value = "175,50"
                                                                g.DataGridView1(4, 0).Value = "80"
                                                                Ortam.Tikla(g.Label1)
                                                            End Sub))
-        Assert.Equal(TL(175), Ortam.Deger(3, "SELECT Borcu FROM MuhDersOgrenci"))
+        Assert.Equal(TL(175.5), Ortam.Deger(3, "SELECT Borcu FROM MuhDersOgrenci"))
         Assert.Equal(TL(80), Ortam.Deger(3, "SELECT Alacagi FROM MuhDersOgretmen"))
 
         ' Any other mode: Form63, one teacher fee on the lesson's first student.
@@ -201,11 +201,11 @@ Public Class LessonTests
                                                           End Sub),
                        Sonra(Of WindowsApplication1.Form63)(Sub(g)
                                                                g.DataGridView1(3, 0).Value = "160"
-                                                               g.TextBox1.Text = "90"
+                                                               g.TextBox1.Text = "90,50"
                                                                Ortam.Tikla(g.Label1)
                                                            End Sub))
         Assert.Equal(TL(160), Ortam.Deger(3, "SELECT Borcu FROM MuhDersOgrenci"))
-        Assert.Equal(TL(90), Ortam.Deger(3, "SELECT Alacagi FROM MuhDersOgretmen"))
+        Assert.Equal(TL(90.5), Ortam.Deger(3, "SELECT Alacagi FROM MuhDersOgretmen"))
     End Sub
 
     ' Group "Grup A" with 101 and 102 made on Form105 (a name typed but not saved is not theirs),

@@ -154,7 +154,7 @@ Public Class SmsTests
         Ortam.Calistir(Sub() Ortam.Tikla(f.Label21))
         Assert.StartsWith("GONDERIM BASARILI|", Ortam.Gorulen.Last())
         Assert.Equal({"Velinin Cebine", "1"}, Ortam.Satirlar(3, "SELECT gonderim_grubu, kisi_sayisi FROM Gonderim_Gecmisi").Rows(0).ItemArray.Select(Function(o) CStr(o)).ToArray())
-        Assert.Contains("{""Msisdn"":05324445566,""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:Degerli Velimiz; " & Format(Gecen, "Short date") & " tarihli " & Format(300D, "#,##0.00") & " TL, " & Format(Gecen.AddDays(1), "Short date") & " tarihli " & Format(1500D, "#,##0.00") & " TL tutarindaki taksitlerinizin son odeme tarihi gecmistir. Odeme yaptiysaniz bu mesaji dikkate almayiniz.""}", Gelen())
+        Assert.Contains("{""Msisdn"":05324445566,""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:Degerli Velimiz; " & Gecen.ToString("d.MM.yyyy") & " tarihli 300,00 TL, " & Gecen.AddDays(1).ToString("d.MM.yyyy") & " tarihli 1.500,00 TL tutarindaki taksitlerinizin son odeme tarihi gecmistir. Odeme yaptiysaniz bu mesaji dikkate almayiniz.""}", Gelen())
     End Sub
 
     ' Form75, attendance to the student: of 101's two lessons today only the attended one is named.
