@@ -275,6 +275,7 @@ Public Class Form8
         MuhDersOgretmenTableAdapter.OgrenciBilgileriniGuncelle(ad, soyad, Trim(ComboBox2.Text), no)
         TaksitOdemeleriTableAdapter.OgrenciBilgiGunncelle(ad, soyad, Trim(ComboBox2.Text), no)
         TaksitPlanlariTableAdapter.OgrenciiBilgiGuncelle(ad, soyad, Trim(ComboBox2.Text), no)
+        TaksitKalanBorclarTableAdapter.OgrenciBilgiGuncelle(ad, soyad, Trim(ComboBox2.Text), no)
         GrupDersOgrenciTableAdapter.OgrenciBilgiGuncelle(ad, soyad, no)
         MuhOgrenciOdemeTableAdapter.OgrenciBilgiGuncelle(ad, soyad, Trim(ComboBox2.Text), no)
         DanismanRaporTableAdapter.OgrenciBilgiGuncelle(ad, soyad, Trim(ComboBox2.Text), no)

@@ -219,12 +219,14 @@ Public Class RegistrationTests
     Public Sub OgrenciAdiDegisinceTaksitPlaninaYazilir()
         Ortam.Yeni()
         Yaz(3, "INSERT INTO Ogrenciler (OgrenciNo, Adi, Soyadi, Sinifi) VALUES ('501', 'Zeynep', 'Kaya', '9. Sinif'); INSERT INTO MuhOgrenciDetay (OgrenciNo) VALUES ('501');" &
-               "INSERT INTO TaksitPlanlari (OgrenciNo, Adi, Soyadi, Sinifi) VALUES ('501', 'Zeynep', 'Kaya', '9. Sinif')")
+               "INSERT INTO TaksitPlanlari (OgrenciNo, Adi, Soyadi, Sinifi) VALUES ('501', 'Zeynep', 'Kaya', '9. Sinif');" &
+               "INSERT INTO TaksitKalanBorclar (OgrenciNo, Adi, Soyadi, Sinifi) VALUES ('501', 'Zeynep', 'Kaya', '9. Sinif')")
         Dim f8 = Ortam.Forms.Form8
         f8.Show()
         f8.OgrOgrenciNo.Text = "501" : f8.OgrAdi.Text = "zehra" : f8.OgrSoyadi.Text = "Kaya" : f8.ComboBox2.Text = "10. Sinif"
         Ortam.Calistir(Sub() Ortam.Tikla(f8.Label203))
         Assert.Equal({"Zehra", "10. Sinif"}, Ortam.Satirlar(3, "SELECT Adi, Sinifi FROM TaksitPlanlari").Rows(0).ItemArray.Select(Function(o) CStr(o)).ToArray())
+        Assert.Equal({"Zehra", "10. Sinif"}, Ortam.Satirlar(3, "SELECT Adi, Sinifi FROM TaksitKalanBorclar").Rows(0).ItemArray.Select(Function(o) CStr(o)).ToArray())
     End Sub
 
     <Fact>
