@@ -262,6 +262,7 @@ Partial Class Form42
         Me.Label2.BackColor = System.Drawing.Color.PaleGoldenrod
         Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label2.Location = New System.Drawing.Point(58, 277)
+        Me.Label2.MinimumSize = New System.Drawing.Size(0, 17)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(117, 15)
         Me.Label2.TabIndex = 41

@@ -377,6 +377,7 @@ Partial Class Form76
         Me.Label12.BackColor = System.Drawing.Color.FromArgb(CType(CType(201, Byte), Integer), CType(CType(213, Byte), Integer), CType(CType(218, Byte), Integer))
         Me.Label12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label12.Location = New System.Drawing.Point(16, 195)
+        Me.Label12.MinimumSize = New System.Drawing.Size(0, 17)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(126, 15)
         Me.Label12.TabIndex = 41
