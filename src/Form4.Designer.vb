@@ -889,7 +889,7 @@ Partial Class Form4
         'Label18
         '
         Me.Label18.AutoSize = True
-        Me.Label18.Location = New System.Drawing.Point(647, 14)
+        Me.Label18.Location = New System.Drawing.Point(632, 14)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(99, 13)
         Me.Label18.TabIndex = 1
@@ -898,7 +898,7 @@ Partial Class Form4
         'Label19
         '
         Me.Label19.AutoSize = True
-        Me.Label19.Location = New System.Drawing.Point(270, 14)
+        Me.Label19.Location = New System.Drawing.Point(252, 14)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(126, 13)
         Me.Label19.TabIndex = 0
