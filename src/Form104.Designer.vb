@@ -1339,6 +1339,7 @@ Partial Class Form104
         'PictureBox16
         '
         Me.PictureBox16.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox16.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox16.Location = New System.Drawing.Point(70, 62)
         Me.PictureBox16.Name = "PictureBox16"
         Me.PictureBox16.Size = New System.Drawing.Size(586, 21)

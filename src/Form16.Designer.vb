@@ -1058,6 +1058,7 @@ Partial Class Form16
         'PictureBox12
         '
         Me.PictureBox12.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox12.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox12.Location = New System.Drawing.Point(107, 79)
         Me.PictureBox12.Name = "PictureBox12"
         Me.PictureBox12.Size = New System.Drawing.Size(244, 21)

@@ -1021,6 +1021,7 @@ Partial Class Form4
         'Baslik_Orta
         '
         Me.Baslik_Orta.Image = My.Resources.Resources.PencereUstOrta
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Baslik_Orta.Location = New System.Drawing.Point(40, 2)
         Me.Baslik_Orta.Name = "Baslik_Orta"
         Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
@@ -1192,6 +1193,7 @@ Partial Class Form4
         'PictureBox12
         '
         Me.PictureBox12.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox12.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox12.Location = New System.Drawing.Point(50, 123)
         Me.PictureBox12.Name = "PictureBox12"
         Me.PictureBox12.Size = New System.Drawing.Size(587, 21)
@@ -1287,6 +1289,7 @@ Partial Class Form4
         'PictureBox9
         '
         Me.PictureBox9.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox9.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox9.Location = New System.Drawing.Point(704, 123)
         Me.PictureBox9.Name = "PictureBox9"
         Me.PictureBox9.Size = New System.Drawing.Size(517, 21)

@@ -310,6 +310,7 @@ Partial Class Form52
         'PictureBox9
         '
         Me.PictureBox9.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox9.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox9.Location = New System.Drawing.Point(48, 221)
         Me.PictureBox9.Name = "PictureBox9"
         Me.PictureBox9.Size = New System.Drawing.Size(106, 21)
@@ -337,6 +338,7 @@ Partial Class Form52
         'PictureBox15
         '
         Me.PictureBox15.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox15.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox15.Location = New System.Drawing.Point(48, 23)
         Me.PictureBox15.Name = "PictureBox15"
         Me.PictureBox15.Size = New System.Drawing.Size(106, 21)

@@ -219,6 +219,7 @@ Partial Class Form68
         'PictureBox25
         '
         Me.PictureBox25.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox25.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox25.Location = New System.Drawing.Point(48, 27)
         Me.PictureBox25.Name = "PictureBox25"
         Me.PictureBox25.Size = New System.Drawing.Size(106, 21)
