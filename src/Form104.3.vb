@@ -127,8 +127,14 @@ Partial Public Class Form104
                         OgrencilerTableAdapter.FillBy(Me.Database3DataSet.Ogrenciler, Trim(OgrenciNo))
 
                         ' Column 12 of the student grid is read as the remaining group-lesson
-                        ' credit; zero or less starts the credit prompt.
+                        ' credit, less the rows already kept for this student in this batch;
+                        ' zero or less starts the credit prompt.
                         KalanHak = CInt(OgrencilerDataGridView.Rows.Item(0).Cells.Item(12).Value)
+                        For k = 0 To DGVGrupDers.Rows.Count - 2 Step +1
+                            If Trim(DGVGrupDers.Rows.Item(k).Cells.Item(5).Value) = OgrenciNo And Trim(DGVGrupDers.Rows.Item(k).Cells.Item(19).Value) = "E" Then
+                                KalanHak = KalanHak - 1
+                            End If
+                        Next
 
                         If KalanHak < 1 Then
                             Form103.Label1.Text = "          " & OgrenciAdi & " " & OgrenciSoyadi & " Adli Ogrenciniz, " & Format(DateAdd(DateInterval.Day, 7, DGV1.Rows.Item(i).Cells.Item(2).Value), "Short date") & " Tarihine Kopyalanacak Olan " & Trim(DGV1.Rows.Item(i).Cells.Item(1).Value) & " Grup Dersine Kaydedilmek Istendi Ancak Ogrencinizin " & KalanHak & " Adet Grup Ders Hakki Kalmis. Ne Yapmak Istediginizi Secip, 'Secimi Gerceklestir' Butonuna Basin."
@@ -286,7 +292,7 @@ Partial Public Class Form104
                         Form102.BireBirDersSil(Format(BaslangicTarihUyari, "Short date"), Trim(OgrenciNo), Trim(DGVGrupDers.Rows.Item(i).Cells.Item(17).Value), DersiOgretenKodu, OgrenciAdi, OgrenciSoyadi)
                     End If
 
-                    If Trim(DGVGrupDers.Rows.Item(i).Cells.Item(14).Value) = "Grup" Then
+                    If Trim(DGVGrupDers.Rows.Item(i).Cells.Item(18).Value) <> "-" Then
                         Form102.GrupDersiSil(Trim(OgrenciNo), Trim(DGVGrupDers.Rows.Item(i).Cells.Item(18).Value), OgrenciAdi, OgrenciSoyadi)
                     End If
 

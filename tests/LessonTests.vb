@@ -360,4 +360,26 @@ Public Class LessonTests
         Assert.Equal(0L, Sayi(3, "SELECT COUNT(*) FROM GrupDersOgretmen WHERE Tarih = '" & Sali & "' AND GrupKodu <> 'X'"))
         Assert.Equal({"2", "-2"}, Sutun(3, "SELECT GrupHakki FROM Ogrenciler WHERE OgrenciNo IN ('101', '102') ORDER BY OgrenciNo"))
     End Sub
+
+    <Fact>
+    Public Sub GrupHaftasiKopyalanirkenKopyalananDerslerHakkiAzaltir()
+        Ortam.Yeni() : Kisiler()
+        Dim d = GrupDersi()
+        d.Dispose()
+        Dim f = Ortam.Forms.Form102
+        ' Monday's and Tuesday's lessons are copied while 101 has one credit left, so Tuesday's copy asks
+        ' about 101 as well as 102 (the same Form103 shown again, answered by the same Secim); both are
+        ' dropped there.
+        Ortam.Calistir(Sub() Ortam.CiftTikla(f.DataGridView1, 1, 1))
+        Yaz(3, "UPDATE Ogrenciler SET GrupHakki = 1 WHERE OgrenciNo = '101'")
+        Ortam.Calistir(Sub() Ortam.Tikla(f.Label5),
+                       Sonra(Of WindowsApplication1.Form104)(Sub(g) Ortam.Tikla(g.Label8)),
+                       AddressOf Ortam.Kapat,
+                       Sub(g) Secim(CType(g, WindowsApplication1.Form103)))
+        Assert.Contains(Ortam.Gorulen, Function(x) x.StartsWith("Ders Kopyalama Basarili|"))
+        Dim Pazartesi = Format(Today.AddDays(15 - Weekday(Today, FirstDayOfWeek.Monday)), "yyyy-MM-dd") & " 00:00:00"
+        Assert.Equal({"101"}, Sutun(3, "SELECT OgrenciNo FROM GrupDersOgrenci WHERE Tarih = '" & Pazartesi & "'"))
+        Assert.Equal(0L, Sayi(3, "SELECT COUNT(*) FROM GrupDersOgrenci WHERE Tarih > '" & Pazartesi & "'"))
+        Assert.Equal("0", Sutun(3, "SELECT GrupHakki FROM Ogrenciler WHERE OgrenciNo = '101'")(0))
+    End Sub
 End Class
