@@ -349,8 +349,12 @@ Public Class Form36
 
     Private Sub Label6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label6.Click
 
-        ' The gate is Label8's text alone. A failed check also changes that text, so either result
-        ' lets saving go on.
+        ' The gate is Label8's text alone. A failed check sets that text to "Basarisiz X", which
+        ' stops saving here.
+        If Label8.Text = "Basarisiz X" Then
+            MsgBox("Kontrol Isleminde Ayni Ogrenci Numarasina Sahip Ogrenciler Bulundu. Lutfen Excel Dosyanizda Bu Bilgiyi Duzeltiniz.", , "Kontrol Basarisiz")
+            Exit Sub
+        End If
         If Label8.Text = "Kontrol Edilmedi" Then
             MsgBox("Kontrol Islemini Gerceklestirmemissiniz. Lutfen Once Yukaridaki 'Kontrol Et' Butonuna Basarak Kontrol Islemini Tamamlayin Ardindan Kayit Islemiyle Devam Edin.", , "Kontrol Yapilmamis")
             Exit Sub
@@ -432,7 +436,7 @@ Public Class Form36
 
                     ' With no row yet, one is inserted under code 1. Otherwise it is updated, so
                     ' it always holds the number and name of the most recently saved student.
-                    BilgiSonTableAdapter.Insert(1, "" + Trim(DataGridView1.Rows(a).Cells(1).Value) + " Numarali ve " + StrConv(LCase(Trim(DataGridView1.Rows(a).Cells(2).Value)), vbProperCase) + " " + StrConv(LCase(DataGridView1.Rows(a).Cells(3).Value), vbProperCase) + "")
+                    BilgiSonTableAdapter.Insert(1, "" + Trim(DataGridView1.Rows(a).Cells(1).Value) + " Numarali ve " + StrConv(LCase(Trim(DataGridView1.Rows(a).Cells(2).Value)), vbProperCase) + " " + StrConv(LCase(Trim(DataGridView1.Rows(a).Cells(3).Value)), vbProperCase) + "")
                 Else
 
                     BilgiSonTableAdapter.BilgiGuncelle("" + Trim(DataGridView1.Rows(a).Cells(1).Value) + " Numarali ve " + StrConv(LCase(Trim(DataGridView1.Rows(a).Cells(2).Value)), vbProperCase) + " " + StrConv(LCase(Trim(DataGridView1.Rows(a).Cells(3).Value)), vbProperCase) + "", 1)

@@ -111,39 +111,49 @@ Public Class ImportTests
         Ortam.Yeni()
         Yaz(3, "INSERT INTO Ogrenciler (OgrenciNo, Adi, Soyadi, Sinifi) VALUES ('555', 'Eski', 'Ogrenci', '9A')")
         Ortam.Forms.Form5.Kullanici = "Yonetici"
-        Dim Dosya = Xlsx(1, 1, "No", 1, 2, "Adi",
-                         2, 1, 1001, 2, 2, "ALI", 2, 3, "KAYA", 2, 4, "FEN A", 2, 5, 5321112233, 2, 6, "0532 444 55 66",
-                         3, 1, 1002, 3, 2, "veli", 3, 3, "can", 3, 4, "10 B",
-                         4, 1, 1001, 4, 2, "Ayse", 4, 3, "Gul", 4, 4, "9A",
-                         5, 1, "555", 5, 2, "Eski", 5, 3, "Ogrenci", 5, 4, "9A")
+        Dim Satirlar() As Object = {1, 1, "No", 1, 2, "Adi",
+                                    2, 1, 1001, 2, 2, "ALI", 2, 3, "KAYA", 2, 4, "FEN A", 2, 5, 5321112233, 2, 6, "0532 444 55 66",
+                                    3, 1, 1002, 3, 2, "veli", 3, 3, "can", 3, 4, "10 B"}
+        Dim Kayitli() As Object = {5, 1, "555", 5, 2, "Eski", 5, 3, "Ogrenci", 5, 4, "9A"}
         Dim f6 = Ortam.Forms.Form6
         f6.Show()
         Dim Adim2 As WindowsApplication1.Form36 = Nothing, Satir = 0
         ' The registration screen's entry opens step 1; step 2 checks (Form37), saves (Form38) and is closed.
-        Ortam.Calistir(Sub() Ortam.Tikla(f6.Label279),
-                       Sub(g) g.BeginInvoke(Sub()
-                                                Dim f = CType(g, WindowsApplication1.Form35)
-                                                f.TextBox1.Text = Dosya
-                                                f.NumericUpDown2.Value = 5
-                                                f.NumericUpDown8.Value = 8 : f.NumericUpDown7.Value = 3 : f.NumericUpDown3.Value = 2
-                                                f.DateTimePicker2.Value = New Date(2030, 9, 1)
-                                                Ortam.Tikla(f.Label1)
-                                                Ortam.Tikla(f.Kapat)
-                                            End Sub),
-                       Sub(g) g.BeginInvoke(Sub()
-                                                Adim2 = CType(g, WindowsApplication1.Form36)
-                                                Satir = Adim2.DataGridView1.Rows.Count
-                                                Ortam.Tikla(Adim2.Label3)
-                                                Ortam.Tikla(Adim2.Label6)
-                                                Ortam.Tikla(Adim2.Kapat)
-                                            End Sub))
-        Assert.Equal({"Excel Dosyasindan Ogrenci Alma - Adim 1|", "Excel Dosyasindan Ogrenci Alma - Adim 2|", "Excel Dosyasinda Ayni Numarali Ogrenciler|", "Kayitli Ogrenci Numaralari|"}, Ortam.Gorulen)
+        Dim Aktar = Sub(Dosya As String)
+                        Ortam.Calistir(Sub() Ortam.Tikla(f6.Label279),
+                                       Sub(g) g.BeginInvoke(Sub()
+                                                                Dim f = CType(g, WindowsApplication1.Form35)
+                                                                f.TextBox1.Text = Dosya
+                                                                f.NumericUpDown2.Value = 5
+                                                                f.NumericUpDown8.Value = 8 : f.NumericUpDown7.Value = 3 : f.NumericUpDown3.Value = 2
+                                                                f.DateTimePicker2.Value = New Date(2030, 9, 1)
+                                                                Ortam.Tikla(f.Label1)
+                                                                Ortam.Tikla(f.Kapat)
+                                                            End Sub),
+                                       Sub(g) g.BeginInvoke(Sub()
+                                                                Adim2 = CType(g, WindowsApplication1.Form36)
+                                                                Satir = Adim2.DataGridView1.Rows.Count
+                                                                Ortam.Tikla(Adim2.Label3)
+                                                                Ortam.Tikla(Adim2.Label6)
+                                                                Ortam.Tikla(Adim2.Kapat)
+                                                            End Sub))
+                    End Sub
+        ' Rows 2 and 4 of the sheet share a number: the check fails and saving is refused.
+        Aktar(Xlsx(Satirlar.Concat({4, 1, 1001, 4, 2, "Ayse", 4, 3, "Gul", 4, 4, "9A"}).Concat(Kayitli).ToArray()))
+        Assert.Equal({"Excel Dosyasindan Ogrenci Alma - Adim 1|", "Excel Dosyasindan Ogrenci Alma - Adim 2|", "Excel Dosyasinda Ayni Numarali Ogrenciler|", "Kontrol Basarisiz|Kontrol Isleminde Ayni Ogrenci Numarasina Sahip Ogrenciler Bulundu. Lutfen Excel Dosyanizda Bu Bilgiyi Duzeltiniz."}, Ortam.Gorulen)
         Assert.Equal(4, Satir)
         Assert.Equal("Basarisiz X", Adim2.Label8.Text)
         Assert.Equal({"Excel dosyanizdaki 2, 4 numarali satirlarda bulunan ogrencilerin, ogrenci numaralari aynidir. Lutfen excel dosyanizda bu bilgiyi duzeltiniz."}, Ortam.Forms.Form37.ListBox1.Items.Cast(Of String).ToArray())
+        Assert.Equal(1L, Ortam.Deger(3, "SELECT COUNT(*) FROM Ogrenciler"))
+
+        ' The corrected sheet passes the check and is saved; the number already registered is listed.
+        Ortam.Gorulen.Clear()
+        Aktar(Xlsx(Satirlar.Concat(Kayitli).ToArray()))
+        Assert.Equal({"Excel Dosyasindan Ogrenci Alma - Adim 1|", "Excel Dosyasindan Ogrenci Alma - Adim 2|", "Kayitli Ogrenci Numaralari|"}, Ortam.Gorulen)
+        Assert.Equal(3, Satir)
         Dim f38 = Ortam.Forms.Form38
         Assert.Equal("Asagidaki ogrencilerin disinda kalan 2 ogrenci veritabanina basariyla kaydedildi.", f38.Label2.Text)
-        Assert.Equal({"4|1001|Ayse|Gul", "5|555|Eski|Ogrenci"}, f38.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray())
+        Assert.Equal({"5|555|Eski|Ogrenci"}, f38.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray())
 
         Assert.Equal({"1001|Alı|Kaya|Fen A|8|3|2|2030-09-01", "1002|Veli|Can|10 B|8|3|2|2030-09-01", "555|Eski|Ogrenci|9A|||"},
                      Ortam.Satirlar(3, "SELECT OgrenciNo || '|' || Adi || '|' || Soyadi || '|' || Sinifi || '|' || IFNULL(DersHakki, '') || '|' || IFNULL(IleriTarihDersSiniri, '') || '|' || IFNULL(GrupHakki, '') || IFNULL('|' || substr(KayitTarihi, 1, 10), '') FROM Ogrenciler ORDER BY OgrenciNo").Rows.Cast(Of DataRow).Select(Function(r) r(0)).ToArray())
