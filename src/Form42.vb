@@ -358,6 +358,8 @@ Public Class Form42
     ''' too.
     ''' </summary>
     Private Sub OgrencilerDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles OgrencilerDataGridView.CellContentClick
+        ' A header click has no data row, so there is nothing to toggle.
+        If e.RowIndex < 0 Then Exit Sub
         ' A check cell never set holds Nothing, which does not equal True. Such rows go to the
         ' Else branch and become ticked.
         If OgrencilerDataGridView.CurrentRow.Cells(0).Value = True Then
