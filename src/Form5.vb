@@ -156,8 +156,8 @@ Public Class Form5
 
         Me.BeklePanel.Visible = False
 
-        ' Lines after this block read rows 0, 1 and 5 of BilgilerDataGridView without a guard. The
-        ' Bilgiler table must therefore hold at least six rows even if this block fails silently.
+        ' Lines after this block read rows 0, 1 and 5 of BilgilerDataGridView. If this block fails,
+        ' the error is shown and those reads are skipped when fewer than six rows are present.
         Try
             Me.BilgilerTableAdapter1.Fill(Me.Database2DataSet.Bilgiler)
             ' Overwrites logo.bmp with Gecici.bmp and then loads logo.bmp. Image.FromFile keeps
@@ -168,7 +168,8 @@ Public Class Form5
             PictureBox1.Width = Val(Trim(BilgilerDataGridView.Rows(3).Cells(1).Value))
             PictureBox1.Height = Val(Trim(BilgilerDataGridView.Rows(4).Cells(1).Value))
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Hata Olustu")
+            If BilgilerDataGridView.Rows.Count < 6 Then Exit Sub
         End Try
 
         ' Rows 0 and 1 are joined with a space, so "A" and "B" become "A B" in both the label and
