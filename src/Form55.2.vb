@@ -42,6 +42,7 @@ Partial Public Class Form55
         Dim OgretmenKodu As String
         ' Excel Uygulamamızı Sanal Olarak Açtırdık...
         Dim xlApp As Object = CreateObject("Excel.Application")
+        Try
         ' Cells is late-bound through Object, so every later xlApp.Cells call is resolved at run
         ' time against the active sheet of the workbook opened next.
         xlApp.Visible = False            ' Görünmez Olduğuna Dikkat
@@ -344,10 +345,18 @@ Partial Public Class Form55
             F = 4
         Next J
 
-        ' Excel is closed only after every teacher row has been written.
+        ' On the normal path Excel is closed only after every teacher row has been written.
         BeklePanel.Visible = False
         xlApp.Workbooks.Close()
         xlApp.Quit()
+        Catch
+            Try
+                xlApp.Workbooks.Close()
+            Finally
+                xlApp.Quit()
+            End Try
+            Throw
+        End Try
 
 
         MsgBox(I & " Ogretmene Ait Saatler Ogretmenlerin Tablosunda 'Dolu' - Bos' Olarak Basariyla Islendi.!" & vbCr & "Not: Ana Sayfadaki 'Kayit Guncelle' Bolumune Girip Buradan Ogretmenlerin Dolu ve Bos Saatlerini Inceleyebilirsiniz.", MsgBoxStyle.OkOnly, "Islem Basarili")
