@@ -511,11 +511,10 @@ Partial Public Class Form6
         ' Shrinks the grid by 22 pixels for each hour below 20; with 8 hours the height is 443 -
         ' 12 * 22 = 179.
         DataGridView2.Height = 443 - (20 - toplamiter) * 22
-        ' Only the labels for existing hours are made visible; labels past the count are not
-        ' touched here.
-        For Sat = 0 To toplamiter - 1
-            HficiLabelOgr(Sat).Visible = True
-            HfsonuLabelOgr(Sat).Visible = True
+        ' Only the labels for existing hours are made visible; labels past the count are hidden.
+        For Sat = 0 To HficiLabelOgr.Length - 1
+            HficiLabelOgr(Sat).Visible = Sat < toplamiter
+            HfsonuLabelOgr(Sat).Visible = Sat < toplamiter
         Next
         RadioButton2.Checked = True
         TextBox1.Text = ""
