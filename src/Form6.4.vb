@@ -34,7 +34,13 @@ Partial Public Class Form6
 
         ' Shows both label arrays at indexes 0 to count - 1, so a count of 8 touches indexes 0 to
         ' 7. Each array must hold at least that many labels or indexing throws, and a count of 0
-        ' runs the loop zero times. Labels are only switched on here, never off.
+        ' runs the loop zero times. All labels are switched off first, so a lowered count hides the rest.
+        For Each Lbl As Label In HficiLabel
+            Lbl.Visible = False
+        Next
+        For Each Lbl As Label In HfsonuLabel
+            Lbl.Visible = False
+        Next
         For i = 0 To SahanSayisiYenile - 1
             HficiLabel(i).Visible = True
             HfsonuLabel(i).Visible = True
@@ -898,7 +904,7 @@ Partial Public Class Form6
 
     Private Sub DateTimePicker1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.LostFocus
         ' Hides Label101 and Label108 again when the picker loses focus.
-        DateTimePicker1.CalendarTitleBackColor = Color.PaleGoldenrod
+        DateTimePicker1.CalendarTitleBackColor = Color.White
         Label101.Visible = False
         Label108.Visible = False
     End Sub
@@ -912,7 +918,7 @@ Partial Public Class Form6
         Try
             ' Any exception from the query, from reading the cell, or from converting it lands in
             ' the Catch. For example, a DBNull value cannot become the String that Trim expects.
-            ' In that case the click ends without any message box.
+            ' In that case the click ends with a short error message box.
             BilgiSonTableAdapter.BilgiBul(Database2DataSet.BilgiSon, "1")
             If BilgiSonDataGridView.Rows.Count = 0 Then
                 MsgBox("          Sisteme Daha Once Hicbir Ogrenci Kaydedilmemistir.", MsgBoxStyle.OkOnly, "Sisteme Ogrenci Kaydedilmemis")
@@ -923,6 +929,7 @@ Partial Public Class Form6
             End If
         Catch
             Problem = True
+            MsgBox("          Bilgi Alinamadi.", MsgBoxStyle.OkOnly, "Hata")
         End Try
 
     End Sub
