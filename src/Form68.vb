@@ -223,7 +223,7 @@ Public Class Form68
             ' throws an exception.
             TamKisim = Convert.ToInt32(Int(TurkLirsit))
             ' Kurus is the remainder in hundredths; for 1250.75 it is 125075 - 125000 = 75.
-            Kurus = (TurkLirsit * 100) - (TamKisim * 100)   'Rakam Kurus
+            Kurus = (TurkLirsit * 100) - (CDec(TamKisim) * 100)   'Rakam Kurus
             ' Two nested rectangles, 2 units apart, give the note a double outer border.
             e.Graphics.DrawRectangle(Pens.Black, left, top, 765, 420)
             e.Graphics.DrawRectangle(Pens.Black, left - 2, top - 2, 769, 424)
@@ -526,6 +526,7 @@ Public Class Form68
             If SenetNo = VadeSayisi Then
                 PrintPreviewControl1.Rows = Int(SenetNo / 2) + SenetNo Mod 2
                 e.HasMorePages = False
+                DisposeAll(fontsmallbold, fontbigbold, fontbold, fontcontent, FontItalic, myBrush, myHatchBrush)
                 Exit Sub
             Else
                 ' Moves on to the next note. An odd number starts a new page, so the loop ends and
@@ -542,6 +543,13 @@ Public Class Form68
         ' from the already advanced SenetNo.
         e.HasMorePages = True
         top = e.MarginBounds.Top
+        DisposeAll(fontsmallbold, fontbigbold, fontbold, fontcontent, FontItalic, myBrush, myHatchBrush)
+    End Sub
+
+    Private Shared Sub DisposeAll(ByVal ParamArray items() As IDisposable)
+        For Each item As IDisposable In items
+            item.Dispose()
+        Next
     End Sub
 
     ''' <summary>
@@ -572,7 +580,7 @@ Public Class Form68
         If m.Msg = WM_MOUSEWHEEL Then
             ' The high word of WParam holds the wheel delta; an arithmetic shift keeps its sign,
             ' and a negative value means the wheel turned toward the user.
-            Dim Delta As Integer = m.WParam.ToInt32() >> 16
+            Dim Delta As Integer = CInt((m.WParam.ToInt64() << 32) >> 48)
             If Delta < 0 Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, New IntPtr(SB_PAGEDOWN), IntPtr.Zero)
             Else
