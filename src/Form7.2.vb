@@ -398,9 +398,9 @@ Partial Public Class Form7
             ' Int truncates the share per word: 4 words give Int(7.5) = 7, and 6 words give 5.
             Sayi = Int(30 / Kelime.Length)
         End If
-        ' A share of 1 to 3 is raised to 4, so a cut word keeps at least 3 letters before its dot.
-        ' For example, 10 words give 3, which becomes 4.
-        If (Sayi > 0) And (Sayi < 4) Then Sayi = 4
+        ' A share below 4 is raised to 4, so a cut word keeps at least 3 letters before its dot.
+        ' For example, 10 words give 3, and 40 words give 0; both become 4.
+        If Sayi < 4 Then Sayi = 4
 
         ' Button13 is rebuilt from empty each time, so the short name always reflects the current
         ' TextBox4 text.
