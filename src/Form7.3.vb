@@ -633,7 +633,7 @@ Partial Class Form7
         ' The trimmed text is compared with "(Grup)" before any database call, so " (Grup) " typed
         ' with spaces is caught too. The message says the program uses this name to mark group
         ' lessons, and the box is not cleared on this exit.
-        If Trim(TextBox3.Text) = "(Grup)" Then
+        If String.Equals(Trim(TextBox3.Text), "(Grup)", StringComparison.OrdinalIgnoreCase) Then
             MsgBox("          (Grup) Adi Program Tarafindan Grup Derslerini Tanimlamak Amaciyla Kullanildigindan, Sinif Adina (Grup) Verilemez", MsgBoxStyle.OkOnly, "Farkli Isim Girin")
             Exit Sub
         End If
