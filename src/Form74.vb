@@ -337,6 +337,7 @@ Public Class Form74
 
         ' The object is late-bound COM. Passing False to Open makes send block until the whole
         ' reply arrives.
+        Try
         xHttp = CreateObject("MSXML2.ServerXMLHTTP")
 
         xHttp.Open("POST", My.Settings.SmsApiAdresi & "GetSenders", False)
@@ -378,6 +379,10 @@ Public Class Form74
             MsgBox("Sistemden Kaynakli Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyiniz.", MsgBoxStyle.OkOnly)
             Exit Sub
         End If
+        Catch
+            BeklePanel.Visible = False
+            MsgBox("Sistemden Kaynakli Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyiniz.", MsgBoxStyle.OkOnly)
+        End Try
 
     End Sub
 
