@@ -239,7 +239,7 @@ Partial Public Class Form75
     Public Function MesajTabloBoyut()
         If DataGridView3.Rows.Count = 0 Then
             DataGridView3.Width = 979
-            DataGridView3.Height = 157
+            DataGridView3.Height = 177
         End If
         If DataGridView3.Rows.Count = 1 Then
             DataGridView3.Width = 979
