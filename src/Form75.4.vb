@@ -436,12 +436,16 @@ Partial Public Class Form75
 
     End Sub
     ''' <summary>
-    ''' Toggles the current row's tick. The event argument is not read, so a content click in any
+    ''' Toggles the current row's tick. Header clicks are ignored, and a content click in any
     ''' column toggles the row. Ticking colours the row, adds 1 to SecilenMiktar and appends the
     ''' student to DataGridView1. Unticking clears the colours, subtracts 1, and calls DGVSIL to
     ''' remove the student.
     ''' </summary>
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
+
+        If e.RowIndex < 0 Then
+            Exit Sub
+        End If
 
         DataGridView3.Rows.Clear()
         Label20.Text = "0"
