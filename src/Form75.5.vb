@@ -181,7 +181,7 @@ Partial Public Class Form75
             zamanimiz(6) = Now.Millisecond
             ' ZAMAN SATIRI 
 
-            Mesaj_ID2 = zamanimiz(0) & zamanimiz(1) & zamanimiz(2) & zamanimiz(3) & zamanimiz(4) & zamanimiz(5) & zamanimiz(6)
+            Mesaj_ID2 = zamanimiz(0) & zamanimiz(1).PadLeft(2, "0"c) & zamanimiz(2).PadLeft(2, "0"c) & zamanimiz(3).PadLeft(2, "0"c) & zamanimiz(4).PadLeft(2, "0"c) & zamanimiz(5).PadLeft(2, "0"c) & zamanimiz(6).PadLeft(3, "0"c)
 
 
             If RadioButton1.Checked = True Or RadioButton3.Checked = True Then
