@@ -256,7 +256,7 @@ Public Class Form84
                 ' The default photo and the FotografSecilmemis marker are set first, so they
                 ' remain if the student's own photo cannot be loaded. Errors are swallowed, which
                 ' leaves the previous image in place.
-                Form8.PictureBox22.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Fotograflar\" & "FotoYok.jpg")
+                FotoYukle(My.Computer.FileSystem.CurrentDirectory & "\Fotograflar\" & "FotoYok.jpg")
             Catch ex As Exception
             End Try
             Form8.FotoYolu = "FotografSecilmemis"
@@ -264,7 +264,7 @@ Public Class Form84
                 ' The photo path is the current directory plus Fotograflar, then the trimmed value
                 ' in row 5, column 1 of Form5.BilgilerDataGridView, then the student number and
                 ' ".bmp".
-                Form8.PictureBox22.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Fotograflar\" & Trim(Form5.BilgilerDataGridView.Rows(5).Cells(1).Value) & Trim(OgrenciNoTextBox.Text) & ".bmp")
+                FotoYukle(My.Computer.FileSystem.CurrentDirectory & "\Fotograflar\" & Trim(Form5.BilgilerDataGridView.Rows(5).Cells(1).Value) & Trim(OgrenciNoTextBox.Text) & ".bmp")
             Catch ex As Exception
             End Try
             ' Called only after every Form8 field has been set.
@@ -272,5 +272,14 @@ Public Class Form84
         End If
         ' Runs whether or not a student was copied, so every double-click closes the dialog.
         Me.Dispose()
+    End Sub
+    Private Sub FotoYukle(ByVal Yol As String)
+        Dim Yeni As Image
+        Using Kaynak As Image = Image.FromFile(Yol)
+            Yeni = New Bitmap(Kaynak)
+        End Using
+        Dim Eski As Image = Form8.PictureBox22.Image
+        Form8.PictureBox22.Image = Yeni
+        If Eski IsNot Nothing Then Eski.Dispose()
     End Sub
 End Class
