@@ -288,13 +288,17 @@ Partial Public Class Form88
                         ' The third argument False makes Open synchronous, so send returns only
                         ' after the whole reply has arrived and ResponseText can be read on the
                         ' next line.
-                        wReq.Open("POST", URL, False)
-                        wReq.setRequestHeader("Content-Type", "application/json")
-                        wReq.send("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}")
-                        ' The reply text goes to Kod_Bul, and its result is compared as a string.
-                        ' Only "200" continues, "401" is reported as wrong account details, and
-                        ' anything else is reported as a temporary problem.
-                        Islem = Kod_Bul(wReq.ResponseText)
+                        Try
+                            wReq.Open("POST", URL, False)
+                            wReq.setRequestHeader("Content-Type", "application/json")
+                            wReq.send("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}")
+                            ' The reply text goes to Kod_Bul, and its result is compared as a string.
+                            ' Only "200" continues, "401" is reported as wrong account details, and
+                            ' anything else, or a failed request, is reported as a temporary problem.
+                            Islem = Kod_Bul(wReq.ResponseText)
+                        Catch ex As Exception
+                            Islem = ""
+                        End Try
                         If Islem <> "200" Then
                             If Islem = "401" Then
                                 MsgBox("          Programa Tanitmis Oldugunuz Uyelik Bilgileriniz Hatalidir. Lutfen Sms Servis Saglayici Ayarlari Bolumunden Bu Bilgileri Programa Kaydettikten Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hatali Uyelik Bilgisi")
