@@ -84,6 +84,7 @@ Public Class Form23
     ''' the check cell itself, as on the Veli Raporu screen.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim Secili As Boolean = (DataGridView1.CurrentRow.Cells(0).Value = True)
         DataGridView1.CurrentRow.Cells(0).Value = Not Secili

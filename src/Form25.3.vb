@@ -419,6 +419,7 @@ Partial Public Class Form25
     ''' made the clicked row current.
     ''' </summary>
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         DataGridView3.Rows.Clear()
         Label22.Text = "0"
 

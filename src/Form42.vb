@@ -428,6 +428,7 @@ Public Class Form42
     ''' Ticking a class here changes no student by itself; Label16_Click applies the ticked classes.
     ''' </summary>
     Private Sub DataGridView3_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         If DataGridView3.Rows.Count = 0 Then Exit Sub
         If DataGridView3.CurrentRow.Cells(0).Value = False Then
             DataGridView3.CurrentRow.Cells(0).Value = True

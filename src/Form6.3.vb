@@ -309,6 +309,7 @@ Partial Public Class Form6
     ''' default style shows again. Empty grids are ignored.
     ''' </summary>
     Private Sub DataGridView3_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         If DataGridView3.Rows.Count = 0 Then Exit Sub
 
         If DataGridView3.CurrentRow.Cells(0).Value = False Then
@@ -328,6 +329,7 @@ Partial Public Class Form6
     ''' Same checklist toggle for DataGridView4.
     ''' </summary>
     Private Sub DataGridView4_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView4.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         If DataGridView4.Rows.Count = 0 Then Exit Sub
 
         If DataGridView4.CurrentRow.Cells(0).Value = False Then

@@ -475,6 +475,7 @@ Partial Public Class Form76
     ''' The old message preview is cleared because the selection has changed.
     ''' </summary>
     Private Sub DataGridView2_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         '+-------------------------------------------------------------------------------- 
         'Ders Listesinde Yer Alan bir Kişiye Tıklayınca Bu İşlem Yapılacak
         '13.01.2015

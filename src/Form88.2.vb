@@ -40,6 +40,7 @@ Partial Public Class Form88
     ''' move by one, and CheckBox7 is synced.
     ''' </summary>
     Private Sub MuhOgrenciDetayDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MuhOgrenciDetayDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         DataGridView2.Rows.Clear()
         ' Column 0 holds the tick. An unset value does not equal True, so such a row is ticked on
         ' its first click.
@@ -211,6 +212,7 @@ Partial Public Class Form88
     ''' Label14, SecilenMiktar2 and CheckBox1.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         DataGridView2.Rows.Clear()
         If DataGridView1.CurrentRow.Cells(0).Value = True Then
             DataGridView1.CurrentRow.Cells(0).Value = False
