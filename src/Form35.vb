@@ -95,6 +95,7 @@ Public Class Form35
         End If
 
         Dim xlApp As Object = CreateObject("Excel.Application")
+        Try
         xlApp.Visible = False
         xlApp.Workbooks.Open(Trim(TextBox1.Text))
 
@@ -106,6 +107,14 @@ Public Class Form35
 
         xlApp.Workbooks.Close()
         xlApp.Quit()
+        Catch
+            Try
+                xlApp.Workbooks.Close()
+            Finally
+                xlApp.Quit()
+            End Try
+            Throw
+        End Try
 
         Form36.DgvBoyut()
         Form36.ShowDialog()
