@@ -44,10 +44,14 @@ Partial Public Class Form25
         Dim Bosluk As String
         Dim Degisken As Object
         Degisken = CreateObject("MSXML2.ServerXMLHTTP")
+        Try
         Degisken.Open("POST", My.Settings.SmsApiAdresi & "GetCredit", False)
         Degisken.setRequestHeader("Content-Type", "application/json")
         Degisken.send("{""Credential"":{""Username"":""" + Kullanici_Adi + """,""Password"":""" + Sifresi + """,""ResellerID"":2}}")
         Donus_2 = Kod_Bul(Degisken.ResponseText)
+        Catch
+            Donus_2 = ""
+        End Try
         '*****************KULLANICI BILGILERI KONTROL EDILDI
         If Donus_2 <> "200" Then
             If Donus_2 = "401" Then

@@ -97,12 +97,16 @@ Partial Public Class Form75
         Dim Mesaj_Adeti_Int As Integer
 
         Dim CSScalistir_Baglanti As Object = CreateObject("MSXML2.ServerXMLHTTP") ' Kredi Sorgulama fonksiyonu baslatiliyor
+        Try
         With CSScalistir_Baglanti
             .Open("POST", My.Settings.SmsApiAdresi & "GetCredit", False) ' baglaniyoruz
             .setRequestHeader("Content-Type", "application/json; charset=UTF-8") ' kodlama ayari atiyoruz (Tüm Dillere Göre Uyumlu)
             .send("{" & """Credential""" & ":" & "{" & """Username" & """" & ":" & """" & Kullanici_Adi & """" & "," & """Password" & """" & ":" & """" & Sifresi & """" & "," & """ResellerID" & """" & ":2}}") ' kod gonderiyoruz
             Kod = Kod_Bul(.ResponseText) ' Cevap Paketini Aliyoruz
         End With
+        Catch
+            Kod = ""
+        End Try
         If Kod <> "200" Then
             If Kod = "401" Then
                 MsgBox("          Programa Tanitmis Oldugunuz Uyelik Bilgileriniz Hatalidir. Lutfen Sms Servis Saglayici Ayarlari Bolumunden Bu Bilgileri Programa Kaydettikten Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hatali Uyelik Bilgisi")

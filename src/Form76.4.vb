@@ -63,6 +63,7 @@ Partial Public Class Form76
 
         ' The third argument False makes send block until the reply arrives, so ResponseText can
         ' be read right after it.
+        Try
         myhttp.Open("POST", My.Settings.SmsApiAdresi & "GetCredit", False)
         myhttp.setRequestHeader("Content-Type", "application/json")
         myhttp.send("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}")
@@ -70,6 +71,9 @@ Partial Public Class Form76
         ' Kod_Bul's result is compared as text. "401" means the login was rejected, and any value
         ' other than "200" is treated as a general failure.
         Sonuc1 = Kod_Bul(myhttp.ResponseText)
+        Catch
+            Sonuc1 = ""
+        End Try
 
         If Sonuc1 = "401" Then
             MsgBox("          Programa Tanitmis Oldugunuz Uyelik Bilgileriniz Hatalidir. Lutfen Sms Servis Saglayici Ayarlari Bolumunden Bu Bilgileri Programa Kaydettikten Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hatali Uyelik Bilgisi")

@@ -167,13 +167,18 @@ Public Class Form79
         Dim PostText = "{""Credential"":{""Username"":""" + Kullanici_Adi + """,""Password"":""" + Sifresi + """,""ResellerID"":2}}"
 
         Dim XML = CreateObject("MSXML2.ServerXMLHTTP")
+        Dim Kod As String
+        Try
         With XML
             .Open("POST", My.Settings.SmsApiAdresi & "GetCredit", False)
             .setRequestHeader("Content-Type", "application/json")
             .send(PostText)
         End With
 
-        Dim Kod As String = Kod_Bul(XML.ResponseText)
+        Kod = Kod_Bul(XML.ResponseText)
+        Catch
+            Kod = ""
+        End Try
 
         If Kod <> "200" Then
 
