@@ -101,7 +101,7 @@ Partial Public Class Form25
             Exit Sub
         End If
         If Donus_4 = "200" Then
-            Tarih = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond
+            Tarih = Format(Now, "yyyyMMddHHmmssfff")
             If RadioButton3.Checked = True Then Alan = "Velinin Cebine" Else Alan = "Ogrencinin Cebine"
             Adet = Mesaj_Adeti
             saatx = Now.Hour

@@ -132,9 +132,9 @@ Partial Public Class Form76
         ' Every other code has already returned above, so this branch always runs when control
         ' reaches it.
         If Sonuc2 = "200" Then
-            ' This identifier joins the parts without zero padding, so its length varies with the
-            ' time of the send.
-            time = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond
+            ' This identifier joins the parts with zero padding, so sends at different times never
+            ' share it.
+            time = Format(Now, "yyyyMMddHHmmssfff")
             Mesaj_Adeti_Kaydet = Mesaj_Adeti
             ' Hour and minute are padded to two digits each. For example, 9 hours and 5 minutes
             ' becomes "09:05".

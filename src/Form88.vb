@@ -373,7 +373,7 @@ Partial Public Class Form88
                                         ' The parts are joined without padding. For example, month
                                         ' 1 with day 12 and month 11 with day 2 both contribute
                                         ' "112" to this key.
-                                        OAyMili = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond
+                                        OAyMili = Format(Now, "yyyyMMddHHmmssfff")
                                         oMSGrupAdi = "Serbest Sms"
                                         Miktar = Mesaj_Adeti
                                         ' Hour and minute are padded to two digits. For example,
