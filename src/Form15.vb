@@ -92,10 +92,14 @@ Public Class Form15
 
                     ' The paths use / because the image file is opened by native code, which MONO_IOMAP does not map.
                     If Form5.GeciciMi = False Then
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp"), leftMargin, topMargin, W, H)
+                        Using Logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp")
+                            e.Graphics.DrawImage(Logo, leftMargin, topMargin, W, H)
+                        End Using
                     End If
                     If Form5.GeciciMi = True Then
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp"), leftMargin, topMargin, W, H)
+                        Using Logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp")
+                            e.Graphics.DrawImage(Logo, leftMargin, topMargin, W, H)
+                        End Using
                     End If
 
                     ' The name from grid rows 0 and 1 is drawn just to the right of the logo, one
@@ -200,6 +204,11 @@ Public Class Form15
             PrintPreviewControl1.Rows = SayfaNo
             e.HasMorePages = False
         End If
+        fSayfaBaslik.Dispose()
+        fBaslikAlti.Dispose()
+        f10NormalBaski.Dispose()
+        f10KalinBaski.Dispose()
+        NormalYazi.Dispose()
     End Sub
 
     ''' <summary>

@@ -122,10 +122,14 @@ Public Class Form20
                     ' directory is drawn.
                     ' The paths use / because the image file is opened by native code, which MONO_IOMAP does not map.
                     If Form5.GeciciMi = False Then
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp"), leftMargin, topMargin, WLogoX, LLogoX)
+                        Using Logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp")
+                            e.Graphics.DrawImage(Logo, leftMargin, topMargin, WLogoX, LLogoX)
+                        End Using
                     End If
                     If Form5.GeciciMi = True Then
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp"), leftMargin, topMargin, WLogoX, LLogoX)
+                        Using Logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp")
+                            e.Graphics.DrawImage(Logo, leftMargin, topMargin, WLogoX, LLogoX)
+                        End Using
                     End If
                     ' Rows 0 and 1 of the info grid are joined and drawn 1 unit to the right of
                     ' the logo.
@@ -267,6 +271,11 @@ Public Class Form20
             PrintPreviewControl1.Rows = SayfaNo
             e.HasMorePages = False
         End If
+        fntKonu.Dispose()
+        fntSayi.Dispose()
+        fntTamAliniyor.Dispose()
+        fntBaslik.Dispose()
+        BrushSiyah.Dispose()
     End Sub
 
     ''' <summary>

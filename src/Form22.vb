@@ -148,10 +148,14 @@ Public Class Form22
                         ' Form5.GeciciMi picks which bitmap is drawn from the Logo folder under
                         ' the current directory; the image is scaled into the quarter-size box at
                         ' the top-left corner of the margin.
-                        e.Graphics.DrawImage(Drawing.Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp"), SayfaSol, SayfaUst, Resim1GenisY, Resim1UzunY)
+                        Using Logo As Image = Drawing.Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp")
+                            e.Graphics.DrawImage(Logo, SayfaSol, SayfaUst, Resim1GenisY, Resim1UzunY)
+                        End Using
                     End If
                     If Form5.GeciciMi = True Then
-                        e.Graphics.DrawImage(Drawing.Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp"), SayfaSol, SayfaUst, Resim1GenisY, Resim1UzunY)
+                        Using Logo As Image = Drawing.Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp")
+                            e.Graphics.DrawImage(Logo, SayfaSol, SayfaUst, Resim1GenisY, Resim1UzunY)
+                        End Using
                     End If
 
 
@@ -323,6 +327,11 @@ Public Class Form22
             e.HasMorePages = False
         End If
 
+        baslikfont.Dispose()
+        basliknfont.Dispose()
+        normalfont.Dispose()
+        kehfont.Dispose()
+        drawBrush.Dispose()
     End Sub
 
     Private Sub TrackBar1_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll

@@ -81,6 +81,7 @@ Public Class Form24
         Dim MyFont9 As Font = New Font("Arial", 9, FontStyle.Regular, GraphicsUnit.Point, 0)
         Dim MyFont9Bold As Font = New Font("Arial", 9, FontStyle.Bold, GraphicsUnit.Point, 0)
         Dim myBrush As New SolidBrush(Color.Black)
+        Try
         Dim myRect As New Rectangle(10, 10, 100, 20)
         Dim BottomMargin As Single = e.MarginBounds.Bottom
         Dim LeftMargin As Single = e.MarginBounds.Left
@@ -388,6 +389,13 @@ Public Class Form24
             e.HasMorePages = False
         End If
 
+        Finally
+            MyFont12Underline.Dispose()
+            MyFont16Bold.Dispose()
+            MyFont9.Dispose()
+            MyFont9Bold.Dispose()
+            myBrush.Dispose()
+        End Try
     End Sub
 
     ''' <summary>

@@ -193,6 +193,11 @@ Public Class Form43
                 e.HasMorePages = False
             End If
         End If
+        fSayfaBaslik.Dispose()
+        fBaslikAlti.Dispose()
+        f9Normal.Dispose()
+        f9Kalin.Dispose()
+        NormalYazi.Dispose()
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged

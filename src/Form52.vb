@@ -212,10 +212,14 @@ Public Class Form52
                 ' loaded from the Logo folder under the current directory on every page.
                 ' The paths use / because the image file is opened by native code, which MONO_IOMAP does not map.
                 If Form5.GeciciMi = False Then
-                    e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp"), X + 40, Y + 50, M, P2)
+                    Using Logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp")
+                        e.Graphics.DrawImage(Logo, X + 40, Y + 50, M, P2)
+                    End Using
                 End If
                 If Form5.GeciciMi = True Then
-                    e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp"), X + 40, Y + 50, M, P2)
+                    Using Logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp")
+                        e.Graphics.DrawImage(Logo, X + 40, Y + 50, M, P2)
+                    End Using
                 End If
                 ' Kazan shifts the two header lines down to line up with the logo's height. For
                 ' example, P2 = 100 gives (85/2) = 42.5, which rounds to 42, so the first line
@@ -228,10 +232,14 @@ Public Class Form52
 
                 If RadioButton4.Checked Then
                     If Form5.GeciciMi = False Then
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp"), X + 40, Y + 620, M, P2)
+                        Using Logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp")
+                            e.Graphics.DrawImage(Logo, X + 40, Y + 620, M, P2)
+                        End Using
                     End If
                     If Form5.GeciciMi = True Then
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp"), X + 40, Y + 620, M, P2)
+                        Using Logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp")
+                            e.Graphics.DrawImage(Logo, X + 40, Y + 620, M, P2)
+                        End Using
                     End If
                     e.Graphics.DrawString(Trim(BilgilerDataGridView.Rows.Item(0).Cells.Item(1).Value), XUst, Firca, X + 45 + M, Y + 606 + Kazan)
                     e.Graphics.DrawString(Trim(BilgilerDataGridView.Rows.Item(1).Cells.Item(1).Value), XUst, Firca, X + 45 + M, Y + 630 + Kazan)
@@ -337,6 +345,13 @@ Public Class Form52
                 e.Graphics.DrawString("NOT :" & Notumuz, XDigerBilgi, Firca, X + 40, Y + 1090)
             End If
         End If
+        XUst.Dispose()
+        XUst2.Dispose()
+        XDigerBaslik.Dispose()
+        XDigerBilgi.Dispose()
+        XDigerBilgi1.Dispose()
+        Firca.Dispose()
+        Pen1.Dispose()
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged

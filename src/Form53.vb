@@ -195,10 +195,14 @@ Public Class Form53
                 ' under the process's current directory, not the executable's folder.
                 ' The paths use / because the image file is opened by native code, which MONO_IOMAP does not map.
                 If Not Form5.GeciciMi Then
-                    e.Graphics.DrawImage(System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp")), x + 40, y + 50, LogoGenislik, LogoYukseklik)
+                    Using Logo As Image = System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp"))
+                        e.Graphics.DrawImage(Logo, x + 40, y + 50, LogoGenislik, LogoYukseklik)
+                    End Using
                 End If
                 If Form5.GeciciMi Then
-                    e.Graphics.DrawImage(System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp")), x + 40, y + 50, LogoGenislik, LogoYukseklik)
+                    Using Logo As Image = System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp"))
+                        e.Graphics.DrawImage(Logo, x + 40, y + 50, LogoGenislik, LogoYukseklik)
+                    End Using
                 End If
                 ' This offset centres the two 24-unit-spaced text lines against the logo. For a
                 ' height of 50, (50-15)/2 = 17.5 rounds to 18, so the lines land at y+54 and y+78
@@ -209,10 +213,14 @@ Public Class Form53
                 e.Graphics.DrawString(Trim(BilgilerDataGridView.Rows(1).Cells(1).Value), myFont1, myBrush, x + 45 + LogoGenislik, y + 60 + Boslugunuz)
                 If RadioButton4.Checked Then
                     If Not Form5.GeciciMi Then
-                        e.Graphics.DrawImage(System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp")), x + 40, y + 620, LogoGenislik, LogoYukseklik)
+                        Using Logo As Image = System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "/Logo/logo.bmp"))
+                            e.Graphics.DrawImage(Logo, x + 40, y + 620, LogoGenislik, LogoYukseklik)
+                        End Using
                     End If
                     If Form5.GeciciMi Then
-                        e.Graphics.DrawImage(System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp")), x + 40, y + 620, LogoGenislik, LogoYukseklik)
+                        Using Logo As Image = System.Drawing.Image.FromFile((My.Computer.FileSystem.CurrentDirectory & "/Logo/Gecici.bmp"))
+                            e.Graphics.DrawImage(Logo, x + 40, y + 620, LogoGenislik, LogoYukseklik)
+                        End Using
                     End If
                     e.Graphics.DrawString(Trim(BilgilerDataGridView.Rows(0).Cells(1).Value), myFont1, myBrush, x + 45 + LogoGenislik, y + 606 + Boslugunuz)
                     e.Graphics.DrawString(Trim(BilgilerDataGridView.Rows(1).Cells(1).Value), myFont1, myBrush, x + 45 + LogoGenislik, y + 630 + Boslugunuz)
@@ -318,6 +326,13 @@ Public Class Form53
             End If
         End If
 
+        myFont1.Dispose()
+        myFont2.Dispose()
+        myFont3.Dispose()
+        myFont4.Dispose()
+        myFont5.Dispose()
+        myBrush.Dispose()
+        CizgiPen.Dispose()
     End Sub
 
     ''' <summary>

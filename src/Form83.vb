@@ -146,6 +146,10 @@ Public Class Form83
             e.Graphics.DrawString("* Rapor Olusturma Tarihi : " & Today.Date, f10Normal, Brushes.Black, SolKenar, UstKenar)
             e.HasMorePages = False
         End If
+        fSayfaBaslik.Dispose()
+        fBaslikAlti.Dispose()
+        f10Normal.Dispose()
+        f10Kalin.Dispose()
     End Sub
 
     '########## BUTON ISLEMLERI ##########
