@@ -125,17 +125,16 @@ Public Class Form59
         TextBox1.Text = ""
 
         ' ClearBeforeFill empties the table first, and the bound grid then lists its rows from
-        ' index 0. Rows 8 to 11 must exist, and column 1 is the Bilgi value.
+        ' index 0. Rows 8, 9 and 11 must exist, and column 1 is the Bilgi value.
         BilgilerTableAdapter.Fill(Database2DataSet.Bilgiler)
-        Dim TD_Adresi As String = Trim(BilgilerDataGridView.Rows(8).Cells(1).Value)
-        Dim KLLNC_ADI As String = Trim(BilgilerDataGridView.Rows(9).Cells(1).Value)
-        Dim KLLNC_SFR As String = Trim(BilgilerDataGridView.Rows(10).Cells(1).Value)
-        Dim TD_ADI As String = Trim(BilgilerDataGridView.Rows(11).Cells(1).Value)
+        Dim Kullanici_Adi As String = Trim(BilgilerDataGridView.Rows(8).Cells(1).Value)
+        Dim Sifresi As String = Trim(BilgilerDataGridView.Rows(9).Cells(1).Value)
+        Dim Kullanici_No As String = Trim(BilgilerDataGridView.Rows(11).Cells(1).Value)
         ' The caller must set Label9 before the form loads, because its text is used as the SMS
         ' ID.
         Dim SMS_ID As String = Trim(Label9.Text)
 
-        RAPOR = ws.RaporSorgula(TD_ADI, TD_Adresi, KLLNC_ADI, SMS_ID, "")
+        RAPOR = ws.RaporSorgula(Kullanici_No, Kullanici_Adi, Sifresi, SMS_ID, "")
         ' The service separates report lines with "<br>", which become line breaks in the
         ' multiline box.
         TextBox1.Text = RAPOR.Replace("<br>", System.Environment.NewLine)
