@@ -200,7 +200,7 @@ Partial Public Class Form100
         Dim holdme As Integer
         Dim Tutar As Decimal
         Dim ZamaniString As String
-        Dim Deneme As Integer
+        Dim SilinecekSatir As Integer
         Dim hataverdi As Exception
 
         ' Builds the time as zero-padded HH:mm for the history row. For example, 9:05 gives "09"
@@ -221,40 +221,40 @@ Partial Public Class Form100
         ' CurrentRow can be missing when no cell is selected. In that case the first row is used
         ' instead.
         Try
-            Deneme = DataGridView3.CurrentRow.Index
+            SilinecekSatir = DataGridView3.CurrentRow.Index
         Catch hataverdi
-            Deneme = 0
+            SilinecekSatir = 0
         End Try
 
 
         ' Columns 0, 1 and 2 are the student number, first name and last name. The name is used in
         ' both the confirmation and the success messages.
-        LblOgrAdSoyad = Trim(DataGridView3.Rows(Deneme).Cells(1).Value) & " " & Trim(DataGridView3.Rows(Deneme).Cells(2).Value)
+        LblOgrAdSoyad = Trim(DataGridView3.Rows(SilinecekSatir).Cells(1).Value) & " " & Trim(DataGridView3.Rows(SilinecekSatir).Cells(2).Value)
         If MsgBox("          " & LblOgrAdSoyad & " Adli Ogrenciyi Dersten Cikarmak Istediginize Emin Misiniz?", MsgBoxStyle.YesNo, "Cikarma Onayi") = MsgBoxResult.No Then
             Exit Sub
         End If
 
         ' The student's link is deleted from both the lesson table and the group-student table.
         ' Both are keyed by the lesson code and the student number.
-        GrupDersTableAdapter.BirOgrencininDersiniSil(Trim(DersKodumuz), Trim(DataGridView3.Rows(Deneme).Cells(0).Value))
-        GrupDersOgrenciTableAdapter.OgrencininDersiniSil(Trim(DersKodumuz), Trim(DataGridView3.Rows(Deneme).Cells(0).Value))
+        GrupDersTableAdapter.BirOgrencininDersiniSil(Trim(DersKodumuz), Trim(DataGridView3.Rows(SilinecekSatir).Cells(0).Value))
+        GrupDersOgrenciTableAdapter.OgrencininDersiniSil(Trim(DersKodumuz), Trim(DataGridView3.Rows(SilinecekSatir).Cells(0).Value))
         ' The student history note records the group name, teacher, date and time taken from this
         ' window's labels. These labels must already be filled when the window opens.
-        IslemGecmisiOgrenciYeniTableAdapter.Insert(Trim(DataGridView3.Rows(Deneme).Cells(0).Value), Trim(DataGridView3.Rows(Deneme).Cells(1).Value), Trim(DataGridView3.Rows(Deneme).Cells(2).Value), "Silme", Format(Today.Date, "Short Date"), Trim(ZamaniString), "GRUP DERSTEN SILME (Grup: " & Trim(Label214.Text) & ", Ogretmen: " & Trim(Label15.Text) & ", Tarih: " & Trim(Label16.Text) & ", Saat: " & Trim(Label17.Text) & ")", Trim(Form5.Kullanici))
+        IslemGecmisiOgrenciYeniTableAdapter.Insert(Trim(DataGridView3.Rows(SilinecekSatir).Cells(0).Value), Trim(DataGridView3.Rows(SilinecekSatir).Cells(1).Value), Trim(DataGridView3.Rows(SilinecekSatir).Cells(2).Value), "Silme", Format(Today.Date, "Short Date"), Trim(ZamaniString), "GRUP DERSTEN SILME (Grup: " & Trim(Label214.Text) & ", Ogretmen: " & Trim(Label15.Text) & ", Tarih: " & Trim(Label16.Text) & ", Saat: " & Trim(Label17.Text) & ")", Trim(Form5.Kullanici))
 
 
         ' Calls the student adapter's group-lesson update with 1 for this student, in step with
         ' the link deletions above.
-        OgrencilerTableAdapter.GrupDersVersSil(1, Trim(DataGridView3.Rows(Deneme).Cells(0).Value))
+        OgrencilerTableAdapter.GrupDersVersSil(1, Trim(DataGridView3.Rows(SilinecekSatir).Cells(0).Value))
 
         ' Refreshes Form1's student table only when this window was opened from Form1 and the
         ' removed student is the one shown there.
-        If Trim(Label20.Text) = "Form1" AndAlso Trim(DataGridView3.Rows(Deneme).Cells(0).Value) = Trim(Form1.OgrNumara.Text) Then
+        If Trim(Label20.Text) = "Form1" AndAlso Trim(DataGridView3.Rows(SilinecekSatir).Cells(0).Value) = Trim(Form1.OgrNumara.Text) Then
             Form1.SecilenOgrenciyiTabloyaDoldur()
         End If
         ' The grid row is removed only after the database and history writes. Until then, the
         ' row's cells are still needed for the student number and name.
-        DataGridView3.Rows.Remove(DataGridView3.Rows(Deneme))
+        DataGridView3.Rows.Remove(DataGridView3.Rows(SilinecekSatir))
 
         Label221.Text = "Derse Kayitli Ogrenci Sayisi : " & CStr(DataGridView3.Rows.Count)
 

@@ -386,7 +386,7 @@ Public Class Form36
         BeklePanel.Refresh()
         Dim gelens As Integer
         gelens = DataGridView1.Rows.Count
-        Dim zzzz As Boolean
+        Dim KayitliMi As Boolean
         Dim a As Integer
         Dim sonuc As Boolean = True
         ' Form38's grid collects the rows whose number is already registered, so entries left from
@@ -398,11 +398,11 @@ Public Class Form36
         For a = 0 To DataGridView1.Rows.Count - 1
 
 
-            zzzz = OgrencilerTableAdapter.OgrenciNoKayitliMi(Trim(DataGridView1.Rows(a).Cells(1).Value))
+            KayitliMi = OgrencilerTableAdapter.OgrenciNoKayitliMi(Trim(DataGridView1.Rows(a).Cells(1).Value))
 
             ' Only the spreadsheet row number, student number and both names are copied to Form38.
             ' Clearing sonuc switches the ending to Form38 instead of closing the form.
-            If zzzz = True Then
+            If KayitliMi = True Then
                 Form38.DataGridView1.Rows.Add()
                 Form38.DataGridView1.Rows(Form38.DataGridView1.Rows.Count - 1).Cells(0).Value = DataGridView1.Rows(a).Cells(0).Value
                 Form38.DataGridView1.Rows(Form38.DataGridView1.Rows.Count - 1).Cells(1).Value = DataGridView1.Rows(a).Cells(1).Value
@@ -413,7 +413,7 @@ Public Class Form36
 
             End If
 
-            If zzzz = False Then
+            If KayitliMi = False Then
 
                 ' Names and class are lowercased and then proper-cased, so "MEHMET ALI" becomes
                 ' "Mehmet Ali". The other values come from Form35's number and date controls, and
