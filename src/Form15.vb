@@ -335,7 +335,7 @@ Public Class Form15
         If m.Msg = WM_MOUSEWHEEL Then
             ' The wheel delta is in the high word of WParam; a negative value means the wheel
             ' moved toward the user, which scrolls down one page.
-            Dim scroll As Integer = (m.WParam.ToInt32() >> 16)
+            Dim scroll As Integer = CInt((m.WParam.ToInt64() << 32) >> 48)
             If scroll < 0 Then
                 SendMessage(Me.PrintPreviewControl1.Handle, WM_VSCROLL, SB_PAGEDOWN, IntPtr.Zero)
             Else

@@ -404,12 +404,12 @@ Public Class Form20
     End Sub
 
     ''' <summary>
-    ''' The wheel delta sits in the high word of WParam; shifting right by 16 keeps its sign, so a
-    ''' downward turn of -120 scrolls the preview one page down.
+    ''' The wheel delta sits in the high word of WParam's low 32 bits; shifting them right keeps its
+    ''' sign, so a downward turn of -120 scrolls the preview one page down.
     ''' </summary>
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         If m.Msg = WM_MOUSEWHEEL Then
-            Dim wheel_delta As Integer = m.WParam.ToInt32 >> 16
+            Dim wheel_delta As Integer = CInt((m.WParam.ToInt64() << 32) >> 48)
             If wheel_delta < 0 Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, SB_PAGEDOWN, 0)
             Else

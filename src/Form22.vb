@@ -479,7 +479,7 @@ Public Class Form22
     ''' </summary>
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         If m.Msg = WM_MOUSEWHEEL Then
-            Dim i As Integer = m.WParam.ToInt32() >> 16
+            Dim i As Integer = CInt((m.WParam.ToInt64() << 32) >> 48)
             If i < 0 Then
                 SendMessage(Me.PrintPreviewControl1.Handle, WM_VSCROLL, New IntPtr(SB_PAGEDOWN), IntPtr.Zero)
             Else

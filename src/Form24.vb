@@ -557,7 +557,7 @@ Public Class Form24
         If m.Msg = WM_MOUSEWHEEL Then
             ' The high 16 bits of wParam hold the signed wheel delta, and the arithmetic shift
             ' keeps its sign, so a negative value means the wheel turned toward the user.
-            Dim Val As Integer = m.WParam.ToInt32 >> 16 'only -120 / +120 even with high speed scroll, because ZOOM is ok!!!
+            Dim Val As Integer = CInt((m.WParam.ToInt64() << 32) >> 48) 'only -120 / +120 even with high speed scroll, because ZOOM is ok!!!
             If Val < 0 Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, SB_PAGEDOWN, IntPtr.Zero)
             Else

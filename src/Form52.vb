@@ -405,10 +405,10 @@ Public Class Form52
     Protected Overrides Sub WndProc(ByRef m As Message)
         If m.Msg = WM_MOUSEWHEEL Then
             Dim d As Integer
-            ' The wheel delta is the signed high word of WParam, so shifting a signed Int32 right
-            ' by 16 keeps its sign. A negative delta means the wheel turned toward the user, which
+            ' The wheel delta is the signed high word of WParam's low 32 bits, so shifting them
+            ' right keeps its sign. A negative delta means the wheel turned toward the user, which
             ' pages down.
-            d = m.WParam.ToInt32() >> 16
+            d = CInt((m.WParam.ToInt64() << 32) >> 48)
             If d < 0 Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, New IntPtr(3), IntPtr.Zero)
             Else

@@ -400,7 +400,7 @@ Public Class Form53
     ''' </summary>
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         If m.Msg = WM_MOUSEWHEEL Then
-            Dim WParam As Int32 = m.WParam.ToInt32() >> 16
+            Dim WParam As Int32 = CInt((m.WParam.ToInt64() << 32) >> 48)
             If WParam < 0 Then
                 SendMessage(Me.PrintPreviewControl1.Handle, WM_VSCROLL, CType(SB_PAGEDOWN, IntPtr), IntPtr.Zero)
             Else
