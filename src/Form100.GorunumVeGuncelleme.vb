@@ -276,10 +276,11 @@ Partial Public Class Form100
             ComboBox1.SelectedIndex = Int(Virgul)
             TextBox25.Text = Trim(GrupDersOgretmenDataGridView.Rows(0).Cells(11).Value)
             Label214.Text = Trim(GrupDersOgretmenDataGridView.Rows(0).Cells(5).Value)
+            ' These baselines are what Kapat_Click and UcretGuncelle compare against. With no
+            ' teacher row they stay empty and 0, as the topic and fee boxes do.
+            IlkKonu = Trim(GrupDersOgretmenDataGridView.Rows(0).Cells(11).Value)
+            IlkUcret = GrupDersOgretmenDataGridView.Rows(0).Cells(7).Value
         End If
-        ' These baselines are what Kapat_Click and UcretGuncelle compare against.
-        IlkKonu = Trim(GrupDersOgretmenDataGridView.Rows(0).Cells(11).Value)
-        IlkUcret = GrupDersOgretmenDataGridView.Rows(0).Cells(7).Value
         DataGridView3.Columns("Column1").Visible = False
         DataGridView3.Columns("Column4").Visible = False
         DataGridView3.RowsDefaultCellStyle.BackColor = Color.Beige

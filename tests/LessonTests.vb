@@ -331,6 +331,26 @@ Public Class LessonTests
     End Sub
 
     <Fact>
+    Public Sub OgretmenSatiriOlmayanGrupDersiAcilirVeKapanir()
+        Ortam.Yeni() : Kisiler()
+        Dim d = GrupDersi()
+        d.Dispose()
+        ' The lesson's teacher row is missing (as Form100's load allows): it opens from the student's
+        ' timetable with its students, and closes without asking about a topic or a fee.
+        Yaz(3, "DELETE FROM GrupDersOgretmen")
+        Dim f = Program()
+        Dim Acilan As WindowsApplication1.Form100 = Nothing
+        Ortam.Gorulen.Clear()
+        Ortam.Calistir(Sub() Ortam.CiftTikla(f.DataGridView1, 0, 1), Sonra(Of WindowsApplication1.Form100)(Sub(g)
+                                                                                                                  Acilan = g
+                                                                                                                  Assert.Equal("Derse Kayitli Ogrenci Sayisi : 2", g.Label221.Text)
+                                                                                                                  Ortam.Tikla(g.Kapat)
+                                                                                                              End Sub))
+        Assert.Equal({"Grup Ders Bilgileri|"}, Ortam.Gorulen)
+        Assert.True(Acilan.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub GrupHaftasiKopyalanirHakkiBitenOgrenciCikarilir()
         Ortam.Yeni() : Kisiler()
         Dim d = GrupDersi()
