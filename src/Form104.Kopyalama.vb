@@ -56,9 +56,9 @@ Partial Public Class Form104
 
 
         Dim YeniDersKodu As String
-        ' dkodu goes up by one for each copied lesson and is put in front of the current time to
-        ' form its new code. For example, the second lesson at 14:07:09 gives "2" & 14 & 7 & 9 =
-        ' "21479".
+        ' dkodu goes up by one for each copied lesson and is put in front of the current date and
+        ' time, to the millisecond, to form its new code, as Form102 makes its codes. For example,
+        ' the second lesson on 05.03.26 at 14:07:09.123 gives "2" & "050326140709123".
         Dim dkodu As Integer = 0
         Dim UyariVer As Boolean = False
         Dim DersDurum, GrupDersi, GrupAdi As String
@@ -91,7 +91,7 @@ Partial Public Class Form104
                 ' One new code is made per copied lesson. Every student row and the teacher row of
                 ' that lesson share it.
                 dkodu = dkodu + 1
-                YeniDersKodu = dkodu & DateTime.Now.Hour & DateTime.Now.Minute & DateTime.Now.Second
+                YeniDersKodu = dkodu & Format(Now, "ddMMyyHHmmssfff")
 
                 ' Counts the students dropped from this lesson. After the student loop it decides
                 ' whether the lesson still gets a teacher row.

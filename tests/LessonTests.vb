@@ -361,6 +361,9 @@ Public Class LessonTests
         Ortam.Calistir(Sub() Ortam.CiftTikla(f.DataGridView1, 1, 1))
         Dim Sali = Format(Today.AddDays(16 - Weekday(Today, FirstDayOfWeek.Monday)), "yyyy-MM-dd") & " 00:00:00"
         Yaz(3, "INSERT INTO GrupDersOgretmen VALUES ('Z', '" & Sali & "', '10:00', 2, 'Fizik', 'Grup X', 'X', '" & TL(300) & "', 'T1', 'Mehmet', 'Oz', '')")
+        ' Lessons copied on earlier days, whose codes were the first lesson's "1" & hour & minute & second
+        ' (those of the coming half minute): the new copy's code must be none of them.
+        Yaz(3, String.Join(";", Enumerable.Range(0, 30).Select(Function(k) Now.AddSeconds(k)).Select(Function(t) "INSERT INTO GrupDersOgretmen VALUES ('1" & t.Hour & t.Minute & t.Second & "', '2025-01-06 00:00:00', '10:00', 2, 'Fizik', 'Grup X', 'X', '" & TL(300) & "', 'T1', 'Mehmet', 'Oz', '')")))
         Ortam.Calistir(Sub() Ortam.Tikla(f.Label5),
                        Sonra(Of WindowsApplication1.Form104)(Sub(g)
                                                                 Assert.Equal(False, g.DGV1(0, 1).Value)
@@ -377,6 +380,7 @@ Public Class LessonTests
         Assert.Equal({"101"}, Sutun(3, "SELECT OgrenciNo FROM GrupDersOgrenci WHERE Tarih = '" & Yeni & "'"))
         Assert.Equal({"101"}, Sutun(3, "SELECT OgrenciNo FROM GrupDers WHERE Tarih = '" & Yeni & "' AND derslik = 'Derslik 1'"))
         Assert.Equal(TL(300), Ortam.Deger(3, "SELECT Alacagi FROM GrupDersOgretmen WHERE Tarih = '" & Yeni & "'"))
+        Assert.Equal(1L, Sayi(3, "SELECT COUNT(*) FROM GrupDersOgretmen WHERE DersKodu = (SELECT DersKodu FROM GrupDersOgretmen WHERE Tarih = '" & Yeni & "')"))
         Assert.Equal(0L, Sayi(3, "SELECT COUNT(*) FROM GrupDersOgretmen WHERE Tarih = '" & Sali & "' AND GrupKodu <> 'X'"))
         Assert.Equal({"2", "-2"}, Sutun(3, "SELECT GrupHakki FROM Ogrenciler WHERE OgrenciNo IN ('101', '102') ORDER BY OgrenciNo"))
     End Sub
