@@ -115,34 +115,34 @@ Partial Public Class Form55
             ' other name adds no row to any grid.
             If Trim(gun) = "PAZARTESİ" Then
                 b = xlApp.Cells(5, K).Value
-                ' The first two characters of the row-5 header, trimmed, become the hour number.
-                ' Example: "3 …" gives "3" and "12…" gives "12". A header shorter than two
-                ' characters makes Substring throw.
-                PAZARTESI.Rows.Add(Trim(b.Substring(0, 2)))
+                ' Up to the first two characters of the row-5 header, trimmed, become the hour
+                ' number. Example: "3 …" and "3" give "3", "12…" gives "12" and an empty header
+                ' gives "", which marks no hour below.
+                PAZARTESI.Rows.Add(Trim(Strings.Left(b, 2)))
             End If
             If Trim(gun) = "SALI" Then
                 b = xlApp.Cells(5, K).Value
-                SALI.Rows.Add(Trim(b.Substring(0, 2)))
+                SALI.Rows.Add(Trim(Strings.Left(b, 2)))
             End If
             If Trim(gun) = "ÇARŞAMBA" Then
                 b = xlApp.Cells(5, K).Value
-                CARSAMBA.Rows.Add(Trim(b.Substring(0, 2)))
+                CARSAMBA.Rows.Add(Trim(Strings.Left(b, 2)))
             End If
             If Trim(gun) = "PERŞEMBE" Then
                 b = xlApp.Cells(5, K).Value
-                PERSEMBE.Rows.Add(Trim(b.Substring(0, 2)))
+                PERSEMBE.Rows.Add(Trim(Strings.Left(b, 2)))
             End If
             If Trim(gun) = "CUMA" Then
                 b = xlApp.Cells(5, K).Value
-                CUMA.Rows.Add(Trim(b.Substring(0, 2)))
+                CUMA.Rows.Add(Trim(Strings.Left(b, 2)))
             End If
             If Trim(gun) = "CUMARTESİ" Then
                 b = xlApp.Cells(5, K).Value
-                CUMARTESI.Rows.Add(Trim(b.Substring(0, 2)))
+                CUMARTESI.Rows.Add(Trim(Strings.Left(b, 2)))
             End If
             If Trim(gun) = "PAZAR" Then
                 b = xlApp.Cells(5, K).Value
-                PAZAR.Rows.Add(Trim(b.Substring(0, 2)))
+                PAZAR.Rows.Add(Trim(Strings.Left(b, 2)))
             End If
             K = K + 1
         Loop
@@ -197,8 +197,8 @@ Partial Public Class Form55
                 For M = 0 To PAZARTESI.Rows.Count - 1
 
                     ' Any non-blank cell under a lesson column counts as busy. Its content is not
-                    ' checked further.
-                    If Len(Trim(xlApp.Cells(R, F).Value)) > 0 Then
+                    ' checked further. A column whose hour header is empty marks no hour.
+                    If Len(Trim(xlApp.Cells(R, F).Value)) > 0 And Len(PAZARTESI.Rows.Item(M).Cells(0).Value) > 0 Then
                         CEvap = PAZARTESI.Rows.Item(M).Cells(0).Value
                         ' Monday's offset is 0. Example: hour 3 marks g(2).
                         g(CEvap - 1) = "k"
@@ -210,7 +210,7 @@ Partial Public Class Form55
             End If
             If SALI.Rows.Count > 0 Then
                 For M = 0 To SALI.Rows.Count - 1
-                    If Len(Trim(xlApp.Cells(R, F).Value)) > 0 Then
+                    If Len(Trim(xlApp.Cells(R, F).Value)) > 0 And Len(SALI.Rows.Item(M).Cells(0).Value) > 0 Then
                         CEvap = SALI.Rows.Item(M).Cells(0).Value
                         ' Tuesday's offset is 20. Example: hour 3 gives g(3 + 19) = g(22).
                         g(CEvap + 19) = "k"
@@ -225,7 +225,7 @@ Partial Public Class Form55
             If CARSAMBA.Rows.Count > 0 Then
                 For M = 0 To CARSAMBA.Rows.Count - 1
 
-                    If Len(Trim(xlApp.Cells(R, F).Value)) > 0 Then
+                    If Len(Trim(xlApp.Cells(R, F).Value)) > 0 And Len(CARSAMBA.Rows.Item(M).Cells(0).Value) > 0 Then
                         CEvap = CARSAMBA.Rows.Item(M).Cells(0).Value
                         ' Wednesday starts at index 40. Example: hour 1 gives g(40).
                         g(CEvap + 39) = "k"
@@ -239,7 +239,7 @@ Partial Public Class Form55
             If PERSEMBE.Rows.Count > 0 Then
                 For M = 0 To PERSEMBE.Rows.Count - 1
 
-                    If Len(Trim(xlApp.Cells(R, F).Value)) > 0 Then
+                    If Len(Trim(xlApp.Cells(R, F).Value)) > 0 And Len(PERSEMBE.Rows.Item(M).Cells(0).Value) > 0 Then
                         CEvap = PERSEMBE.Rows.Item(M).Cells(0).Value
                         ' Thursday starts at index 60.
                         g(CEvap + 59) = "k"
@@ -252,7 +252,7 @@ Partial Public Class Form55
             If CUMA.Rows.Count > 0 Then
                 For M = 0 To CUMA.Rows.Count - 1
 
-                    If Len(Trim(xlApp.Cells(R, F).Value)) > 0 Then
+                    If Len(Trim(xlApp.Cells(R, F).Value)) > 0 And Len(CUMA.Rows.Item(M).Cells(0).Value) > 0 Then
                         CEvap = CUMA.Rows.Item(M).Cells(0).Value
                         ' Friday starts at index 80.
                         g(CEvap + 79) = "k"
@@ -266,7 +266,7 @@ Partial Public Class Form55
             If CUMARTESI.Rows.Count > 0 Then
                 For M = 0 To CUMARTESI.Rows.Count - 1
 
-                    If Len(Trim(xlApp.Cells(R, F).Value)) > 0 Then
+                    If Len(Trim(xlApp.Cells(R, F).Value)) > 0 And Len(CUMARTESI.Rows.Item(M).Cells(0).Value) > 0 Then
                         CEvap = CUMARTESI.Rows.Item(M).Cells(0).Value
                         ' Saturday starts at index 100.
                         g(CEvap + 99) = "k"
@@ -281,7 +281,7 @@ Partial Public Class Form55
             If PAZAR.Rows.Count > 0 Then
                 For M = 0 To PAZAR.Rows.Count - 1
 
-                    If Len(Trim(xlApp.Cells(R, F).Value)) > 0 Then
+                    If Len(Trim(xlApp.Cells(R, F).Value)) > 0 And Len(PAZAR.Rows.Item(M).Cells(0).Value) > 0 Then
                         CEvap = PAZAR.Rows.Item(M).Cells(0).Value
                         ' Sunday starts at index 120. Example: hour 20 gives g(139), the last
                         ' slot.

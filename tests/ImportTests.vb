@@ -82,6 +82,19 @@ Public Class ImportTests
     End Sub
 
     <Fact>
+    Public Sub KasifTekHaneliVeBosSaatBasligiIslenir()
+        Ortam.Yeni()
+        ' Monday's hour header is "3", Tuesday's first column has none (it marks no hour), its second 2.
+        Dim f = Kasif(Xlsx(4, 4, "PAZARTESİ", 4, 5, "SALI",
+                           5, 4, "3", 5, 6, 2,
+                           6, 2, "Ayse Demir", 6, 4, "MAT",
+                           7, 2, "Can Ak", 7, 5, "FIZ", 7, 6, "KIM"))
+        Ortam.Calistir(Sub() Ortam.Tikla(f.Label1))
+        Assert.StartsWith("Islem Basarili|2 Ogretmene", Ortam.Gorulen.Single())
+        Assert.Equal({"k", "a", "a", "k"}, Ortam.Satirlar(3, "SELECT d.m3m, d.m22m, e.m3m, e.m22m FROM DersKapatma d, DersKapatma e WHERE d.OgretmenKodu = 'KsF1' AND e.OgretmenKodu = 'KsF2'").Rows(0).ItemArray)
+    End Sub
+
+    <Fact>
     Public Sub KasifDosyasizBosSayfaliGunsuzVeYetkisizReddedilir()
         Ortam.Yeni()
         Dim f = Kasif("")
