@@ -253,6 +253,12 @@ Public Class Form114
             End If
         Next
 
+        If Yeni_Etut_Dosya_Yolu1 Is Nothing Or Yeni_Etut_Dosya_Yolu2 Is Nothing Or Yeni_Etut_Dosya_Yolu3 Is Nothing Then
+            Tamponlari_Temizle()
+            MsgBox("          " & YedekAdi & " Adli Yedeginizde Veritabani Dosyalarindan Biri Eksik Oldugu Icin Yedeginiz Yuklenemedi. Su Anki Veritabaniniz Degistirilmedi.", MsgBoxStyle.OkOnly, "HATA OLUSTU")
+            Exit Sub
+        End If
+
         My.Computer.FileSystem.CopyFile(Yeni_Etut_Dosya_Yolu1, Kaynak_Yolu & "VeriTabanlari\Database1.sdf", True)
         My.Computer.FileSystem.CopyFile(Yeni_Etut_Dosya_Yolu2, Kaynak_Yolu & "VeriTabanlari\Database2.sdf", True)
         My.Computer.FileSystem.CopyFile(Yeni_Etut_Dosya_Yolu3, Kaynak_Yolu & "VeriTabanlari\Database3.sdf", True)

@@ -55,10 +55,11 @@ Public Class BackupTests
         End Using
     End Sub
 
-    ' A backup kept on the server as the program uploads it: the three databases as they are now.
-    Private Sub SunucudaYedek(ByVal Ad As String)
+    ' A backup kept on the server as the program uploads it: the three databases as they are now
+    ' (but database Eksik, if given).
+    Private Sub SunucudaYedek(ByVal Ad As String, Optional ByVal Eksik As Integer = 0)
         Using z = ZipFile.Open(Path.Combine(Depo, "HD1~" & Ad & ".zip"), ZipArchiveMode.Create)
-            For Each n In {1, 2, 3}
+            For Each n In {1, 2, 3}.Where(Function(d) d <> Eksik)
                 z.CreateEntryFromFile(Path.Combine(Environment.CurrentDirectory, "VeriTabanlari", "Database" & n & ".sdf"), "HD1~" & Ad & "~Database" & n & ".sdf")
             Next
         End Using
@@ -193,6 +194,23 @@ Public Class BackupTests
         Assert.Contains("( Surum.)", Ortam.Gorulen(3))
         Assert.Equal("Ali", Ortam.Deger(3, "SELECT Adi FROM Ogrenciler WHERE OgrenciNo = '901'"))
         Assert.DoesNotContain("GET /yedekler/", Gelen())
+    End Sub
+
+    ' An archive lacking one of the three databases is refused before any is copied: the databases
+    ' stay as they are and the buffers are emptied.
+    <Fact>
+    Public Sub Form114EksikVeritabaniOlanYedegiYuklemez()
+        Hazirla()
+        SunucudaYedek("2026Ä01Ä02ž10°20°30žeksikŠ84", 3)
+        Yaz(1, "CREATE TABLE YedektenSonra (x)")
+        Dim Veriler = Function() {1, 2, 3}.Select(Function(n) File.ReadAllBytes(Path.Combine("VeriTabanlari", "Database" & n & ".sdf"))).ToArray()
+        Dim Onceki = Veriler()
+        Menuden(Of WindowsApplication1.Form114)(Function(m) m.Button2, Sub(g) Ortam.Tikla(g.Button3))
+        Assert.StartsWith("Onay Alma|", Ortam.Gorulen(2))
+        Assert.StartsWith("HATA OLUSTU|", Ortam.Gorulen(3))
+        Assert.Equal(Onceki, Veriler())
+        Assert.Empty(Directory.GetFiles("blttampon"))
+        Assert.Empty(Directory.GetFiles("blttampon2"))
     End Sub
 
     ' The licence page always refuses. LisansKontrol then shows its message and ends the whole program
