@@ -155,11 +155,12 @@ Public Class Form113
         WebBrowser1.Document.GetElementById("hdno").SetAttribute("value", HardDiskNo)
         Dim Sonuc As String = WebBrowser1.Document.GetElementById("sonuc").GetAttribute("value")
         WebBrowser1.Document.All.Item("liste_getir_buton").InvokeMember("click")
-        Do Until Len(Sonuc) >= 2
-            Sonuc = WebBrowser1.Document.GetElementById("sonuc").GetAttribute("value")
+        Dim Bekleme_Sonu As Date = Now.AddSeconds(20) ' no answer in the field within 20 seconds (a failed request leaves no field) is taken as HATA
+        Do Until Len(Sonuc) >= 2 Or Now > Bekleme_Sonu
+            Sonuc = WebBrowser1.Document.GetElementById("sonuc")?.GetAttribute("value")
             Application.DoEvents()
         Loop
-        If Sonuc = "HATA" Then
+        If Sonuc = "HATA" Or Len(Sonuc) < 2 Then
             BeklePanel.Visible = False
             MsgBox("          Daha Once Alinmis Bulut Yedekleriniz Incelenirken Bir Hata Olustu. Bulut Sunucusundan Kaynakli Gecici Bir Sorun Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz.", MsgBoxStyle.OkOnly, "HATA OLUSTU")
             Me.Dispose()

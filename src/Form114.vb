@@ -157,12 +157,13 @@ Public Class Form114
         Sonuc = WebBrowser1.Document.GetElementById("sonuc").GetAttribute("value")
         WebBrowser1.Document.All.Item("liste_getir_buton").InvokeMember("click")
 
-        Do While Len(Sonuc) < 2
-            Sonuc = WebBrowser1.Document.GetElementById("sonuc").GetAttribute("value")
+        Dim Bekleme_Sonu As Date = Now.AddSeconds(20) ' no answer in the field within 20 seconds (a failed request leaves no field) is taken as HATA
+        Do While Len(Sonuc) < 2 And Now <= Bekleme_Sonu
+            Sonuc = WebBrowser1.Document.GetElementById("sonuc")?.GetAttribute("value")
             Application.DoEvents()
         Loop
 
-        If Sonuc = "HATA" Then
+        If Sonuc = "HATA" Or Len(Sonuc) < 2 Then
             BeklePanel.Visible = False
             MsgBox("          Daha Once Alinmis Bulut Yedekleriniz Incelenirken Bir Hata Olustu. Bulut Sunucusundan Kaynakli Gecici Bir Sorun Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz.", MsgBoxStyle.OkOnly, "HATA OLUSTU")
             Dispose()
@@ -288,8 +289,9 @@ Public Class Form114
         Dim Sonuc As String = ""
         WebBrowser1.Document.All.Item("sil_buton").InvokeMember("click")
 
-        Do While Len(Sonuc) < 2
-            Sonuc = WebBrowser1.Document.GetElementById("sonuc_silme").GetAttribute("value")
+        Dim Bekleme_Sonu As Date = Now.AddSeconds(20) ' no answer in the field within 20 seconds (a failed request leaves no field) is taken as an error
+        Do While Len(Sonuc) < 2 And Now <= Bekleme_Sonu
+            Sonuc = WebBrowser1.Document.GetElementById("sonuc_silme")?.GetAttribute("value")
             Application.DoEvents()
         Loop
 

@@ -213,6 +213,41 @@ Public Class BackupTests
         Assert.Empty(Directory.GetFiles("blttampon2"))
     End Sub
 
+    ' Runs Islem with a watchdog: from 45 seconds on, a screen still waiting for the server fails the
+    ' test instead of hanging it (the watchdog goes on throwing until the screens are left).
+    Private Sub Bekciyle(ByVal Islem As Action)
+        Using Bekci As New Timer With {.Interval = 45000}
+            AddHandler Bekci.Tick, Sub() Throw New TimeoutException("the screen still waits for the server")
+            Bekci.Start()
+            Islem()
+        End Using
+    End Sub
+
+    ' The server stops once the screen's page has loaded: after its wait, the list asked for on opening
+    ' ends in the list's error and the screen closes; the delete ends in the delete's error. (The list
+    ' screens are shown directly: under Mono, ShowDialog throws when the screen disposes itself while
+    ' being shown, as it does on the list's error.)
+    <Fact>
+    Public Sub SunucuDurursaHataGosterilir()
+        Dim Durdur = Sub() If Not Sunucu.HasExited Then Sunucu.Kill() : Sunucu.WaitForExit()
+        For Each Ekran In New Func(Of Form)() {Function() Ortam.Forms.Form113, Function() Ortam.Forms.Form114}
+            Hazirla()
+            Dim g = Ekran()
+            AddHandler CType(g.Controls.Find("WebBrowser1", True)(0), WebBrowser).DocumentCompleted, Sub() Durdur()
+            Bekciyle(Sub() Ortam.Calistir(Sub() g.Show()))
+            Assert.StartsWith("HATA OLUSTU|          Daha Once Alinmis Bulut Yedekleriniz Incelenirken Bir Hata Olustu.", Assert.Single(Ortam.Gorulen))
+            Assert.True(g.IsDisposed)
+        Next
+        Hazirla()
+        SunucudaYedek("2026Ä01Ä02ž10°20°30žbirŠ84")
+        Bekciyle(Sub() Menuden(Of WindowsApplication1.Form114)(Function(m) m.Button2, Sub(g)
+                                                                                          Durdur()
+                                                                                          Ortam.Tikla(g.Button1)
+                                                                                      End Sub))
+        Assert.StartsWith("Onay Alma|", Ortam.Gorulen(2))
+        Assert.Equal("HATA OLUSTU|          Yedeginiz Silinirken Bir Hata Olustu : ", Ortam.Gorulen(3))
+    End Sub
+
     ' The licence page always refuses. LisansKontrol then shows its message and ends the whole program
     ' (End), so the check runs in a second test process (this test, run alone with LISANS_DENEMESI set)
     ' that writes the message it saw and must end without coming back.
