@@ -608,14 +608,14 @@ Public Class Form68
     End Sub
 
     ''' <summary>
-    ''' Prints every note. VadeSayisi and SenetNo must be reset before Print because rendering the
-    ''' preview leaves SenetNo at the last note.
+    ''' Prints the notes (only the pages of a range chosen in the dialog). VadeSayisi and SenetNo must
+    ''' be reset before Print because rendering the preview leaves SenetNo at the last note.
     ''' </summary>
     Private Sub Label22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label22.Click
         VadeSayisi = Form66.DataGridView1.Rows.Count
         SenetNo = 1
-        ' The page range chosen in this dialog does not limit output, because PrintPage always
-        ' continues from SenetNo up to VadeSayisi.
+        ' A page range chosen in this dialog is kept by YaziciDenetleyici: PrintPage still runs from
+        ' note 1, but the pages before the range are not sent and the range's last page ends the job.
         PrintDialog1.AllowSomePages = True
         PrintDialog1.ShowHelp = True
 

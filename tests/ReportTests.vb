@@ -1,6 +1,7 @@
 ' The reports menu (Form10): the report screens list rows for known lessons, students and teachers;
 ' the previews (Form15, Form20, Form22, Form24, Form43) render their pages through the print
-' controller; the menu's permission checks and Form42's empty choice refuse.
+' controller, and a page range chosen in Form22's print dialog reaches the printer; the menu's
+' permission checks and Form42's empty choice refuse.
 Imports System.Drawing.Printing
 Imports WindowsApplication1.Database3DataSetTableAdapters
 
@@ -96,6 +97,44 @@ Public Class ReportTests
         Assert.Equal("Veli Can|10B|11:00 - 11:40|MEHMET DEMIR|Fizik|Optik|D3", Hucreler(f21.DataGridView1, 4).Substring(Hucreler(f21.DataGridView1, 4).IndexOf("|") + 1))
         Adet = Onizleme(f21.Label4, Function() Ortam.Forms.Form22.PrintDocument1, Function() Ortam.Forms.Form22.Label16)
         Assert.Equal(1, Adet)
+
+        ' With three pages of rows, pages 2 to 2 chosen in the print dialog reach the printer (cups-pdf
+        ' writes ~/PDF) as page 2 alone.
+        For i = 1 To 60
+            f21.DataGridView1.Rows.Add(Gun.ToShortDateString, "Aralik " & i, "9A", "09:00 - 09:40", "AYSE KAYA", "Matematik", "Konu", "D1")
+        Next
+        Dim Klasor = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim Eskiler = If(IO.Directory.Exists(Klasor), IO.Directory.GetFiles(Klasor), {})
+        Dim Hepsi As Func(Of Control, IEnumerable(Of Control)) = Nothing
+        Hepsi = Function(k) k.Controls.Cast(Of Control)().SelectMany(Function(a) {a}.Concat(Hepsi(a)))
+        Ortam.Calistir(Sub() Ortam.Tikla(f21.Label4),
+                       Sub(f) f.BeginInvoke(Sub()
+                                                Ortam.Tikla(Ortam.Forms.Form22.Label15)
+                                                f.Close()
+                                            End Sub),
+                       Sub(d)
+                           CType(Hepsi(d).First(Function(k) k.Text = "Pa&ges"), RadioButton).Checked = True
+                           For Each Kutu In Hepsi(d).OfType(Of TextBox)().Where(Function(k) k.Parent.Text = "Print range")
+                               Kutu.Text = "2"
+                           Next
+                           CType(Hepsi(d).First(Function(k) k.Text = "OK"), Button).PerformClick()
+                       End Sub)
+        Dim Metin = ""
+        For Bekle = 1 To 60
+            Threading.Thread.Sleep(1000)
+            If Not IO.Directory.Exists(Klasor) Then Continue For
+            For Each Dosya In IO.Directory.GetFiles(Klasor).Except(Eskiler)
+                Dim p = Process.Start(New ProcessStartInfo("pdftotext", """" & Dosya & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim Okunan = p.StandardOutput.ReadToEnd()
+                p.WaitForExit()
+                If Okunan.Contains("Aralik") Then Metin = Okunan
+            Next
+            If Metin <> "" Then Exit For
+        Next
+        ' pdftotext ends each page with a form feed.
+        Assert.Equal(1, Metin.Count(Function(c) c = ChrW(12)))
+        Assert.Contains("Sayfa : 2", Metin)
+        Assert.Contains("Aralik 40", Metin)
     End Sub
 
     <Fact>
