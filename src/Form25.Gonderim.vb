@@ -47,7 +47,7 @@ Partial Public Class Form25
         Try
         Degisken.Open("POST", My.Settings.SmsApiAdresi & "GetCredit", False)
         Degisken.setRequestHeader("Content-Type", "application/json")
-        Degisken.send("{""Credential"":{""Username"":""" + Kullanici_Adi + """,""Password"":""" + Sifresi + """,""ResellerID"":2}}")
+        Degisken.send("{""Credential"":{""Username"":""" + JsonMetni(Kullanici_Adi) + """,""Password"":""" + JsonMetni(Sifresi) + """,""ResellerID"":2}}")
         Donus_2 = Kod_Bul(Degisken.ResponseText)
         Catch
             Donus_2 = ""

@@ -101,7 +101,7 @@ Partial Public Class Form75
         With CSScalistir_Baglanti
             .Open("POST", My.Settings.SmsApiAdresi & "GetCredit", False) ' baglaniyoruz
             .setRequestHeader("Content-Type", "application/json; charset=UTF-8") ' kodlama ayari atiyoruz (Tüm Dillere Göre Uyumlu)
-            .send("{" & """Credential""" & ":" & "{" & """Username" & """" & ":" & """" & Kullanici_Adi & """" & "," & """Password" & """" & ":" & """" & Sifresi & """" & "," & """ResellerID" & """" & ":2}}") ' kod gonderiyoruz
+            .send("{" & """Credential""" & ":" & "{" & """Username" & """" & ":" & """" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """" & "," & """Password" & """" & ":" & """" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """" & "," & """ResellerID" & """" & ":2}}") ' kod gonderiyoruz
             Kod = Kod_Bul(.ResponseText) ' Cevap Paketini Aliyoruz
         End With
         Catch

@@ -282,7 +282,7 @@ Partial Public Class Form75
     ''' stores the message ID in Mesaj_ID.
     ''' </summary>
     Public Function Mesaj_Gonder()
-        Dim Baslik As String = "{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2},"
+        Dim Baslik As String = "{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2},"
         Dim Bi_Kismi As String = ""
         Dim Degistir As Integer
         Dim gtu_str As String

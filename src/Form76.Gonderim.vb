@@ -66,7 +66,7 @@ Partial Public Class Form76
         Try
         myhttp.Open("POST", My.Settings.SmsApiAdresi & "GetCredit", False)
         myhttp.setRequestHeader("Content-Type", "application/json")
-        myhttp.send("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}")
+        myhttp.send("{""Credential"":{""Username"":""" & JsonMetin(Kullanici_Adi) & """,""Password"":""" & JsonMetin(Sifresi) & """,""ResellerID"":2}}")
 
         ' Kod_Bul's result is compared as text. "401" means the login was rejected, and any value
         ' other than "200" is treated as a general failure.

@@ -128,7 +128,7 @@ Public Class Form79
     End Function
 
     Function Rapor_Sorgula(ByVal Mesaj_Id_No)
-        Dim PostText = "{""Credential"":{""Username"":""" + Kullanici_Adi + """,""Password"":""" + Sifresi + """,""ResellerID"":2}," + """" + "SmsHistoryID" + """" + ":" & Mesaj_Id_No & "," & """" & "StartPage" & """" & ":0," & """" & "PageSize" & """" & ":10000}"
+        Dim PostText = "{""Credential"":{""Username"":""" + Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") + """,""Password"":""" + Replace(Replace(Sifresi, "\", "\\"), """", "\""") + """,""ResellerID"":2}," + """" + "SmsHistoryID" + """" + ":" & Mesaj_Id_No & "," & """" & "StartPage" & """" & ":0," & """" & "PageSize" & """" & ":10000}"
 
         Dim XML = CreateObject("MSXML2.ServerXMLHTTP")
         With XML
@@ -164,7 +164,7 @@ Public Class Form79
         End If
 
         'Kredi miktarimin ogrenilmesi...
-        Dim PostText = "{""Credential"":{""Username"":""" + Kullanici_Adi + """,""Password"":""" + Sifresi + """,""ResellerID"":2}}"
+        Dim PostText = "{""Credential"":{""Username"":""" + Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") + """,""Password"":""" + Replace(Replace(Sifresi, "\", "\\"), """", "\""") + """,""ResellerID"":2}}"
 
         Dim XML = CreateObject("MSXML2.ServerXMLHTTP")
         Dim Kod As String

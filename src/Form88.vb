@@ -291,7 +291,7 @@ Partial Public Class Form88
                         Try
                             wReq.Open("POST", URL, False)
                             wReq.setRequestHeader("Content-Type", "application/json")
-                            wReq.send("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}")
+                            wReq.send("{""Credential"":{""Username"":""" & JsonMetni(Kullanici_Adi) & """,""Password"":""" & JsonMetni(Sifresi) & """,""ResellerID"":2}}")
                             ' The reply text goes to Kod_Bul, and its result is compared as a string.
                             ' Only "200" continues, "401" is reported as wrong account details, and
                             ' anything else, or a failed request, is reported as a temporary problem.

@@ -6,20 +6,22 @@ Public Class SmsTests
     Private Sunucu As Process
     Private Gunluk As String
 
-    ' A fresh folder, a stand-in server whose account is kurs/gizli with 100 credits and sender ETUT,
+    ' A fresh folder, a stand-in server whose account is kurs/Sifre with 100 credits and sender ETUT,
     ' the program's SMS addresses pointed at it, and (Hesapli) that account saved as Form74 saves it.
-    Private Sub Hazirla(Optional ByVal Hesapli As Boolean = True, Optional ByVal Kredi As Integer = 100)
+    ' The senders below use Tirnakli, a password the JSON requests must escape.
+    Private Const Tirnakli As String = "gi""z\li"
+    Private Sub Hazirla(Optional ByVal Hesapli As Boolean = True, Optional ByVal Kredi As Integer = 100, Optional ByVal Sifre As String = "gizli")
         Ortam.Yeni()
         Dim Dinle As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         Dinle.Start()
         Dim Port = CType(Dinle.LocalEndpoint, Net.IPEndPoint).Port
         Dinle.Stop()
         Gunluk = IO.Path.Combine(Environment.CurrentDirectory, "sunucu.log")
-        Sunucu = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Server.exe") & """ " & Port & " """ & Gunluk & """ --sms-kullanici kurs --sms-sifre gizli --sms-gonderen ETUT --sms-kredi " & Kredi) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Sunucu = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Server.exe") & """ " & Port & " """ & Gunluk & """ --sms-kullanici kurs --sms-sifre """ & Sifre.Replace("""", "\""") & """ --sms-gonderen ETUT --sms-kredi " & Kredi) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Sunucu.StandardOutput.ReadLine()
         WindowsApplication1.My.MySettings.Default("SmsApiAdresi") = "http://127.0.0.1:" & Port & "/json/syncreply/"
         WindowsApplication1.My.MySettings.Default("WindowsApplication1_com_vatansms_panel_OztekSmsWebService") = "http://127.0.0.1:" & Port & "/webservis/service.php"
-        If Hesapli Then Yaz(2, "UPDATE Bilgiler SET Bilgi = 'kurs' WHERE BilgiKodu = 9; UPDATE Bilgiler SET Bilgi = 'gizli' WHERE BilgiKodu = 10; UPDATE Bilgiler SET Bilgi = 'ETUT' WHERE BilgiKodu = 11")
+        If Hesapli Then Yaz(2, "UPDATE Bilgiler SET Bilgi = 'kurs' WHERE BilgiKodu = 9; UPDATE Bilgiler SET Bilgi = '" & Sifre & "' WHERE BilgiKodu = 10; UPDATE Bilgiler SET Bilgi = 'ETUT' WHERE BilgiKodu = 11")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -87,7 +89,7 @@ Public Class SmsTests
     ' listed in Form78; the message goes to the student's and T1's phones, cleaned of Turkish letters.
     <Fact>
     Public Sub Form88SerbestSmsDoganlaraVeOgretmenlereGider()
-        Hazirla()
+        Hazirla(Sifre:=Tirnakli)
         Kisiler()
         Dim f = Ortam.Forms.Form88
         f.Show()
@@ -129,7 +131,7 @@ Public Class SmsTests
     ' message; 102 has no phone and is listed in Form78.
     <Fact>
     Public Sub Form25GecikenTaksitlerVeliyeHatirlatilir()
-        Hazirla()
+        Hazirla(Sifre:=Tirnakli)
         Kisiler()
         Dim Gecen = Today.AddDays(-10)
         For Each t In {"'101', 'Ali', 'Kaya', '9A', '" & Gecen.ToString("yyyy-MM-dd") & " 00:00:00', '" & Format(300D, "#,##0.00") & "'",
@@ -160,7 +162,7 @@ Public Class SmsTests
     ' Form75, attendance to the student: of 101's two lessons today only the attended one is named.
     <Fact>
     Public Sub Form75KatilimBilgisiOgrenciyeGider()
-        Hazirla()
+        Hazirla(Sifre:=Tirnakli)
         Kisiler()
         Dersler()
         Dim f = Ortam.Forms.Form75
@@ -184,7 +186,7 @@ Public Class SmsTests
     ' reminder with both of its hours.
     <Fact>
     Public Sub Form76OgretmeneDersHatirlatmasiGiderSecimdenCikanDigeriniSilmez()
-        Hazirla()
+        Hazirla(Sifre:=Tirnakli)
         Kisiler()
         Dersler()
         Dim f = Ortam.Forms.Form76
@@ -206,17 +208,17 @@ Public Class SmsTests
     ' recipient's delivery, Form59 reads its report by ID, and Form79 deletes it.
     <Fact>
     Public Sub Form79GonderimDetayiVeSilmeForm59RaporuIdIle()
-        Hazirla()
+        Hazirla(Sifre:=Tirnakli)
         Dim x = CreateObject("MSXML2.ServerXMLHTTP")
         x.Open("POST", WindowsApplication1.My.MySettings.Default.SmsApiAdresi & "SendInstantSms", False)
         ' 21 recipients: more than the 20 a page held, so all must still be listed.
         Dim Alicilar = "{""Msisdn"":05321112233},{""Msisdn"":123}" & String.Concat(Enumerable.Range(10, 19).Select(Function(i) ",{""Msisdn"":053200000" & i & "}"))
-        x.send("{""Credential"":{""Username"":""kurs"",""Password"":""gizli""},""Sms"":{""ToMsisdns"":[" & Alicilar & "],""SmsContent"":""a"",""SenderName"":""ETUT""}}")
+        x.send("{""Credential"":{""Username"":""kurs"",""Password"":""gi\""z\\li""},""Sms"":{""ToMsisdns"":[" & Alicilar & "],""SmsContent"":""a"",""SenderName"":""ETUT""}}")
         Dim Id = CStr(x.ResponseText).Substring(13, CStr(x.ResponseText).IndexOf(",") - 13)
         Yaz(3, "INSERT INTO Gonderim_Gecmisi VALUES ('2030112', '" & Today.ToString("yyyy-MM-dd") & " 00:00:00', '10:00', 'Serbest Sms', '" & Id & "', 21)")
 
         Dim f = Ortam.Forms.Form79
-        f.Show()
+        Ortam.Calistir(Sub() f.Show())
         Assert.Contains("""Credit"":79,", Gelen())
         Assert.Equal(Id, f.Gonderim_GecmisiDataGridView.Rows(0).Cells(4).Value)
         f.Gonderim_GecmisiDataGridView.CurrentCell = f.Gonderim_GecmisiDataGridView.Rows(0).Cells(1)
