@@ -248,6 +248,7 @@ Public Class Form79
 
         For i As Integer = 1 To CInt(CStr(Gonderim_GecmisiDataGridView.CurrentRow.Cells(5).Value))
 
+            If Gelen.IndexOf("Target", BaslangicNo) = -1 Then Exit For
             BaslangicNo = Gelen.IndexOf("Target", BaslangicNo) + 8
             BitisNo = Gelen.IndexOf("Status", BitisNo) + 8
 

@@ -215,7 +215,8 @@ Public Class SmsTests
         Dim Alicilar = "{""Msisdn"":05321112233},{""Msisdn"":123}" & String.Concat(Enumerable.Range(10, 19).Select(Function(i) ",{""Msisdn"":053200000" & i & "}"))
         x.send("{""Credential"":{""Username"":""kurs"",""Password"":""gi\""z\\li""},""Sms"":{""ToMsisdns"":[" & Alicilar & "],""SmsContent"":""a"",""SenderName"":""ETUT""}}")
         Dim Id = CStr(x.ResponseText).Substring(13, CStr(x.ResponseText).IndexOf(",") - 13)
-        Yaz(3, "INSERT INTO Gonderim_Gecmisi VALUES ('2030112', '" & Today.ToString("yyyy-MM-dd") & " 00:00:00', '10:00', 'Serbest Sms', '" & Id & "', 21)")
+        ' Logged with one recipient more than the service lists: only the 21 it lists are shown.
+        Yaz(3, "INSERT INTO Gonderim_Gecmisi VALUES ('2030112', '" & Today.ToString("yyyy-MM-dd") & " 00:00:00', '10:00', 'Serbest Sms', '" & Id & "', 22)")
 
         Dim f = Ortam.Forms.Form79
         Ortam.Calistir(Sub() f.Show())
@@ -226,6 +227,7 @@ Public Class SmsTests
         Assert.Equal({"905321112233", "Iletildi.!"}, {f.DataGridView1.Rows(0).Cells(0).Value, f.DataGridView1.Rows(0).Cells(1).Value})
         Assert.Equal("Iletilemedi", f.DataGridView1.Rows(1).Cells(1).Value)
         Assert.Equal({"905320000028", "Iletildi.!"}, {f.DataGridView1.Rows(20).Cells(0).Value, f.DataGridView1.Rows(20).Cells(1).Value})
+        Assert.Equal(21, f.DataGridView1.Rows.Count)
 
         Dim r = Ortam.Forms.Form59
         r.Label9.Text = Id
